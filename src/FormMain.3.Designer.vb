@@ -1,0 +1,54 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PlaybackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelMacro As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents ContinueRecordingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusFileType As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CharsNoLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LinesNoLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LineLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ColLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents EncodingLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripButtonNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonOpen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSaveAll As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonCut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonCopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonPaste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonRedo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents LanguageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PHPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HTMLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NormalTextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents MacroClose As System.Windows.Forms.Label
+    Friend WithEvents UploadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FTPToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SitmireVikrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileUploadMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ExplorerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListViewFiles As System.Windows.Forms.ListView
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton13 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BookmarkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutBookmarkedLinesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyBookmarkedLinesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteBookmarkedLinesToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,51 @@
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CloseRightTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseLeftTabsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItemLine As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BlockCommentToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BlockUncommentToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabSwitchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents SelLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents OpenSimilarFilenamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseSimilarFileNamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ContextMenuExplorer As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents UploadExplorerMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaintToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimerUpdate As System.Windows.Forms.Timer
+    Friend WithEvents TimerEvent As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripStatusBar As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents WindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JavaScriptToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FadingSlideShowToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FadingSlideShowWithArrowsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ServicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectToCylanonetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PanelFTPEditFile As Panel
+    Friend WithEvents TextBoxFTPHostNamePath As TextBox
+    Friend WithEvents TextBoxFTPPassword As TextBox
+    Friend WithEvents TextBoxFTPUserName As TextBox
+    Friend WithEvents TextBoxFTPTempFileName As TextBox
+    Friend WithEvents ButtonSaveChanges As Button
+    Friend WithEvents FTPClientToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents RedoToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As ToolStripSeparator
+    Friend WithEvents CutToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents DeleteToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents SelectAllToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As ToolStripSeparator
+    Friend WithEvents DeleteRightWardToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteLeftWordToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents DeleteAllTextToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem24 As ToolStripSeparator
+    Friend WithEvents CopyToClipboardToolStripMenuItem As ToolStripMenuItem
+End Class

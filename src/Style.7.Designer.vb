@@ -1,0 +1,4 @@
+Partial Class Style
+    Inherits System.Windows.Forms.Form
+
+End Class
