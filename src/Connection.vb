@@ -20,6 +20,16 @@ Public Class Connection
         e.Cancel = True
     End Sub
 
+    ' Tries the failed transfer of this site (the dialog's title) again.
+    Private Sub RetryButton_Click(sender As Object, e As EventArgs)
+        Me.Hide()
+        If Constant.FTPAction = "Download" Then
+            FormMain.Download(Me.Text)
+        Else
+            FormMain.Upload(Me.Text, FormMain.TabControl1.SelectedTab.ToolTipText)
+        End If
+    End Sub
+
     Private Sub Connection_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 

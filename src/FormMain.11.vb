@@ -9,20 +9,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    Public Declare Function SetFocus Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
-
-    <DllImport("user32.dll", EntryPoint:="SendMessage")>
-    Public Shared Function SendMessage(ByVal hWnd As Integer, ByVal Msg As UInt32, _
-         ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-    End Function
-
-    ''' <summary>
-    ''' With no CharSet given, s is marshalled as an ANSI string.
-    ''' </summary>
-    <DllImport("user32", EntryPoint:="SendMessage")>
-    Public Shared Function SendMessageString(ByVal hWnd As IntPtr, ByVal message As Int32,
-           ByVal data As Int32, ByVal s As String) As Int32
-    End Function
 
 
     Sub LoadTheme()
@@ -96,7 +82,7 @@ Partial Public Class FormMain
         Dim rowItem As ToolStripItem
         ' Subfolders are listed only when the root ends in "\www". Otherwise only the fixed
         ' entries below appear.
-        If WWWPath.EndsWith("\www") Then
+        If WWWPath.EndsWith("\www") And IO.Directory.Exists(WWWPath) Then
             Dim di As New IO.DirectoryInfo(WWWPath)
             Dim diar1 As IO.DirectoryInfo() = di.GetDirectories()
             Dim dra As IO.DirectoryInfo

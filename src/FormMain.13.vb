@@ -4,8 +4,6 @@ Option Strict Off
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As Integer) As Integer
-    Declare Function SendMessage Lib "user32.dll" (ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
     Public Sub Border(ByVal CLS As Integer)
         Try

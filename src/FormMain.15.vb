@@ -9,23 +9,6 @@ Partial Public Class FormMain
 
     ' Tab Numbering system
 
-    Public Declare Function SetFocus Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
-    <DllImport("user32.dll")> _
-    Public Shared Function SetWindowPos(ByVal hWnd As IntPtr, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal uFlags As Integer) As Integer
-    End Function
-    <DllImport("user32.dll")> _
-    Public Shared Function SendMessage(ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-    End Function
-    ''' <summary>
-    ''' With no CharSet given, the string is marshalled as a null-terminated ANSI string in the
-    ''' system code page.
-    ''' </summary>
-    <DllImport("user32", EntryPoint:="SendMessage")> _
-    Public Shared Function SendMessageString(ByVal hWnd As IntPtr, _
-                                ByVal message As Int32, _
-                                ByVal data As Int32, _
-                                ByVal s As String) As Integer
-    End Function
 
     Public Sub UpdateCheckedDocuments()
         Try

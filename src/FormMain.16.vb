@@ -7,21 +7,6 @@ Imports System.IO
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    <DllImport("kernel32", EntryPoint:="LoadLibrary")>
-    Public Shared Function LoadLibrary(ByVal lpLibFileName As String) As IntPtr
-    End Function
-
-    <DllImport("user32", EntryPoint:="CreateWindowEx")>
-    Public Shared Function CreateWindowEx(ByVal dwExStyle As UInteger, ByVal lpClassName As String, ByVal lpWindowName As String, ByVal dwStyle As UInteger, ByVal x As Integer, ByVal y As Integer, ByVal width As Integer, ByVal height As Integer, ByVal hWndParent As IntPtr, ByVal hMenu As Integer, ByVal hInstance As IntPtr, ByVal lpParam As String) As IntPtr
-    End Function
-
-    <DllImport("user32.dll", EntryPoint:="SendMessage")>
-    Public Shared Function SendMessage(ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-    End Function
-
-    <DllImport("user32", EntryPoint:="SendMessage")>
-    Public Shared Function SendMessageString(ByVal hWnd As IntPtr, ByVal message As Integer, ByVal data As Integer, ByVal s As String) As Integer
-    End Function
 
     ' Actions when a key is pressed
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean

@@ -8,18 +8,6 @@ Imports System.Text.RegularExpressions
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    <DllImport("user32", EntryPoint:="SetFocus", CharSet:=CharSet.Ansi, ExactSpelling:=True, SetLastError:=True)>
-    Shared Function SetFocus(hwnd As IntPtr) As IntPtr
-
-    End Function
-
-    <DllImport("user32.dll", EntryPoint:="SendMessage")>
-    Public Shared Function SendMessage(ByVal hWnd As Int32, ByVal Msg As UInt32, ByVal wParam As Int32, ByVal lParam As Int32) As Int32
-    End Function
-    <DllImport("user32", EntryPoint:="SendMessage")>
-    Public Shared Function SendMessageString(
-     ByVal hWnd As IntPtr, ByVal message As Int32, ByVal data As Int32, ByVal s As String) As Int32
-    End Function
 
     Public Sub AutocompletionCustom()
 

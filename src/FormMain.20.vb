@@ -10,7 +10,6 @@ Imports System.Text.RegularExpressions
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    Declare Function SendMessage Lib "user32.dll" Alias "SendMessage" (ByVal hWnd As Integer, ByVal Msg As UInt32, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
     Private Sub CutBookmarkedLinesToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CutBookmarkedLinesToolStripMenuItem1.Click
         Try

@@ -36,7 +36,7 @@ Partial Public Class FormMain
             Dim pText As IntPtr = Marshal.AllocHGlobal(intLength)
             ' A zero return counts as failure, so an empty document yields Nothing rather than an
             ' empty string.
-            Dim result As Boolean = (CInt(SendMessage(sci, SCI_GETTEXT, intLength, pText)) <> Nothing)
+            Dim result As Boolean = (CInt(SendMessagePointer(sci, SCI_GETTEXT, intLength, pText)) <> Nothing)
 
             If result Then
                 Marshal.Copy(pText, bytes, 0, intLength - 1)
@@ -68,7 +68,7 @@ Partial Public Class FormMain
             Dim bytes = New Byte(len) {}
 
             Dim pText As IntPtr = Marshal.AllocHGlobal(GETLINE_LEN - 1)
-            SendMessage(sci, SCI_GETCURLINE, GETLINE_LEN - 1, pText)
+            SendMessagePointer(sci, SCI_GETCURLINE, GETLINE_LEN - 1, pText)
             Marshal.Copy(pText, bytes, 0, GETLINE_LEN - 1)
             Marshal.FreeHGlobal(pText)
             Return System.Text.Encoding.Default.GetString(bytes, 0, GETLINE_LEN - 1)
@@ -97,7 +97,7 @@ Partial Public Class FormMain
             ' SCI_GETLINE writes the whole line without a terminator, one byte more than
             ' GETLINE_LEN, which the extra 10 bytes cover.
             Dim pText As IntPtr = Marshal.AllocHGlobal(GETLINE_LEN + 10)
-            SendMessage(sci, SCI_GETLINE, LineNo, pText)
+            SendMessagePointer(sci, SCI_GETLINE, LineNo, pText)
             Marshal.Copy(pText, bytes, 0, GETLINE_LEN - 1)
             Marshal.FreeHGlobal(pText)
             Return System.Text.Encoding.Default.GetString(bytes, 0, GETLINE_LEN - 1)
@@ -146,7 +146,7 @@ Partial Public Class FormMain
             Dim bytes = New Byte(len) {}
 
             Dim pText As IntPtr = Marshal.AllocHGlobal(intLength)
-            SendMessage(sci, intSelTextLen, intLength, pText)
+            SendMessagePointer(sci, intSelTextLen, intLength, pText)
             ' intLength includes the terminator, so intLength - 1 bytes fill the New
             ' Byte(intLength - 2) array exactly.
             Marshal.Copy(pText, bytes, 0, intLength - 1)

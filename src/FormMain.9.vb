@@ -7,7 +7,6 @@ Imports System.Threading
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-    Declare Function SetFocus Lib "user32" (ByVal hwnd As IntPtr) As IntPtr
 
     Sub SaveFtpSites(ByVal FTPInfo As String, Optional ByVal DeleteSiteName As String = "")
         Dim CountSites As Integer

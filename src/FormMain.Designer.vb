@@ -244,7 +244,7 @@ Partial Class FormMain
         Me.OpenWebPageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripSeparator()
         Me.FTPToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SiteManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SitmireVikrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UploadToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileUploadMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripSeparator()
@@ -396,20 +396,20 @@ Partial Class FormMain
         Me.EHomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EProjectPageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ForumToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.EmanageIsOnFacebookToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MirevikIsOnFacebookToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem14 = New System.Windows.Forms.ToolStripSeparator()
         Me.DonorsAndSponsorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Www1plan4ucomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WwwmaadionlinecomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WwwnileestatecomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WwwmibeniacomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WwwsyvirexcomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WwwdalratracomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WwwgtewaycomegToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem16 = New System.Windows.Forms.ToolStripSeparator()
-        Me.EmanageCMSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MirevikCMSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem22 = New System.Windows.Forms.ToolStripSeparator()
         Me.PHPHelpToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem15 = New System.Windows.Forms.ToolStripSeparator()
         Me.UpdateEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AboutEmanageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutMirevikToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripButton5 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton6 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton7 = New System.Windows.Forms.ToolStripButton()
@@ -1760,14 +1760,14 @@ Partial Class FormMain
         '
         'FTPToolStripMenuItem1
         '
-        Me.FTPToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SiteManagerToolStripMenuItem, Me.UploadToolStripMenuItem1})
+        Me.FTPToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SitmireVikrToolStripMenuItem, Me.UploadToolStripMenuItem1})
         Me.FTPToolStripMenuItem1.Name = "FTPToolStripMenuItem1"
         resources.ApplyResources(Me.FTPToolStripMenuItem1, "FTPToolStripMenuItem1")
         '
-        'SiteManagerToolStripMenuItem
+        'SitmireVikrToolStripMenuItem
         '
-        Me.SiteManagerToolStripMenuItem.Name = "SiteManagerToolStripMenuItem"
-        resources.ApplyResources(Me.SiteManagerToolStripMenuItem, "SiteManagerToolStripMenuItem")
+        Me.SitmireVikrToolStripMenuItem.Name = "SitmireVikrToolStripMenuItem"
+        resources.ApplyResources(Me.SitmireVikrToolStripMenuItem, "SitmireVikrToolStripMenuItem")
         '
         'UploadToolStripMenuItem1
         '
@@ -2536,7 +2536,7 @@ Partial Class FormMain
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EHomeToolStripMenuItem, Me.EProjectPageToolStripMenuItem, Me.ForumToolStripMenuItem, Me.EmanageIsOnFacebookToolStripMenuItem, Me.ToolStripMenuItem14, Me.DonorsAndSponsorsToolStripMenuItem, Me.ToolStripMenuItem16, Me.EmanageCMSToolStripMenuItem, Me.ToolStripMenuItem22, Me.PHPHelpToolStripMenuItem1, Me.ToolStripMenuItem15, Me.UpdateEToolStripMenuItem, Me.AboutEmanageToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EHomeToolStripMenuItem, Me.EProjectPageToolStripMenuItem, Me.ForumToolStripMenuItem, Me.MirevikIsOnFacebookToolStripMenuItem, Me.ToolStripMenuItem14, Me.DonorsAndSponsorsToolStripMenuItem, Me.ToolStripMenuItem16, Me.MirevikCMSToolStripMenuItem, Me.ToolStripMenuItem22, Me.PHPHelpToolStripMenuItem1, Me.ToolStripMenuItem15, Me.UpdateEToolStripMenuItem, Me.AboutMirevikToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         resources.ApplyResources(Me.HelpToolStripMenuItem, "HelpToolStripMenuItem")
         '
@@ -2555,10 +2555,10 @@ Partial Class FormMain
         Me.ForumToolStripMenuItem.Name = "ForumToolStripMenuItem"
         resources.ApplyResources(Me.ForumToolStripMenuItem, "ForumToolStripMenuItem")
         '
-        'EmanageIsOnFacebookToolStripMenuItem
+        'MirevikIsOnFacebookToolStripMenuItem
         '
-        Me.EmanageIsOnFacebookToolStripMenuItem.Name = "EmanageIsOnFacebookToolStripMenuItem"
-        resources.ApplyResources(Me.EmanageIsOnFacebookToolStripMenuItem, "EmanageIsOnFacebookToolStripMenuItem")
+        Me.MirevikIsOnFacebookToolStripMenuItem.Name = "MirevikIsOnFacebookToolStripMenuItem"
+        resources.ApplyResources(Me.MirevikIsOnFacebookToolStripMenuItem, "MirevikIsOnFacebookToolStripMenuItem")
         '
         'ToolStripMenuItem14
         '
@@ -2567,24 +2567,24 @@ Partial Class FormMain
         '
         'DonorsAndSponsorsToolStripMenuItem
         '
-        Me.DonorsAndSponsorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Www1plan4ucomToolStripMenuItem, Me.WwwmaadionlinecomToolStripMenuItem, Me.WwwnileestatecomToolStripMenuItem, Me.WwwgtewaycomegToolStripMenuItem})
+        Me.DonorsAndSponsorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WwwmibeniacomToolStripMenuItem, Me.WwwsyvirexcomToolStripMenuItem, Me.WwwdalratracomToolStripMenuItem, Me.WwwgtewaycomegToolStripMenuItem})
         Me.DonorsAndSponsorsToolStripMenuItem.Name = "DonorsAndSponsorsToolStripMenuItem"
         resources.ApplyResources(Me.DonorsAndSponsorsToolStripMenuItem, "DonorsAndSponsorsToolStripMenuItem")
         '
-        'Www1plan4ucomToolStripMenuItem
+        'WwwmibeniacomToolStripMenuItem
         '
-        Me.Www1plan4ucomToolStripMenuItem.Name = "Www1plan4ucomToolStripMenuItem"
-        resources.ApplyResources(Me.Www1plan4ucomToolStripMenuItem, "Www1plan4ucomToolStripMenuItem")
+        Me.WwwmibeniacomToolStripMenuItem.Name = "WwwmibeniacomToolStripMenuItem"
+        resources.ApplyResources(Me.WwwmibeniacomToolStripMenuItem, "WwwmibeniacomToolStripMenuItem")
         '
-        'WwwmaadionlinecomToolStripMenuItem
+        'WwwsyvirexcomToolStripMenuItem
         '
-        Me.WwwmaadionlinecomToolStripMenuItem.Name = "WwwmaadionlinecomToolStripMenuItem"
-        resources.ApplyResources(Me.WwwmaadionlinecomToolStripMenuItem, "WwwmaadionlinecomToolStripMenuItem")
+        Me.WwwsyvirexcomToolStripMenuItem.Name = "WwwsyvirexcomToolStripMenuItem"
+        resources.ApplyResources(Me.WwwsyvirexcomToolStripMenuItem, "WwwsyvirexcomToolStripMenuItem")
         '
-        'WwwnileestatecomToolStripMenuItem
+        'WwwdalratracomToolStripMenuItem
         '
-        Me.WwwnileestatecomToolStripMenuItem.Name = "WwwnileestatecomToolStripMenuItem"
-        resources.ApplyResources(Me.WwwnileestatecomToolStripMenuItem, "WwwnileestatecomToolStripMenuItem")
+        Me.WwwdalratracomToolStripMenuItem.Name = "WwwdalratracomToolStripMenuItem"
+        resources.ApplyResources(Me.WwwdalratracomToolStripMenuItem, "WwwdalratracomToolStripMenuItem")
         '
         'WwwgtewaycomegToolStripMenuItem
         '
@@ -2596,10 +2596,10 @@ Partial Class FormMain
         Me.ToolStripMenuItem16.Name = "ToolStripMenuItem16"
         resources.ApplyResources(Me.ToolStripMenuItem16, "ToolStripMenuItem16")
         '
-        'EmanageCMSToolStripMenuItem
+        'MirevikCMSToolStripMenuItem
         '
-        Me.EmanageCMSToolStripMenuItem.Name = "EmanageCMSToolStripMenuItem"
-        resources.ApplyResources(Me.EmanageCMSToolStripMenuItem, "EmanageCMSToolStripMenuItem")
+        Me.MirevikCMSToolStripMenuItem.Name = "MirevikCMSToolStripMenuItem"
+        resources.ApplyResources(Me.MirevikCMSToolStripMenuItem, "MirevikCMSToolStripMenuItem")
         '
         'ToolStripMenuItem22
         '
@@ -2621,10 +2621,10 @@ Partial Class FormMain
         Me.UpdateEToolStripMenuItem.Name = "UpdateEToolStripMenuItem"
         resources.ApplyResources(Me.UpdateEToolStripMenuItem, "UpdateEToolStripMenuItem")
         '
-        'AboutEmanageToolStripMenuItem
+        'AboutMirevikToolStripMenuItem
         '
-        Me.AboutEmanageToolStripMenuItem.Name = "AboutEmanageToolStripMenuItem"
-        resources.ApplyResources(Me.AboutEmanageToolStripMenuItem, "AboutEmanageToolStripMenuItem")
+        Me.AboutMirevikToolStripMenuItem.Name = "AboutMirevikToolStripMenuItem"
+        resources.ApplyResources(Me.AboutMirevikToolStripMenuItem, "AboutMirevikToolStripMenuItem")
         '
         'ToolStripButton5
         '

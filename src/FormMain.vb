@@ -352,6 +352,14 @@ Partial Public Class FormMain
     End Function
 
     ''' <summary>
+    ''' Same SendMessage export, with lParam declared as a pointer, for the buffers the text readers
+    ''' hand over: an Integer lParam would cut a 64-bit address.
+    ''' </summary>
+    <DllImport("user32", EntryPoint:="SendMessage")> _
+    Public Shared Function SendMessagePointer(ByVal hWnd As Integer, ByVal Msg As UInteger, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
+    End Function
+
+    ''' <summary>
     ''' Same SendMessage export, with lParam declared as a String. The marshaller passes a pointer
     ''' to a null-terminated ANSI copy that is freed when the call returns, so the receiving window
     ''' must not keep it. A String argument is marshalled in one direction only, so this overload

@@ -57,9 +57,9 @@ Public Class PHPServerPath
 
 
         ' Without this program the server keeps the old root until it is restarted some other way.
-        If System.IO.File.Exists("C:\Emanage\E++\server\xampp_restart.exe") = True Then
+        If System.IO.File.Exists("C:\Mirevik\E++\server\xampp_restart.exe") = True Then
             Dim info As New ProcessStartInfo()
-            info.FileName = "C:\Emanage\E++\server\xampp_restart.exe"
+            info.FileName = "C:\Mirevik\E++\server\xampp_restart.exe"
             info.WindowStyle = ProcessWindowStyle.Hidden
             Dim proc As Process
             proc = Process.Start(info)

@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Emanage.FormMain
+            Me.MainForm = Global.Mirevik.FormMain
         End Sub
     End Class
 End Namespace

@@ -1,0 +1,60 @@
+Imports System.Threading
+Imports Mirevik
+Imports Mirevik.Constant
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs every test on one UI thread, where the program's default form instances live, with the
+''' main form started as the program starts it.
+''' </summary>
+Public Module Program
+    Private UI As Control
+    Private ReadyEvent As New ManualResetEvent(False)
+
+    Public ReadOnly Property Main As FormMain
+        Get
+            Return Mirevik.My.MyProject.Forms.FormMain
+        End Get
+    End Property
+
+    Public Sub Run(ByVal Body As Action)
+        If UI Is Nothing Then
+            Dim Thread As New Thread(Sub()
+                                         UI = New Control()
+                                         UI.CreateControl()
+                                         Dim Handle = UI.Handle
+                                         Main.Show()
+                                         Application.DoEvents()
+                                         ReadyEvent.Set()
+                                         Application.Run()
+                                     End Sub)
+            Thread.SetApartmentState(ApartmentState.STA)
+            Thread.IsBackground = True
+            Thread.Start()
+            ReadyEvent.WaitOne()
+        End If
+        Dim Failure As Exception = Nothing
+        UI.Invoke(Sub()
+                      Try
+                          Body()
+                          Application.DoEvents()
+                      Catch ex As Exception
+                          Failure = ex
+                      End Try
+                  End Sub)
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ' The editor's text, read the way the program reads it.
+    Public Function EditorText() As String
+        Return If(Main.GetText(), "")
+    End Function
+
+    ' A fresh document holding Text, selected from Anchor to Caret.
+    Public Sub NewDocument(ByVal Text As String, Optional ByVal Anchor As Integer = 0, Optional ByVal Caret As Integer = 0)
+        Main.ToolStripButtonNew.PerformClick()
+        FormMain.SendMessageString(sci, SCI_SETTEXT, 0, Text)
+        FormMain.SendMessage(sci, SCI_SETSEL, Anchor, Caret)
+    End Sub
+End Module

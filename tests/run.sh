@@ -1,0 +1,14 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono and Xvfb.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build tests/Mirevik.Tests/Mirevik.Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
+# A registry of its own, so every run starts as a first run.
+export MONO_REGISTRY_PATH=$(mktemp -d) MONO_IOMAP=all
+cd tests/Mirevik.Tests/bin/Debug/net48
+timeout 1500 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe Mirevik.Tests.dll | tee /tmp/mirevik-tests.log
+status=${PIPESTATUS[0]}
+summary=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' /tmp/mirevik-tests.log | tail -1)
+read -r total errors failed skipped < <(echo "$summary" | grep -oE '[0-9]+' | tr '\n' ' ')
+echo "$((${total:-0} - ${errors:-0} - ${failed:-0} - ${skipped:-0})) passed, $((${failed:-0} + ${errors:-0})) failed"
+exit $status
