@@ -59,7 +59,7 @@ Public Class Find
         ' Replaces one match using the Replace tab's text and options. Afterwards the search text
         ' always goes into history, but the replacement only when it is non-empty, so an empty
         ' replacement never adds a blank history entry.
-        FormMain.SearchReplace(ReplaceWhat.Text, ReplaceWith.Text, ReplaceMatchCase.Checked, ReplaceMatchWholeWord.Checked, ReplaceUseRegularExpressions.Checked, ReplaceSearchUp.Checked, ReplaceSearchUp.Checked)
+        FormMain.SearchReplace(ReplaceWhat.Text, ReplaceWith.Text, ReplaceMatchCase.Checked, ReplaceMatchWholeWord.Checked, ReplaceUseRegularExpressions.Checked, ReplaceSearchUp.Checked, ReplaceWrapAround.Checked)
         FormMain.SaveFindWhat(ReplaceWhat.Text)
         If ReplaceWith.Text <> "" Then FormMain.SaveReplaceWith(ReplaceWith.Text)
     End Sub

@@ -281,7 +281,7 @@ Partial Public Class FormMain
         Else
             Preferences.CheckBoxSpace.Checked = False
         End If
-        Dim AutocompChar As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\\Software\\epp", "AutoCompletionFromChar", Nothing)
+        Dim AutocompChar As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "AutoCompletionFromChar", Nothing)
         ' A missing or empty value starts autocompletion from 0 characters.
         If AutocompChar = "" Then
             AutocompChar = 0

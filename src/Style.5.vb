@@ -321,9 +321,8 @@ Partial Public Class Style
 
 
         Dim appPath As String = Reflection.Assembly.GetExecutingAssembly().Location
-        ' The folder is the executable path with "\E++.exe" removed; under any other file name the
-        ' path is left unchanged.
-        appPath = appPath.Replace("\E++.exe", "")
+        ' The folder holding the executable.
+        appPath = IO.Path.GetDirectoryName(appPath)
 
 
         Dim ThemeName As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "Theme", Nothing)

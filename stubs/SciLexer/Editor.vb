@@ -56,7 +56,7 @@ Namespace SciLexer
         Private Shared UndoDepth As Integer
         Private Shared GroupRecorded As Boolean
         Private Shared Groups As String() = {}
-        Private Shared Updating As Boolean
+        Private Shared Updating, UpdatePending As Boolean
         Private Shared Typed As Char
         Private Shared SelectionMode, ScrollWidth, XOffset As Integer
 
@@ -410,7 +410,7 @@ Namespace SciLexer
             Apply(Start, Length, Inserted, FromBox)
             If WasSaved Then Notify(2003)
             Notify(2008)
-            Notify(2007)
+            UpdateUI()
         End Sub
 
         ''' <summary>Changes the text, moving the selection and the markers with it as Scintilla does.</summary>
@@ -467,7 +467,17 @@ Namespace SciLexer
                 Notify(2003)
             End If
             Notify(2008)
-            Notify(2007)
+            UpdateUI()
+        End Sub
+
+        ' SCN_UPDATEUI comes once the editor is idle again, as Scintilla sends it after painting.
+        Private Shared Sub UpdateUI()
+            If UpdatePending OrElse Not Box.IsHandleCreated Then Return
+            UpdatePending = True
+            Box.BeginInvoke(New MethodInvoker(Sub()
+                                                  UpdatePending = False
+                                                  Notify(2007)
+                                              End Sub))
         End Sub
 
         Private Shared Sub ShowDocument()
@@ -490,7 +500,7 @@ Namespace SciLexer
             Finally
                 Updating = False
             End Try
-            If Notifying Then Notify(2007)
+            If Notifying Then UpdateUI()
         End Sub
 
         ''' <summary>Takes over a selection the user made in the box.</summary>
@@ -544,7 +554,7 @@ Namespace SciLexer
             Dim Start As Integer = Math.Min(Doc.Anchor, Doc.Caret), Length As Integer = Math.Abs(Doc.Anchor - Doc.Caret)
             If Box.SelectionStart <> Start OrElse Box.SelectionLength <> Length Then
                 SyncSelection()
-                Notify(2007)
+                UpdateUI()
             End If
         End Sub
 

@@ -50,3 +50,94 @@ Public Class EditorTests
             End Sub)
     End Sub
 End Class
+
+Public Class SearchAndBookmarkTests
+    <Fact>
+    Public Sub FindNextSelectsTheMatchAndReplaceAllReplacesEvery()
+        Run(Sub()
+                NewDocument("one two one")
+                Main.FindToolStripMenuItem.PerformClick()
+                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
+                Find.FindWhat.Text = "one"
+                Find.FindNextButton.PerformClick()
+                Assert.Equal("one", Main.GetSelText())
+                Main.ReplaceToolStripMenuItem.PerformClick()
+                Find.ReplaceWhat.Text = "one"
+                Find.ReplaceWith.Text = "1"
+                Find.ReplaceReplaceAll.PerformClick()
+                Assert.Equal("1 two 1", EditorText())
+                Assert.Contains("2 Occurrences were replaced", Messages.Last())
+                Find.Hide()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BookmarksToggleAndDeleteBookmarkedLines()
+        Run(Sub()
+                NewDocument("a" & vbCrLf & "b" & vbCrLf & "c")
+                FormMain.SendMessage(sci, SCI_GOTOLINE, 1, 0)
+                Main.ToggleBookmarkToolStripMenuItem1.PerformClick()
+                FormMain.SendMessage(sci, SCI_GOTOLINE, 0, 0)
+                Main.NextBookmarkToolStripMenuItem1.PerformClick()
+                Assert.Equal(1, FormMain.SendMessage(sci, SCI_LINEFROMPOSITION, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0), 0))
+                Main.DeleteBookmarkedLinesToolStripMenuItem1.PerformClick()
+                Assert.Equal("a" & vbCrLf & "c", EditorText())
+            End Sub)
+    End Sub
+End Class
+
+Public Class DocumentTests
+    <Fact>
+    Public Sub SwitchingTabsShowsEachTabsOwnText()
+        Run(Sub()
+                NewDocument("first")
+                Dim First As Integer = Main.TabControl1.SelectedIndex
+                NewDocument("second")
+                ClickTab(First)
+                Assert.Equal("first", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GoToLineMovesTheCaretAndRefusesANonNumber()
+        Run(Sub()
+                NewDocument("a" & vbCrLf & "b" & vbCrLf & "c")
+                Main.GotoLineToolStripMenuItem.PerformClick()
+                Dim Form As GotoLineForm = Mirevik.My.MyProject.Forms.GotoLineForm
+                Form.LineNumber.Text = "3"
+                Form.ButtonGo.PerformClick()
+                Assert.Equal(2, FormMain.SendMessage(sci, SCI_LINEFROMPOSITION, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0), 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteFormDeletesBeforeOrAfterTheText()
+        Run(Sub()
+                NewDocument("keep|drop")
+                Dim Form As DeleteForm = Mirevik.My.MyProject.Forms.DeleteForm
+                Form.Show(Main)
+                Form.StringText.Text = "|"
+                Form.RadioButtonAfter.Checked = True
+                Form.ButtonDelete.PerformClick()
+                Assert.Equal("keep|", EditorText())
+                Form.RadioButtonBefoer.Checked = True
+                Form.ButtonDelete.PerformClick()
+                Assert.Equal("|", EditorText())
+                Form.Hide()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StripSpecifyTagAndSlashesWorkOnTheSelection()
+        Run(Sub()
+                NewDocument("<p>Hi <b>there</b></p>")
+                Main.StripSpecifyTag("b")
+                Assert.Equal("<p>Hi there</p>", EditorText())
+                NewDocument("it's", 0, 4)
+                Main.AddSlashes()
+                Assert.Equal("it\'s", EditorText())
+                Main.StripSlashes()
+                Assert.Equal("it's", EditorText())
+            End Sub)
+    End Sub
+End Class

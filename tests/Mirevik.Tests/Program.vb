@@ -11,6 +11,18 @@ Imports Mirevik.Constant
 Public Module Program
     Private UI As Control
     Private ReadyEvent As New ManualResetEvent(False)
+    ' What the program's message boxes said; a test's user answers each with its default button.
+    Public Messages As New List(Of String)
+    Private WithEvents Answerer As New System.Windows.Forms.Timer With {.Interval = 100}
+
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Open.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(String.Join(" ", Open.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(Open))))
+                Open.Close()
+            End If
+        Next
+    End Sub
 
     Public ReadOnly Property Main As FormMain
         Get
@@ -24,6 +36,7 @@ Public Module Program
                                          UI = New Control()
                                          UI.CreateControl()
                                          Dim Handle = UI.Handle
+                                         Answerer.Start()
                                          Main.Show()
                                          Application.DoEvents()
                                          ReadyEvent.Set()
@@ -44,6 +57,13 @@ Public Module Program
                       End Try
                   End Sub)
         If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+    End Sub
+
+    ' A click on a tab header: the selection changes, then MouseDown reaches the program.
+    Public Sub ClickTab(ByVal Index As Integer)
+        Main.TabControl1.SelectTab(Index)
+        Dim Bounds As Rectangle = Main.TabControl1.GetTabRect(Index)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.TabControl1, New Object() {New MouseEventArgs(MouseButtons.Left, 1, Bounds.X + 2, Bounds.Y + 2, 0)})
     End Sub
 
     ' The editor's text, read the way the program reads it.
