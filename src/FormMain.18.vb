@@ -425,17 +425,17 @@ Partial Public Class FormMain
         Me.Border(1)
     End Sub
 
-    Private Sub CutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CutToolStripMenuItem1.Click
+    Private Sub CutToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CutToolStripMenuItem1.Click, CutToolStripMenuItem2.Click, ToolStripButtonCut.Click
         SendMessage(sci, 2177, 0, 0)
         UpdateClipboard()
     End Sub
 
-    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem1.Click
+    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem1.Click, CopyToolStripMenuItem2.Click, ToolStripButtonCopy.Click
         SendMessage(sci, 2178, 0, 0)
         UpdateClipboard()
     End Sub
 
-    Private Sub PasteToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PasteToolStripMenuItem1.Click
+    Private Sub PasteToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PasteToolStripMenuItem1.Click, PasteToolStripMenuItem2.Click, ToolStripButtonPaste.Click
         ' WM_NOTIFY is held at 0 only while the paste message is sent.
         WM_NOTIFY = 0
 
@@ -444,20 +444,20 @@ Partial Public Class FormMain
         WM_NOTIFY = 78
     End Sub
 
-    Private Sub DeleteToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem2.Click
+    Private Sub DeleteToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem2.Click, DeleteToolStripMenuItem3.Click
         SendMessage(sci, 2180, 0, 0)
 
     End Sub
 
-    Private Sub SelectAllToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SelectAllToolStripMenuItem1.Click
+    Private Sub SelectAllToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SelectAllToolStripMenuItem1.Click, SelectAllToolStripMenuItem2.Click
         SendMessage(sci, 2013, 0, 0)
     End Sub
 
-    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
+    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click, ToolStripButtonUndo.Click
         SendMessage(sci, 2176, 0, 0)
     End Sub
 
-    Private Sub RedoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RedoToolStripMenuItem.Click
+    Private Sub RedoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RedoToolStripMenuItem.Click, ToolStripButtonRedo.Click
         SendMessage(sci, 2011, 0, 0)
     End Sub
 
@@ -470,7 +470,7 @@ Partial Public Class FormMain
         FileSaveCopyAs()
     End Sub
 
-    Private Sub CurrentFullFilePathToClipboardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentFullFilePathToClipboardToolStripMenuItem.Click
+    Private Sub CurrentFullFilePathToClipboardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentFullFilePathToClipboardToolStripMenuItem.Click, CurrentFullFilePathToClipboardToolStripMenuItem1.Click
         FullFilePathToClipboard()
     End Sub
     Public Sub FullFilePathToClipboard()
@@ -480,7 +480,7 @@ Partial Public Class FormMain
         End If
     End Sub
 
-    Private Sub CurrentDirectoryPathToClipboardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentDirectoryPathToClipboardToolStripMenuItem.Click
+    Private Sub CurrentDirectoryPathToClipboardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentDirectoryPathToClipboardToolStripMenuItem.Click, CurrentDirectoryPathToClipboardToolStripMenuItem1.Click
         DirectoryPathToClipboard()
     End Sub
     Public Sub DirectoryPathToClipboard()

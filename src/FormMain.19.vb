@@ -732,7 +732,7 @@ line:
         Border(0)
     End Sub
 
-    Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListViewFiles.DoubleClick
+    Private Sub ListView1_DoubleClick(sender As Object, e As EventArgs) Handles ListViewFiles.DoubleClick, OpenToolStripMenuItem2.Click
         FileOpen(ListViewFiles.SelectedItems(0).ToolTipText)
     End Sub
 

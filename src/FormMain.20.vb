@@ -434,11 +434,11 @@ Partial Public Class FormMain
         Uncomment()
     End Sub
 
-    Private Sub BlockCommentToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BlockCommentToolStripMenuItem.Click
+    Private Sub BlockCommentToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BlockCommentToolStripMenuItem.Click, BlockCommentToolStripMenuItem1.Click
         Comment()
     End Sub
 
-    Private Sub BlockUncommentToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BlockUncommentToolStripMenuItem.Click
+    Private Sub BlockUncommentToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BlockUncommentToolStripMenuItem.Click, BlockUncommentToolStripMenuItem1.Click
         Uncomment()
     End Sub
 

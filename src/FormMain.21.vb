@@ -554,7 +554,7 @@ Partial Public Class FormMain
         SendMessage(Constant.sci, Constant.SCI_LINECOPY, 0, 0)
     End Sub
 
-    Private Sub DeleteCurrentLineToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DeleteCurrentLineToolStripMenuItem1.Click
+    Private Sub DeleteCurrentLineToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DeleteCurrentLineToolStripMenuItem1.Click, DeleteCurrentLineToolStripMenuItem.Click
         SendMessage(Constant.sci, Constant.SCI_LINEDELETE, 0, 0)
     End Sub
 
@@ -671,7 +671,7 @@ Partial Public Class FormMain
         SaveSnippet(False)
     End Sub
 
-    Private Sub StartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartToolStripMenuItem.Click
+    Private Sub StartToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StartToolStripMenuItem.Click, ToolStripSplitStart.Click
         Run()
     End Sub
 

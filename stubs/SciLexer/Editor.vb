@@ -506,9 +506,9 @@ Namespace SciLexer
         ''' <summary>Takes over a selection the user made in the box.</summary>
         Private Shared Sub SyncSelection()
             Dim Start As Integer = Math.Min(Doc.Anchor, Doc.Caret), Length As Integer = Math.Abs(Doc.Anchor - Doc.Caret)
-            If Box.SelectionStart <> Start OrElse Box.SelectionLength <> Length Then
+            If Box.SelectionStart <> Start OrElse Box.SelectedText.Length <> Length Then
                 Doc.Anchor = Box.SelectionStart
-                Doc.Caret = Box.SelectionStart + Box.SelectionLength
+                Doc.Caret = Box.SelectionStart + Box.SelectedText.Length
             End If
         End Sub
 
@@ -546,13 +546,13 @@ Namespace SciLexer
             Typed = Nothing
             Edit(Prefix, Doc.Text.Length - Prefix - Suffix, NewText.Substring(Prefix, NewText.Length - Prefix - Suffix), True)
             Doc.Anchor = Box.SelectionStart
-            Doc.Caret = Box.SelectionStart + Box.SelectionLength
+            Doc.Caret = Box.SelectionStart + Box.SelectedText.Length
             If Key <> Nothing AndAlso AscW(Key) <> 8 Then Notify(2001, AscW(Key))
         End Sub
 
         Private Shared Sub Box_Moved(ByVal sender As Object, ByVal e As EventArgs)
             Dim Start As Integer = Math.Min(Doc.Anchor, Doc.Caret), Length As Integer = Math.Abs(Doc.Anchor - Doc.Caret)
-            If Box.SelectionStart <> Start OrElse Box.SelectionLength <> Length Then
+            If Box.SelectionStart <> Start OrElse Box.SelectedText.Length <> Length Then
                 SyncSelection()
                 UpdateUI()
             End If

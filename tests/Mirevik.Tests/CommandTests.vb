@@ -1,0 +1,117 @@
+Imports System.IO
+Imports Mirevik
+Imports Mirevik.Constant
+
+Public Class TextToolTests
+    <Fact>
+    Public Sub StripSortCaseAndStringItemsChangeTheText()
+        Run(Sub()
+                NewDocument("<p>Hi <b>there</b></p>")
+                Main.StripHTMLTagsToolStripMenuItem.PerformClick()
+                Assert.Equal("Hi there", EditorText())
+                NewDocument("x<script>a()</script><i>y</i>")
+                Main.StripJavaScriptTagsToolStripMenuItem.PerformClick()
+                Assert.Equal("x<i>y</i>", EditorText())
+                NewDocument("b" & vbLf & "a" & vbLf & "c")
+                Main.SortToolStripMenuItem.PerformClick()
+                Assert.Equal("a" & vbLf & "b" & vbLf & "c", EditorText())
+                NewDocument("hello big world", 0, 15)
+                Main.UcwordsRemoveSpacesToolStripMenuItem.PerformClick()
+                Assert.Equal("HelloBigWorld", EditorText())
+                NewDocument("abc", 0, 3)
+                Main.MD5ToolStripMenuItem.PerformClick()
+                Assert.Equal("900150983cd24fb0d6963f7d28e17f72", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SelectionToolsLeaveAnEmptySelectionAlone()
+        Run(Sub()
+                NewDocument("abc", 1, 1)
+                Main.ReverseTextToolStripMenuItem.PerformClick()
+                Main.MD5ToolStripMenuItem.PerformClick()
+                Main.ToolStripButtonBold.PerformClick()
+                Assert.Equal("a<b></b>bc", EditorText())
+                Assert.Equal(4, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteWordsAndSelectBetweenQuotes()
+        Run(Sub()
+                NewDocument("say ""hello there"" now", 9, 9)
+                Main.DoubleQuotesToolStripMenuItem.PerformClick()
+                Assert.Equal("hello there", Main.GetSelText())
+                NewDocument("one two three", 5, 5)
+                Main.DeleteLeftWordToolStripMenuItem.PerformClick()
+                Assert.Equal("one wo three", EditorText())
+                Main.DeleteRightWardToolStripMenuItem.PerformClick()
+                Assert.Equal("one  three", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyFillsTheClipboardHistoryAndDoubleClickInsertsIt()
+        Run(Sub()
+                NewDocument("abc", 0, 2)
+                Main.ToolStripButtonCopy.PerformClick()
+                Assert.Equal("ab", Main.ListClipboard.Items(0))
+                Main.ClipboardHistoryToolStripMenuItem.PerformClick()
+                Assert.True(Main.ListClipboard.Visible)
+                FormMain.SendMessage(sci, SCI_SETSEL, 3, 3)
+                Main.ListClipboard.SelectedIndex = 0
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.ListClipboard, New Object() {EventArgs.Empty})
+                Assert.Equal("abcab", EditorText())
+            End Sub)
+    End Sub
+End Class
+
+Public Class TabAndSnippetTests
+    <Fact>
+    Public Sub CloseSimilarAndCloseRightTabs()
+        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-similar")).FullName
+        For Each Name As String In {"a.php", "a.css", "b.php"}
+            File.WriteAllText(Path.Combine(Folder, Name), Name)
+        Next
+        Run(Sub()
+                For Each Name As String In {"a.php", "a.css", "b.php"}
+                    Main.FileOpen(Path.Combine(Folder, Name))
+                Next
+                Dim Before As Integer = Main.TabControl1.TabCount
+                ClickTab(Before - 3)
+                Main.CloseSimilarFileNamesToolStripMenuItem.PerformClick()
+                Dim Names = Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.Text).ToList()
+                Assert.DoesNotContain("a.css", Names)
+                Assert.Contains("a.php", Names)
+                ClickTab(Names.IndexOf("a.php"))
+                Main.CloseRightTabsToolStripMenuItem.PerformClick()
+                Assert.Equal("a.php", Main.TabControl1.TabPages(Main.TabControl1.TabCount - 1).Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FormControlItemsInsertTheirTagAtTheCaret()
+        Run(Sub()
+                NewDocument("")
+                Main.CheckboxToolStripMenuItem.PerformClick()
+                Assert.Equal("<input type=""checkbox"" name="""" value="""">", EditorText())
+                Assert.Equal(29, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnUnsavedEditComesBackFromRecovery()
+        Run(Sub()
+                NewDocument("unsaved text")
+                Dim Caption As String = Main.TabControl1.SelectedTab.Text
+                Main.TabControl1.SelectedTab.ImageIndex = 1
+                GetType(FormMain).GetMethod("TimerRecovery_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                Dim Copy As String = Path.Combine(FormMain.AppPath, "recovery", Main.MD5Hash(Caption))
+                Assert.Equal("unsaved text", File.ReadAllText(Copy))
+                Dim Count As Integer = Main.TabControl1.TabCount
+                Main.RecoveryUnsaved()
+                Assert.Equal("unsaved text", EditorText())
+                File.Delete(Copy)
+            End Sub)
+    End Sub
+End Class
