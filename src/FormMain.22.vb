@@ -140,15 +140,17 @@ Partial Public Class FormMain
         Process.Start("http://localhost/" & FilePath.Substring(WWWPath.Length).TrimStart("\"c, "/"c).Replace("\", "/"))
     End Sub
 
-    ' Checks the current HTML document and lists what it finds in the footer's debug tree.
+    ' Checks the current HTML document and lists what it finds in the footer's debug tree, which
+    ' opens when there is something to fix.
     Public Sub Debug()
         DebugCheck(False)
+        If DebugNo > 0 Then DebugPHP(True)
     End Sub
 
     ' The same checks plus PHP's; ShowPanel opens the footer on the results.
     Public Sub DebugPHP(ByVal ShowPanel As Boolean)
         DebugCheck(True)
-        If ShowPanel Then
+        If ShowPanel Or DebugNo > 0 Then
             If PanelFooter.Height = 0 Then PanelFooter.Height = 200
             PanelFooter.Visible = True
             LabelFind.Text = "Debug"

@@ -23,8 +23,17 @@ Public Class FtpTests
         If Not Server.HasExited Then Server.Kill()
     End Sub
 
+    ' An HTTP server on this machine serving Folder.
+    Public Shared Function StartWeb(ByVal Folder As String, ByVal Port As Integer) As Process
+        Dim Web As Process = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m http.server " & Port & " --bind 127.0.0.1 --directory " & Folder) With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
+        Web.BeginErrorReadLine()
+        Web.BeginOutputReadLine()
+        Thread.Sleep(1500)
+        Return Web
+    End Function
+
     ' Saves a site through the site manager, as a user does.
-    Private Sub SaveSite(ByVal Name As String, ByVal Host As String)
+    Private Sub SaveSite(ByVal Name As String, ByVal Host As String, Optional ByVal Url As String = "")
         Main.SitmireVikrToolStripMenuItem.PerformClick()
         Dim Site As Ftp = Mirevik.My.MyProject.Forms.Ftp
         Site.SiteName.Text = Name
@@ -33,6 +42,7 @@ Public Class FtpTests
         Site.Password.Text = "secret"
         Site.LocalPath.Text = Local
         Site.RemotePath.Text = ""
+        Site.SiteUrl.Text = Url
         Site.ButtonAdd.PerformClick()
         Site.Hide()
     End Sub
@@ -46,7 +56,7 @@ Public Class FtpTests
         Return Done()
     End Function
 
-    Private Sub ClickSite(ByVal Menu As ToolStripMenuItem, ByVal Name As String)
+    Private Sub ClickSite(ByVal Menu As ToolStripDropDownItem, ByVal Name As String)
         Menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = Name).PerformClick()
     End Sub
 
@@ -81,6 +91,30 @@ Public Class FtpTests
                 Assert.True(WaitFor(Function() File.ReadAllText(Path.Combine(Remote, "remote.html")) = "<p>new</p>"))
                 Client.Hide()
             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheSitesFileTreeListsItsLinksAndAChosenOneIsDownloadedAndOpened()
+        Dim Pages As String = Directory.CreateDirectory(Path.Combine(Remote, "include", "tree")).FullName
+        File.WriteAllText(Path.Combine(Pages, "index.php"), "<a href=""#tree.php"">tree.php</a>")
+        File.WriteAllText(Path.Combine(Remote, "tree.php"), "<?php tree(); ?>")
+        Dim Web As Process = StartWeb(Remote, 8765)
+        Try
+            Run(Sub()
+                    SaveSite("tree", "127.0.0.1:2121", "http://127.0.0.1:8765")
+                    ClickSite(Main.ToolStripButtonDownload, "tree")
+                    Dim Links As ListBox = CType(Main.AxWebBrowser1.Controls(0), ListBox)
+                    Assert.Equal("http://127.0.0.1:8765/include/tree/index.php?Nickname=" & Environment.MachineName & "#tree.php", Links.Items(0))
+                    Links.SelectedIndex = 0
+                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Links, New Object() {EventArgs.Empty})
+                    Assert.True(WaitFor(Function() EditorText() = "<?php tree(); ?>"))
+                    ' The tree page's mode checks a web host before each upload; the other tests upload.
+                    GetType(FormMain).GetField("Waya", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, False)
+                End Sub)
+        Finally
+            Web.Kill()
+        End Try
+        Assert.True(File.Exists(Path.Combine(Local, "tree.php")))
     End Sub
 
     <Fact>
