@@ -96,7 +96,7 @@ FileCloseDone:
         WM_NOTIFY = 0 'Disable Folding Block Collapsed ChangeState
         CancelDone = 0
         SaveFileHistory()
-        For Each Item As TabPage In TabControl1.TabPages
+        For Each Item As TabPage In TabControl1.TabPages.Cast(Of TabPage)().ToList()
             ' And binds tighter than Or. A tab is kept only when its path or caption equals
             ' ButFileName. When ButFileName is empty or Nothing, every tab is closed, because VB
             ' string = treats Nothing as "".
@@ -119,7 +119,7 @@ FileCloseDone:
         Dim oldTabFile As Integer = TabControl1.SelectedTab.Name
         CancelDone = 0
         SaveFileHistory()
-        For Each Item As TabPage In TabControl1.TabPages
+        For Each Item As TabPage In TabControl1.TabPages.Cast(Of TabPage)().ToList()
             ' DoClose is raised only after the current tab has been passed, so that tab stays and
             ' every tab to its right is offered for closing.
             If DoClose = 1 Then
@@ -142,7 +142,7 @@ FileCloseDone:
         Dim oldTabFile As Integer = TabControl1.SelectedTab.Name
         CancelDone = 0
         SaveFileHistory()
-        For Each Item As TabPage In TabControl1.TabPages
+        For Each Item As TabPage In TabControl1.TabPages.Cast(Of TabPage)().ToList()
             ' Only the tabs before the current one are closed, and the loop stops on reaching it.
             If oldTabFile = Item.Name Then Exit For
             If CancelDone = 1 Then Exit Sub
@@ -487,9 +487,8 @@ FileCloseDone:
         Try
             WM_NOTIFY = 0 'Disable Folding Block Collapsed ChangeState
             If FileEncoding = "ANSI" Then
-                Dim sw As New StreamWriter(FileName, False, System.Text.Encoding.Default)
-                sw.Write(FileString)
-                sw.Close()
+                ' GetBytes writes no preamble, whatever the Default encoding is.
+                File.WriteAllBytes(FileName, System.Text.Encoding.Default.GetBytes(FileString))
                 FileSaveEncoding = True
                 SaveDone = 1
             End If
@@ -505,11 +504,9 @@ FileCloseDone:
                 SaveDone = 1
             End If
             If FileEncoding = "UTF-8 without BOM" Then
-                ' Writing with Default emits no preamble, while the Encoding.UTF8, Unicode and
+                ' Default's bytes carry no preamble, while the Encoding.UTF8, Unicode and
                 ' BigEndianUnicode writers in the other branches each write a byte order mark.
-                Dim sw As New StreamWriter(FileName, False, [Default])
-                sw.Write(FileString)
-                sw.Close()
+                File.WriteAllBytes(FileName, [Default].GetBytes(FileString))
                 FileSaveEncoding = True
                 SaveDone = 1
             End If

@@ -53,6 +53,7 @@ Partial Public Class FormMain
                             SaveStamp(SaveFileDialog1.FileName, FileEncoding, -1)
                             TimerFileStamp.Enabled = True
                             'record that no changes are unsaved in this tab
+                            Constant.WM_NOTIFY = 0
                             SendMessage(Constant.sci, Constant.SCI_SETSAVEPOINT, 0, 0)
                             'set image of this tabpage to no image
                             TabControl1.TabPages.Item(Index).ImageIndex = 0
@@ -72,6 +73,9 @@ Partial Public Class FormMain
                         SaveStamp(TabControl1.TabPages.Item(Index).ToolTipText, FileEncoding, -1)
                         TimerFileStamp.Enabled = True
                         'record that no changes are unsaved in this tab
+                        ' FileSaveEncoding and SaveStamp put the gate back to 78; closed again, the
+                        ' save point notification can't mark the selected tab instead of this one.
+                        Constant.WM_NOTIFY = 0
                         SendMessage(Constant.sci, Constant.SCI_SETSAVEPOINT, 0, 0)
                         'set the image of this tabpage to no image
                         TabControl1.TabPages.Item(Index).ImageIndex = 0

@@ -101,17 +101,21 @@ Public Class TabAndSnippetTests
 
     <Fact>
     Public Sub AnUnsavedEditComesBackFromRecovery()
+        Dim FilePath As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-recovery")).FullName, "page.php")
+        File.WriteAllText(FilePath, "saved")
         Run(Sub()
-                NewDocument("unsaved text")
-                Dim Caption As String = Main.TabControl1.SelectedTab.Text
-                Main.TabControl1.SelectedTab.ImageIndex = 1
+                CloseAll()
+                Main.FileOpen(FilePath)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "unsaved text")
                 GetType(FormMain).GetMethod("TimerRecovery_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
-                Dim Copy As String = Path.Combine(FormMain.AppPath, "recovery", Main.MD5Hash(Caption))
+                Dim Copy As String = Path.Combine(FormMain.AppPath, "recovery", Main.MD5Hash(FilePath))
                 Assert.Equal("unsaved text", File.ReadAllText(Copy))
-                Dim Count As Integer = Main.TabControl1.TabCount
-                Main.RecoveryUnsaved()
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "saved")
+                File.SetLastWriteTime(FilePath, Now.AddMinutes(-1))
+                Main.CheckRecovery()
+                Assert.Contains("There is a newer file", Messages.Last())
                 Assert.Equal("unsaved text", EditorText())
-                File.Delete(Copy)
+                Assert.False(File.Exists(Copy))
             End Sub)
     End Sub
 End Class

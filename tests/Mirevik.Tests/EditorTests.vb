@@ -8,7 +8,7 @@ Public Class EditorTests
         Run(Sub()
                 Assert.True(Main.Visible)
                 Assert.NotEqual(IntPtr.Zero, sci)
-                Assert.Equal(Mirevik.My.MyProject.Application.CommandLineArgs(0), Main.TabControl1.TabPages(0).ToolTipText)
+                Assert.Equal(Mirevik.My.MyProject.Application.CommandLineArgs(0), StartFile)
             End Sub)
     End Sub
 

@@ -13,12 +13,21 @@ Public Module Program
     Private ReadyEvent As New ManualResetEvent(False)
     ' What the program's message boxes said; a test's user answers each with its default button.
     Public Messages As New List(Of String)
+    ' The button the next message boxes are answered with; OK when the box has no such button.
+    Public Answer As DialogResult = DialogResult.Yes
+    ' The file the first tab showed once the program had started.
+    Public StartFile As String
     Private WithEvents Answerer As New System.Windows.Forms.Timer With {.Interval = 100}
 
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Open.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(String.Join(" ", Open.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(Open))))
+                Dim Buttons = Open.Controls.OfType(Of Button)().ToList()
+                Dim Chosen As Button = If(Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer.ToString()), Buttons.FirstOrDefault())
+                If Chosen IsNot Nothing Then Chosen.PerformClick() Else Open.Close()
+            ElseIf Open.GetType().Name.EndsWith("DialogForm") Then
+                ' A file or colour dialog: the test's user cancels it.
                 Open.Close()
             End If
         Next
@@ -38,6 +47,7 @@ Public Module Program
                                          Dim Handle = UI.Handle
                                          Answerer.Start()
                                          Main.Show()
+                                         StartFile = Main.TabControl1.TabPages(0).ToolTipText
                                          Application.DoEvents()
                                          ReadyEvent.Set()
                                          Application.Run()
@@ -64,6 +74,13 @@ Public Module Program
         Main.TabControl1.SelectTab(Index)
         Dim Bounds As Rectangle = Main.TabControl1.GetTabRect(Index)
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.TabControl1, New Object() {New MouseEventArgs(MouseButtons.Left, 1, Bounds.X + 2, Bounds.Y + 2, 0)})
+    End Sub
+
+    ' File > Close All, answering No to each save prompt: a test starts from one empty tab.
+    Public Sub CloseAll()
+        Answer = DialogResult.No
+        Main.CloseAllToolStripMenuItem.PerformClick()
+        Answer = DialogResult.Yes
     End Sub
 
     ' The editor's text, read the way the program reads it.

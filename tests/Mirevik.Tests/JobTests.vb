@@ -1,0 +1,155 @@
+Imports System.IO
+Imports System.Text
+Imports Mirevik
+Imports Mirevik.Constant
+
+Public Class FileJobTests
+    Private Shared Function TempFile(ByVal Name As String, ByVal Text As String) As String
+        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-" & Guid.NewGuid().ToString("N"))).FullName
+        File.WriteAllText(Path.Combine(Folder, Name), Text)
+        Return Path.Combine(Folder, Name)
+    End Function
+
+    <Fact>
+    Public Sub SaveAllWritesEveryModifiedTabAndCloseAllButThisKeepsOne()
+        Dim First As String = TempFile("one.txt", "1"), Second As String = TempFile("two.txt", "2")
+        Run(Sub()
+                CloseAll()
+                Main.FileOpen(First)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "one")
+                Main.FileOpen(Second)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "two")
+                Main.SaveAllToolStripMenuItem.PerformClick()
+                Answer = DialogResult.No
+                Main.CloseAllButActiveDocumentToolStripMenuItem.PerformClick()
+                Answer = DialogResult.Yes
+                Assert.Equal(1, Main.TabControl1.TabCount)
+                Assert.Equal(Second, Main.TabControl1.SelectedTab.ToolTipText)
+            End Sub)
+        Assert.Equal("one", File.ReadAllText(First))
+        Assert.Equal("two", File.ReadAllText(Second))
+    End Sub
+
+    <Fact>
+    Public Sub CloseAsksAndNoLeavesTheFileAsItWas()
+        Dim FilePath As String = TempFile("keep.txt", "kept")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "changed")
+                Dim Before As Integer = Main.TabControl1.TabCount
+                Answer = DialogResult.No
+                Main.CloseToolStripMenuItem1.PerformClick()
+                Answer = DialogResult.Yes
+                Assert.Contains("Save File ""keep.txt""?", Messages.Last())
+                Assert.DoesNotContain(FilePath, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
+                Main.ReloadClosedTabToolStripMenuItem.PerformClick()
+                Assert.Equal("kept", EditorText())
+            End Sub)
+        Assert.Equal("kept", File.ReadAllText(FilePath))
+    End Sub
+
+    <Fact>
+    Public Sub ReloadDiscardsTheEdits()
+        Dim FilePath As String = TempFile("reload.txt", "disk")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "edited")
+                Main.ReloadToolStripMenuItem1.PerformClick()
+                Assert.Equal("disk", EditorText())
+                Assert.Equal(0, Main.TabControl1.SelectedTab.ImageIndex)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EncodingsAreWrittenAsStamped()
+        Dim FilePath As String = TempFile("enc.txt", "é")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                Main.UCSLittleToolStripMenuItem.PerformClick()
+                Main.ToolStripButtonSave.PerformClick()
+            End Sub)
+        Assert.Equal(New Byte() {&HFF, &HFE, &HE9, 0}, File.ReadAllBytes(FilePath))
+        Run(Sub()
+                Main.UTF8WithoutDOMToolStripMenuItem.PerformClick()
+                Main.ToolStripButtonSave.PerformClick()
+            End Sub)
+        Assert.Equal(New Byte() {&HC3, &HA9}, File.ReadAllBytes(FilePath))
+    End Sub
+
+    <Fact>
+    Public Sub DroppedFilesOpenInTabs()
+        Dim FilePath As String = TempFile("dropped.html", "<p>dropped</p>")
+        Run(Sub()
+                Dim Data As New DataObject(DataFormats.FileDrop, New String() {FilePath})
+                GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New DragEventArgs(Data, 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)})
+                Assert.Equal(FilePath, Main.TabControl1.SelectedTab.ToolTipText)
+                Assert.Equal("<p>dropped</p>", EditorText())
+            End Sub)
+    End Sub
+End Class
+
+Public Class EditJobTests
+    <Fact>
+    Public Sub LineCaseAndCommentCommands()
+        Run(Sub()
+                NewDocument("ab" & vbCrLf & "cd" & vbCrLf, 0, 0)
+                Main.DuplicateCurrentLineToolStripMenuItem.PerformClick()
+                Assert.Equal("ab" & vbCrLf & "ab" & vbCrLf & "cd" & vbCrLf, EditorText())
+                Main.DeleteCurrentLineToolStripMenuItem.PerformClick()
+                Assert.Equal("ab" & vbCrLf & "cd" & vbCrLf, EditorText())
+                FormMain.SendMessage(sci, SCI_SETSEL, 0, 2)
+                Main.UPPERCASEToolStripMenuItem1.PerformClick()
+                Assert.Equal("AB" & vbCrLf & "cd" & vbCrLf, EditorText())
+                FormMain.SendMessage(sci, SCI_GOTOLINE, 1, 0)
+                Main.BlockCommentToolStripMenuItem.PerformClick()
+                Assert.Equal("AB" & vbCrLf & "// cd" & vbCrLf, EditorText())
+                FormMain.SendMessage(sci, SCI_GOTOLINE, 1, 0)
+                Main.BlockUncommentToolStripMenuItem.PerformClick()
+                Assert.Equal("AB" & vbCrLf & "cd" & vbCrLf, EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PHPHelpersRewriteTheCode()
+        Run(Sub()
+                NewDocument("$r = mysql_query($q);")
+                Main.MySQLToMySQLiToolStripMenuItem.PerformClick()
+                Assert.Contains("$mysqli->query($q)", EditorText())
+                NewDocument("<input name=""user"" >", 0, 0)
+                Main.AutomaticallyCreateREQUESTToolStripMenuItem.PerformClick()
+                Assert.StartsWith("$user=$_REQUEST[user];" & vbCr, EditorText())
+                NewDocument("Hi", 0, 2)
+                Main.AddEchoToolStripMenuItem.PerformClick()
+                Assert.Equal("echo ""Hi"";", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InsertItemsPlaceTheirSnippetAtTheCaret()
+        Run(Sub()
+                NewDocument("")
+                Main.DivToolStripMenuItem.PerformClick()
+                Assert.StartsWith("<div", EditorText())
+                NewDocument("")
+                Main.CHelloWorldTutorialToolStripMenuItem.PerformClick()
+                Assert.Contains("#include", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindPreviousAndMatchingBrace()
+        Run(Sub()
+                NewDocument("a(b)a", 5, 5)
+                Main.FindToolStripMenuItem.PerformClick()
+                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
+                Find.FindWhat.Text = "a"
+                Find.Hide()
+                Main.FindPreviousToolStripMenuItem.PerformClick()
+                Assert.Equal(4, FormMain.SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0))
+                FormMain.SendMessage(sci, SCI_SETSEL, 1, 1)
+                Application.DoEvents()
+                Main.GotoMatchingBraceToolStripMenuItem.PerformClick()
+                Assert.Equal(3, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
+            End Sub)
+    End Sub
+End Class
