@@ -1,0 +1,113 @@
+Imports System.IO
+Imports Mirevik
+Imports Mirevik.Constant
+
+Public Class NavigationTests
+    Private Shared Function TempFolder() As String
+        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-" & Guid.NewGuid().ToString("N"))).FullName
+    End Function
+
+    <Fact>
+    Public Sub NextPreviousAndWindowMenuSwitchTabs()
+        Run(Sub()
+                CloseAll()
+                NewDocument("second")
+                NewDocument("third")
+                Main.FileTabToolStripMenuItem.PerformClick()
+                Assert.Equal("second", EditorText())
+                Main.NextFileTabToolStripMenuItem.PerformClick()
+                Assert.Equal("third", EditorText())
+                Main.UpdateCheckedDocuments()
+                Main.WindowToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text.Contains(Main.TabControl1.TabPages(1).Text)).PerformClick()
+                Assert.Equal("second", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RecentFilesReopenAClosedFile()
+        Dim FilePath As String = Path.Combine(TempFolder(), "recent.txt")
+        File.WriteAllText(FilePath, "recent")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                CloseAll()
+                Main.RecentFilesToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text.EndsWith(FilePath)).PerformClick()
+                Assert.Equal("recent", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindAllInOpenDocumentsListsEveryHitAndOpensOne()
+        Run(Sub()
+                CloseAll()
+                NewDocument("alpha beta")
+                NewDocument("gamma alpha")
+                Main.FindToolStripMenuItem.PerformClick()
+                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
+                Find.FindWhat.Text = "alpha"
+                Find.Button1.PerformClick()
+                Find.Hide()
+                Dim Hits = Main.TreeViewFind.Nodes.Cast(Of TreeNode)().Last().Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)()).ToList()
+                Assert.Equal(2, Hits.Count)
+                Main.TreeViewFind.SelectedNode = Hits(0)
+                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.TreeViewFind, New Object() {EventArgs.Empty})
+                Assert.Equal("alpha", Main.GetSelText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReplaceInFilesRewritesTheFilteredFiles()
+        Dim Folder As String = TempFolder()
+        File.WriteAllText(Path.Combine(Folder, "a.php"), "old old")
+        File.WriteAllText(Path.Combine(Folder, "b.txt"), "old")
+        Run(Sub()
+                Main.FindToolStripMenuItem.PerformClick()
+                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
+                Find.FlatTabControl1.SelectedIndex = 2
+                Find.SearchFindWhat.Text = "old"
+                Find.SearchReplaceWith.Text = "new"
+                Find.SearchDirectory.Text = Folder
+                Find.SearchFilters.Text = "*.php"
+                Find.SearchReplaceInFiles.PerformClick()
+                Find.Hide()
+            End Sub)
+        Assert.Equal("new new", File.ReadAllText(Path.Combine(Folder, "a.php")))
+        Assert.Equal("old", File.ReadAllText(Path.Combine(Folder, "b.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub AFileChangedOnDiskIsReloadedWhenTheUserSaysYes()
+        Dim FilePath As String = Path.Combine(TempFolder(), "watched.txt")
+        File.WriteAllText(FilePath, "before")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                File.WriteAllText(FilePath, "after")
+                File.SetLastWriteTime(FilePath, Now.AddMinutes(5))
+                GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                Assert.Contains("modified by another program", Messages.Last())
+                Assert.Equal("after", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VariablesAndClassesPanelsListTheDocumentsNames()
+        Run(Sub()
+                NewDocument("<?php $total = 1; function add() {} ?>")
+                Main.VariablesToolStripMenuItem.PerformClick()
+                Assert.True(Main.ListVariables.Visible)
+                Assert.Contains("$total", Main.ListVariables.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+                Main.ClassesToolStripMenuItem.PerformClick()
+                Assert.Contains("function add", Main.ListClasses.Items.Cast(Of Object)().Select(Function(i) i.ToString()))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FavouriteFoldersOpenTheExplorerThere()
+        Dim Folder As String = TempFolder()
+        File.WriteAllText(Path.Combine(Folder, "fav.html"), "")
+        Run(Sub()
+                Main.SaveFavoritesDirs(Folder)
+                Main.FavoritesToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = Folder).PerformClick()
+                Assert.Equal(Path.Combine(Folder, "fav.html"), Main.ListViewFiles.Items(0).ToolTipText)
+            End Sub)
+    End Sub
+End Class
