@@ -119,3 +119,43 @@ Public Class TabAndSnippetTests
             End Sub)
     End Sub
 End Class
+
+Public Class ViewCommandTests
+    <Fact>
+    Public Sub F4GoesBackToThePreviousTab()
+        Run(Sub()
+                NewDocument("earlier")
+                NewDocument("later")
+                ClickTab(Main.TabControl1.TabCount - 2)
+                ClickTab(Main.TabControl1.TabCount - 1)
+                Main.TabSwitchToolStripMenuItem.PerformClick()
+                Assert.Equal("earlier", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConvertAllOpenFilesWritesThemAsUTF8WithoutBOM()
+        Dim FilePath As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-convert")).FullName, "bom.txt")
+        File.WriteAllText(FilePath, "é", New System.Text.UTF8Encoding(True))
+        Run(Sub()
+                CloseAll()
+                Main.FileOpen(FilePath)
+                Main.ConvertAllOpenFilesToUTF8WithoutBOMToolStripMenuItem.PerformClick()
+            End Sub)
+        Assert.Equal(New Byte() {&HC3, &HA9}, File.ReadAllBytes(FilePath))
+    End Sub
+
+    <Fact>
+    Public Sub DebugEntriesAndLanguageItemsWork()
+        Run(Sub()
+                NewDocument("a" & vbCrLf & "</from>")
+                Main.Debug()
+                Main.TreeViewDebug.SelectedNode = Main.TreeViewDebug.Nodes(0)
+                GetType(FormMain).GetMethod("TreeViewDebug_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                Assert.Equal(1, FormMain.SendMessage(sci, SCI_LINEFROMPOSITION, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0), 0))
+                Main.CSSToolStripMenuItem.PerformClick()
+                Main.CToolStripMenuItem.PerformClick()
+                Assert.Equal("a" & vbCrLf & "</form>", EditorText())
+            End Sub)
+    End Sub
+End Class
