@@ -443,22 +443,30 @@ Namespace SciLexer
             Return Pos
         End Function
 
+        ' The one change that turns the document's text into NewText: Length characters at Start
+        ' replaced by Inserted.
+        Private Shared Sub Difference(ByVal NewText As String, ByRef Start As Integer, ByRef Length As Integer, ByRef Inserted As String)
+            Start = 0
+            While Start < Doc.Text.Length AndAlso Start < NewText.Length AndAlso Doc.Text(Start) = NewText(Start)
+                Start += 1
+            End While
+            Dim Suffix As Integer = 0
+            While Suffix < Doc.Text.Length - Start AndAlso Suffix < NewText.Length - Start AndAlso Doc.Text(Doc.Text.Length - 1 - Suffix) = NewText(NewText.Length - 1 - Suffix)
+                Suffix += 1
+            End While
+            Length = Doc.Text.Length - Start - Suffix
+            Inserted = NewText.Substring(Start, NewText.Length - Start - Suffix)
+        End Sub
+
         Private Shared Sub UndoRedo(ByVal FromList As List(Of String), ByVal ToList As List(Of String), ByVal Direction As Integer)
             If FromList.Count = 0 Then Return
             Dim WasSaved As Boolean = Doc.Undo.Count = Doc.SaveIndex
             ToList.Add(Snapshot())
             Dim State As String() = FromList(FromList.Count - 1).Split(New Char() {","c}, 3)
             FromList.RemoveAt(FromList.Count - 1)
-            Dim Target As String = State(2)
-            Dim Prefix As Integer = 0
-            While Prefix < Doc.Text.Length AndAlso Prefix < Target.Length AndAlso Doc.Text(Prefix) = Target(Prefix)
-                Prefix += 1
-            End While
-            Dim Suffix As Integer = 0
-            While Suffix < Doc.Text.Length - Prefix AndAlso Suffix < Target.Length - Prefix AndAlso Doc.Text(Doc.Text.Length - 1 - Suffix) = Target(Target.Length - 1 - Suffix)
-                Suffix += 1
-            End While
-            Apply(Prefix, Doc.Text.Length - Prefix - Suffix, Target.Substring(Prefix, Target.Length - Prefix - Suffix), False)
+            Dim Start, Length As Integer, Inserted As String = Nothing
+            Difference(State(2), Start, Length, Inserted)
+            Apply(Start, Length, Inserted, False)
             SetSelection(CInt(State(0)), CInt(State(1)), False)
             Dim IsSaved As Boolean = Doc.Undo.Count = Doc.SaveIndex
             If IsSaved Then
@@ -533,18 +541,11 @@ Namespace SciLexer
 
         Private Shared Sub Box_TextChanged(ByVal sender As Object, ByVal e As EventArgs)
             If Updating Then Return
-            Dim NewText As String = Box.Text
-            Dim Prefix As Integer = 0
-            While Prefix < Doc.Text.Length AndAlso Prefix < NewText.Length AndAlso Doc.Text(Prefix) = NewText(Prefix)
-                Prefix += 1
-            End While
-            Dim Suffix As Integer = 0
-            While Suffix < Doc.Text.Length - Prefix AndAlso Suffix < NewText.Length - Prefix AndAlso Doc.Text(Doc.Text.Length - 1 - Suffix) = NewText(NewText.Length - 1 - Suffix)
-                Suffix += 1
-            End While
+            Dim Start, Length As Integer, Inserted As String = Nothing
+            Difference(Box.Text, Start, Length, Inserted)
             Dim Key As Char = Typed
             Typed = Nothing
-            Edit(Prefix, Doc.Text.Length - Prefix - Suffix, NewText.Substring(Prefix, NewText.Length - Prefix - Suffix), True)
+            Edit(Start, Length, Inserted, True)
             Doc.Anchor = Box.SelectionStart
             Doc.Caret = Box.SelectionStart + Box.SelectedText.Length
             If Key <> Nothing AndAlso AscW(Key) <> 8 Then Notify(2001, AscW(Key))

@@ -141,3 +141,29 @@ Public Class DocumentTests
             End Sub)
     End Sub
 End Class
+
+Public Class TypingTests
+    ' Keys typed into the editor window, as a user types them.
+    Private Shared Sub Type(ByVal Text As String)
+        Dim Box As TextBox = CType(Control.FromHandle(sci), TextBox)
+        For Each Key As Char In Text
+            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, New Object() {New KeyPressEventArgs(Key)})
+            Box.SelectedText = If(Key = vbCr, vbCrLf, Key)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TypingMarksTheTabModifiedAndEnterKeepsTheIndent()
+        Run(Sub()
+                NewDocument("    a", 5, 5)
+                FormMain.SendMessage(sci, SCI_SETSAVEPOINT, 0, 0)
+                Assert.Equal(0, Main.TabControl1.SelectedTab.ImageIndex)
+                Type("b" & vbCr)
+                Assert.Equal(1, Main.TabControl1.SelectedTab.ImageIndex)
+                Assert.True(Main.ToolStripButtonSave.Enabled)
+                Assert.Equal("ab" & vbCrLf & vbTab, EditorText())
+                Assert.Equal(4, FormMain.SendMessage(sci, 2127, 1, 0))
+                Assert.Equal(FormMain.SendMessage(sci, 2128, 1, 0), FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
+            End Sub)
+    End Sub
+End Class
