@@ -38,6 +38,14 @@ Partial Public Class FormMain
         ReplaceSel("")
     End Sub
 
+    Private Sub MoveUpCurrentLineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MoveUpCurrentLineToolStripMenuItem.Click
+        SendMessage(sci, 2620, 0, 0) 'SCI_MOVESELECTEDLINESUP
+    End Sub
+
+    Private Sub MoveDownCurrentLineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MoveDownCurrentLineToolStripMenuItem.Click
+        SendMessage(sci, 2621, 0, 0) 'SCI_MOVESELECTEDLINESDOWN
+    End Sub
+
     Private Sub DeleteAllTextToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteAllTextToolStripMenuItem.Click
         DeleteForm.Visible = False
         DeleteForm.Show(Me)

@@ -284,6 +284,17 @@ Namespace SciLexer
                     Dim Caret As Integer = Doc.Caret
                     Edit(LineStart(Line) + Copy.Length, 0, vbCrLf & Copy)
                     SetSelection(Caret, Caret)
+                Case 2620, 2621 ' MOVESELECTEDLINESUP, MOVESELECTEDLINESDOWN
+                    SyncSelection()
+                    Dim Line As Integer = LineOf(Doc.Caret)
+                    Dim First As Integer = If(Lo(Msg) = 2620, Line - 1, Line)
+                    If First >= 0 AndAlso First + 1 < LineCount() Then
+                        Dim Upper As String = LineText(First, False), Lower As String = LineText(First + 1, False)
+                        Dim Column As Integer = Doc.Caret - LineStart(Line)
+                        Edit(LineStart(First), LineStart(First + 1) + Lower.Length - LineStart(First), Lower & LineText(First, True).Substring(Upper.Length) & Upper)
+                        Dim Moved As Integer = If(Lo(Msg) = 2620, First, First + 1)
+                        SetSelection(LineStart(Moved) + Column, LineStart(Moved) + Column)
+                    End If
                 Case 2340, 2341 ' LOWERCASE, UPPERCASE
                     SyncSelection()
                     Dim Anchor As Integer = Doc.Anchor, Caret As Integer = Doc.Caret
