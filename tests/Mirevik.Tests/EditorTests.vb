@@ -167,3 +167,37 @@ Public Class TypingTests
             End Sub)
     End Sub
 End Class
+
+Public Class MoreSearchTests
+    <Fact>
+    Public Sub FindAllCountsAndMarksTheLinesThenBookmarkCommandsUseThem()
+        Run(Sub()
+                NewDocument("x1" & vbCrLf & "y" & vbCrLf & "x2" & vbCrLf)
+                Main.FindToolStripMenuItem.PerformClick()
+                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
+                Find.FindWhat.Text = "x"
+                Find.CheckBoxMarkLine.Checked = True
+                Find.FindAll.PerformClick()
+                Find.CheckBoxMarkLine.Checked = False
+                Find.Hide()
+                Assert.Contains("2 Match(es) Occurrence(s)", Messages.Last())
+                Main.InverseBookmarkToolStripMenuItem.PerformClick()
+                Main.DeleteUnmarkedLinesToolStripMenuItem.PerformClick()
+                Assert.Equal("y" & vbCrLf, EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FindNextAndPasteReplacesTheNextMatchWithTheClipboard()
+        Run(Sub()
+                NewDocument("a b a", 0, 0)
+                Clipboard.SetText("Z")
+                Main.FindToolStripMenuItem.PerformClick()
+                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
+                Find.FindWhat.Text = "b"
+                Find.Hide()
+                Main.FindNextPasteToolStripMenuItem.PerformClick()
+                Assert.Equal("a Z a", EditorText())
+            End Sub)
+    End Sub
+End Class

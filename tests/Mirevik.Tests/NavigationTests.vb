@@ -111,3 +111,26 @@ Public Class NavigationTests
             End Sub)
     End Sub
 End Class
+
+Public Class SessionTests
+    <Fact>
+    Public Sub ASavedSessionReopensItsFiles()
+        Dim Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-session")).FullName
+        Dim Files As String() = {Path.Combine(Folder, "s1.php"), Path.Combine(Folder, "s2.php")}
+        For Each FilePath As String In Files
+            File.WriteAllText(FilePath, Path.GetFileName(FilePath))
+        Next
+        Run(Sub()
+                CloseAll()
+                Main.FileOpen(Files(0))
+                Main.FileOpen(Files(1))
+                InputText = "work"
+                Main.SaveSessionToolStripMenuItem1.PerformClick()
+                CloseAll()
+                Main.ToolStripDropDownSession.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "work").PerformClick()
+                Dim Open = Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText).ToList()
+                Assert.Contains(Files(0), Open)
+                Assert.Contains(Files(1), Open)
+            End Sub)
+    End Sub
+End Class

@@ -15,6 +15,8 @@ Public Module Program
     Public Messages As New List(Of String)
     ' The button the next message boxes are answered with; OK when the box has no such button.
     Public Answer As DialogResult = DialogResult.Yes
+    ' What the test's user types into the next InputBox.
+    Public InputText As String = ""
     ' The file the first tab showed once the program had started.
     Public StartFile As String
     Private WithEvents Answerer As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -26,6 +28,10 @@ Public Module Program
                 Dim Buttons = Open.Controls.OfType(Of Button)().ToList()
                 Dim Chosen As Button = If(Buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = Answer.ToString()), Buttons.FirstOrDefault())
                 If Chosen IsNot Nothing Then Chosen.PerformClick() Else Open.Close()
+            ElseIf Open.GetType() Is GetType(Form) AndAlso Open.Modal Then
+                ' Visual Basic's InputBox.
+                Open.Controls.OfType(Of TextBox)().First().Text = InputText
+                Open.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
             ElseIf Open.GetType().Name.EndsWith("DialogForm") Then
                 ' A file or colour dialog: the test's user cancels it.
                 Open.Close()
