@@ -33,7 +33,7 @@ Public Class FtpTests
     End Function
 
     ' Saves a site through the site manager, as a user does.
-    Private Sub SaveSite(ByVal Name As String, ByVal Host As String, Optional ByVal Url As String = "")
+    Private Sub SaveSite(ByVal Name As String, ByVal Host As String, Optional ByVal Url As String = "", Optional ByVal RemotePath As String = "")
         Main.SitmireVikrToolStripMenuItem.PerformClick()
         Dim Site As Ftp = Mirevik.My.MyProject.Forms.Ftp
         Site.SiteName.Text = Name
@@ -41,7 +41,7 @@ Public Class FtpTests
         Site.UserName.Text = "tester"
         Site.Password.Text = "secret"
         Site.LocalPath.Text = Local
-        Site.RemotePath.Text = ""
+        Site.RemotePath.Text = RemotePath
         Site.SiteUrl.Text = Url
         Site.ButtonAdd.PerformClick()
         Site.Hide()
@@ -72,6 +72,25 @@ Public Class FtpTests
                 Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "page.php"))))
             End Sub)
         Assert.Equal("<?php echo 2; ?>", File.ReadAllText(Path.Combine(Remote, "page.php")))
+    End Sub
+
+    <Fact>
+    Public Sub UploadAllOpenFilesAndUploadToAllSites()
+        Directory.CreateDirectory(Path.Combine(Remote, "b"))
+        For Each Name As String In {"x.php", "y.php"}
+            File.WriteAllText(Path.Combine(Local, Name), Name)
+        Next
+        Run(Sub()
+                SaveSite("siteb", "127.0.0.1:2121", "", "/b")
+                SaveSite("sitea", "127.0.0.1:2121")
+                Main.FileOpen(Path.Combine(Local, "x.php"))
+                Main.FileOpen(Path.Combine(Local, "y.php"))
+                ClickSite(Main.UploadAllToolStripMenuItem, "sitea")
+                Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "x.php")) And File.Exists(Path.Combine(Remote, "y.php"))))
+                File.Delete(Path.Combine(Remote, "y.php"))
+                ClickSite(Main.UploadToolStripMenuItem, "All Sites")
+                Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "y.php")) And File.Exists(Path.Combine(Remote, "b", "y.php"))))
+            End Sub)
     End Sub
 
     <Fact>
