@@ -146,6 +146,9 @@ Public Class FtpTests
                 Dim Dialog As Connection = Mirevik.My.MyProject.Forms.Connection
                 Assert.True(WaitFor(Function() Dialog.Visible))
                 Assert.Equal("stopped", Dialog.Text)
+                Dialog.RetryButton.PerformClick()
+                Assert.False(Dialog.Visible)
+                Assert.True(WaitFor(Function() Dialog.Visible))
                 Dialog.Hide()
             End Sub)
     End Sub
