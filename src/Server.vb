@@ -28,12 +28,8 @@ Public Class Server
     Private Sub Server_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' What the last upload stored (ServerUpload) is offered again.
         HostName.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerHostName", "")
-        Dim Users As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerUserNames", "")
-        UserName.Items.Clear()
-        For Each User As String In Split(Users, "|")
-            If User <> "" Then UserName.Items.Add(User)
-        Next
-        If UserName.Items.Count > 0 Then UserName.SelectedIndex = 0
+        ' Several accounts are separated by commas; each gets the file.
+        UserName.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerUserNames", "")
         Password.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerPassword", "")
         LocalPath.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerLocalPath", "")
         FilePath.Text = FormMain.TabControl1.SelectedTab.ToolTipText

@@ -94,6 +94,24 @@ Public Class FtpTests
     End Sub
 
     <Fact>
+    Public Sub TheServerFormUploadsTheFileForEachAccount()
+        Dim FilePath As String = Path.Combine(Local, "server.php")
+        File.WriteAllText(FilePath, "server")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                Main.ToolStripButtonServer.PerformClick()
+                Dim Form As Server = Mirevik.My.MyProject.Forms.Server
+                Form.HostName.Text = "127.0.0.1:2121"
+                Form.UserName.Text = "tester"
+                Form.Password.Text = "secret"
+                Form.LocalPath.Text = Local
+                Form.RemotePath.Text = ""
+                Form.ButtonUpload.PerformClick()
+                Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "server.php"))))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FTPClientOpensARemoteFileAndSaveChangesPutsItBack()
         File.WriteAllText(Path.Combine(Remote, "remote.html"), "<p>old</p>")
         Run(Sub()
