@@ -461,6 +461,7 @@ Partial Public Class FormMain
     Private Sub ToolStripButtonServer_Click(sender As Object, e As EventArgs) Handles ToolStripButtonServer.Click
         Server.Visible = False
         Server.Show(Me)
+        Server.FilePath.Text = TabControl1.SelectedTab.ToolTipText
     End Sub
 
     ' Saves the file opened from FTPClient or cylano and puts it back where it came from.

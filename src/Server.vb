@@ -32,7 +32,6 @@ Public Class Server
         UserName.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerUserNames", "")
         Password.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerPassword", "")
         LocalPath.Text = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerLocalPath", "")
-        FilePath.Text = FormMain.TabControl1.SelectedTab.ToolTipText
     End Sub
 
     Private Sub ButtonUpload_Click(sender As Object, e As EventArgs) Handles ButtonUpload.Click

@@ -134,3 +134,20 @@ Public Class SessionTests
             End Sub)
     End Sub
 End Class
+
+Public Class MacroTests
+    <Fact>
+    Public Sub RecordingKeepsTheKeysPressed()
+        Run(Sub()
+                NewDocument("", 0, 0)
+                Main.StartRecordingToolStripMenuItem.PerformClick()
+                Dim Press = GetType(FormMain).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                For Each Key As Keys In {Keys.A, Keys.Control Or Keys.S, Keys.Home}
+                    Press.Invoke(Main, New Object() {Message.Create(Main.Handle, &H100, New IntPtr(Key And Keys.KeyCode), IntPtr.Zero), Key})
+                Next
+                Main.StopRecordingToolStripMenuItem.PerformClick()
+                Assert.Equal({"a", "CTRL+S", "HOME"}, Main.Macro.Items.Cast(Of String)().ToArray())
+                Assert.True(Main.PlaybackToolStripMenuItem.Enabled)
+            End Sub)
+    End Sub
+End Class

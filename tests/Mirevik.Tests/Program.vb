@@ -56,7 +56,15 @@ Public Module Program
                                          StartFile = Main.TabControl1.TabPages(0).ToolTipText
                                          Application.DoEvents()
                                          ReadyEvent.Set()
-                                         Application.Run()
+                                         ' Mono's X11 loop can throw on a timer it has already let go of;
+                                         ' the loop goes on as the program's own would.
+                                         Do
+                                             Try
+                                                 Application.Run()
+                                                 Exit Do
+                                             Catch ex As ArgumentNullException
+                                             End Try
+                                         Loop
                                      End Sub)
             Thread.SetApartmentState(ApartmentState.STA)
             Thread.IsBackground = True
