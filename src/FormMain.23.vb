@@ -393,17 +393,21 @@ Partial Public Class FormMain
         End Try
     End Sub
 
-    ' Every minute, each modified document is copied to the recovery folder.
+    ' Every minute, each modified document is copied to the recovery folder; the editor comes
+    ' back to the current document with its selection.
     Private Sub TimerRecovery_Tick(sender As Object, e As EventArgs) Handles TimerRecovery.Tick
         Dim Current As TabPage = TabControl1.SelectedTab
+        Dim Anchor As Integer = SendMessage(sci, SCI_GETANCHOR, 0, 0), Caret As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
         For Each Page As TabPage In TabControl1.TabPages
             If Page.ImageIndex = 1 Then
-                SendMessage(sci, SCI_SETDOCPOINTER, 0, CInt(Page.Name))
+                If SendMessage(sci, SCI_GETDOCPOINTER, 0, 0) <> CInt(Page.Name) Then SendMessage(sci, SCI_SETDOCPOINTER, 0, CInt(Page.Name))
                 File.WriteAllText(AppPath & "\recovery\" & MD5Hash(If(Page.ToolTipText <> "", Page.ToolTipText, Page.Text)), If(GetText(), ""))
             End If
         Next
-        SendMessage(sci, SCI_SETDOCPOINTER, 0, CInt(Current.Name))
-        RestorePos()
+        If SendMessage(sci, SCI_GETDOCPOINTER, 0, 0) <> CInt(Current.Name) Then
+            SendMessage(sci, SCI_SETDOCPOINTER, 0, CInt(Current.Name))
+            SendMessage(sci, SCI_SETSEL, Anchor, Caret)
+        End If
     End Sub
 
     '___________________________________________________________________________________________________ Web, FTP and timers

@@ -47,15 +47,6 @@ Public Class FtpTests
         Site.Hide()
     End Sub
 
-    Private Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
-        Dim Until As Date = Now.AddSeconds(15)
-        While Not Done() And Now < Until
-            Application.DoEvents()
-            Thread.Sleep(50)
-        End While
-        Return Done()
-    End Function
-
     Private Sub ClickSite(ByVal Menu As ToolStripDropDownItem, ByVal Name As String)
         Menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = Name).PerformClick()
     End Sub

@@ -22,10 +22,7 @@ Public Class PanelTests
                     Assert.Equal(Folder, Form.FlatTabTarget.SelectedTab.Text)
                     Form.ComboBoxFileURL.Text = "http://127.0.0.1:8766/logo.txt"
                     Form.ButtonDownload.PerformClick()
-                    Dim Until As Date = Now.AddSeconds(15)
-                    While Main.ToolStripStatusBar.Available And Now < Until
-                        Application.DoEvents()
-                    End While
+                    WaitFor(Function() Not Main.ToolStripStatusBar.Available)
                 End Sub)
         Finally
             Web.Kill()

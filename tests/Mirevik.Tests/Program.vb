@@ -97,6 +97,16 @@ Public Module Program
         Answer = DialogResult.Yes
     End Sub
 
+    ' Lets the program run until Done, 15 seconds at most, and tells whether it came.
+    Public Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
+        Dim Until As Date = Now.AddSeconds(15)
+        While Not Done() And Now < Until
+            Application.DoEvents()
+            Thread.Sleep(50)
+        End While
+        Return Done()
+    End Function
+
     ' The editor's text, read the way the program reads it.
     Public Function EditorText() As String
         Return If(Main.GetText(), "")
