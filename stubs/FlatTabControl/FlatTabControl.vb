@@ -9,9 +9,10 @@ Namespace FlatTabControl
         Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
             If e.Index < 0 OrElse e.Index >= TabPages.Count Then Return
             Dim Page As TabPage = TabPages(e.Index)
-            If e.Index = 0 Then
+            If e.Index = TabPages.Count - 1 Then
+                ' The strip right of the last tab.
                 Using Strip As New SolidBrush(myBackColor)
-                    e.Graphics.FillRectangle(Strip, New Rectangle(0, 0, Width, e.Bounds.Bottom))
+                    e.Graphics.FillRectangle(Strip, New Rectangle(e.Bounds.Right, 0, Width - e.Bounds.Right, e.Bounds.Bottom))
                 End Using
             End If
             Using Back As New SolidBrush(Page.BackColor)
