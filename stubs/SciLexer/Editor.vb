@@ -72,7 +72,7 @@ Namespace SciLexer
                                     .Bounds = New Rectangle(Lo(X), Lo(Y), Lo(Width), Lo(Height))}
             AddHandler Box.TextChanged, AddressOf Box_TextChanged
             AddHandler Box.KeyPress, AddressOf Box_KeyPress
-            AddHandler Box.MouseUp, AddressOf Box_Moved
+            AddHandler Box.MouseUp, AddressOf Box_MouseUp
             AddHandler Box.KeyUp, AddressOf Box_Moved
             AddHandler Box.DoubleClick, AddressOf Box_DoubleClick
             Owner.Controls.Add(Box)
@@ -210,6 +210,8 @@ Namespace SciLexer
                     SetSelection(Pos, Pos)
                 Case 2025 : SetSelection(ToChar(W), ToChar(W))
                 Case 2013 : SetSelection(Doc.Text.Length, 0)
+                Case 2371 ' USEPOPUP: off, a right click brings up the parent's menu
+                    Box.ContextMenu = If(W = 0, New ContextMenu(), Nothing)
                 Case 2380 : If W <> 0 Then Box.Focus()
                 Case 2381 : Return If(Box.Focused, 1, 0)
                 Case 2304, 2306 ' CHARLEFT, CHARRIGHT
@@ -560,6 +562,13 @@ Namespace SciLexer
             Doc.Anchor = Box.SelectionStart
             Doc.Caret = Box.SelectionStart + Box.SelectedText.Length
             If Key <> Nothing AndAlso AscW(Key) <> 8 Then Notify(2001, AscW(Key))
+        End Sub
+
+        Private Shared Sub Box_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+            If e.Button = MouseButtons.Right AndAlso Box.ContextMenu IsNot Nothing AndAlso Box.Parent.ContextMenuStrip IsNot Nothing Then
+                Box.Parent.ContextMenuStrip.Show(Box, e.Location)
+            End If
+            Box_Moved(sender, e)
         End Sub
 
         Private Shared Sub Box_Moved(ByVal sender As Object, ByVal e As EventArgs)
