@@ -56,9 +56,7 @@ Public Class SearchAndBookmarkTests
     Public Sub FindNextSelectsTheMatchAndReplaceAllReplacesEvery()
         Run(Sub()
                 NewDocument("one two one")
-                Main.FindToolStripMenuItem.PerformClick()
-                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
-                Find.FindWhat.Text = "one"
+                Dim Find As Find = OpenFind("one")
                 Find.FindNextButton.PerformClick()
                 Assert.Equal("one", Main.GetSelText())
                 Main.ReplaceToolStripMenuItem.PerformClick()
@@ -173,9 +171,7 @@ Public Class MoreSearchTests
     Public Sub FindAllCountsAndMarksTheLinesThenBookmarkCommandsUseThem()
         Run(Sub()
                 NewDocument("x1" & vbCrLf & "y" & vbCrLf & "x2" & vbCrLf)
-                Main.FindToolStripMenuItem.PerformClick()
-                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
-                Find.FindWhat.Text = "x"
+                Dim Find As Find = OpenFind("x")
                 Find.CheckBoxMarkLine.Checked = True
                 Find.FindAll.PerformClick()
                 Find.CheckBoxMarkLine.Checked = False
@@ -192,9 +188,7 @@ Public Class MoreSearchTests
         Run(Sub()
                 NewDocument("a b a", 0, 0)
                 Clipboard.SetText("Z")
-                Main.FindToolStripMenuItem.PerformClick()
-                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
-                Find.FindWhat.Text = "b"
+                Dim Find As Find = OpenFind("b")
                 Find.Hide()
                 Main.FindNextPasteToolStripMenuItem.PerformClick()
                 Assert.Equal("a Z a", EditorText())

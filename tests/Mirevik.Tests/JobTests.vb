@@ -144,9 +144,7 @@ Public Class EditJobTests
     Public Sub FindPreviousAndMatchingBrace()
         Run(Sub()
                 NewDocument("a(b)a", 5, 5)
-                Main.FindToolStripMenuItem.PerformClick()
-                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
-                Find.FindWhat.Text = "a"
+                Dim Find As Find = OpenFind("a")
                 Find.Hide()
                 Main.FindPreviousToolStripMenuItem.PerformClick()
                 Assert.Equal(4, FormMain.SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0))

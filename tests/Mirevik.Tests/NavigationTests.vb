@@ -41,9 +41,7 @@ Public Class NavigationTests
                 CloseAll()
                 NewDocument("alpha beta")
                 NewDocument("gamma alpha")
-                Main.FindToolStripMenuItem.PerformClick()
-                Dim Find As Find = Mirevik.My.MyProject.Forms.Find
-                Find.FindWhat.Text = "alpha"
+                Dim Find As Find = OpenFind("alpha")
                 Find.Button1.PerformClick()
                 Find.Hide()
                 Dim Hits = Main.TreeViewFind.Nodes.Cast(Of TreeNode)().Last().Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)()).ToList()

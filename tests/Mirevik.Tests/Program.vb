@@ -107,6 +107,19 @@ Public Module Program
         Return Done()
     End Function
 
+    ' Search > Find, with the default options and What to find.
+    Public Function OpenFind(ByVal What As String) As Find
+        Main.FindToolStripMenuItem.PerformClick()
+        Dim Form As Find = Mirevik.My.MyProject.Forms.Find
+        Form.FindSearchUp.Checked = False
+        Form.FindMatchCase.Checked = False
+        Form.FindMatchWholeWord.Checked = False
+        Form.FindUseRegularExpressions.Checked = False
+        Form.FindWrapAround.Checked = True
+        Form.FindWhat.Text = What
+        Return Form
+    End Function
+
     ' The editor's text, read the way the program reads it.
     Public Function EditorText() As String
         Return If(Main.GetText(), "")
