@@ -113,9 +113,10 @@ Public Class TabAndSnippetTests
                 FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "saved")
                 File.SetLastWriteTime(FilePath, Now.AddMinutes(-1))
                 Main.CheckRecovery()
-                Assert.Contains("There is a newer file", Messages.Last())
+                Assert.True(Said("There is a newer file"))
                 Assert.Equal("unsaved text", EditorText())
                 Assert.False(File.Exists(Copy))
+                CloseAll()
             End Sub)
     End Sub
 End Class

@@ -64,7 +64,7 @@ Public Class SearchAndBookmarkTests
                 Find.ReplaceWith.Text = "1"
                 Find.ReplaceReplaceAll.PerformClick()
                 Assert.Equal("1 two 1", EditorText())
-                Assert.Contains("2 Occurrences were replaced", Messages.Last())
+                Assert.True(Said("2 Occurrences were replaced"))
                 Find.Hide()
             End Sub)
     End Sub
@@ -176,7 +176,7 @@ Public Class MoreSearchTests
                 Find.FindAll.PerformClick()
                 Find.CheckBoxMarkLine.Checked = False
                 Find.Hide()
-                Assert.Contains("2 Match(es) Occurrence(s)", Messages.Last())
+                Assert.True(Said("2 Match(es) Occurrence(s)"))
                 Main.InverseBookmarkToolStripMenuItem.PerformClick()
                 Main.DeleteUnmarkedLinesToolStripMenuItem.PerformClick()
                 Assert.Equal("y" & vbCrLf, EditorText())

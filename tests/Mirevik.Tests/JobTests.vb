@@ -40,7 +40,7 @@ Public Class FileJobTests
                 Answer = DialogResult.No
                 Main.CloseToolStripMenuItem1.PerformClick()
                 Answer = DialogResult.Yes
-                Assert.Contains("Save File ""keep.txt""?", Messages.Last())
+                Assert.True(Said("Save File ""keep.txt""?"))
                 Assert.DoesNotContain(FilePath, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
                 Main.ReloadClosedTabToolStripMenuItem.PerformClick()
                 Assert.Equal("kept", EditorText())

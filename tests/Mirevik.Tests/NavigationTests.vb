@@ -81,8 +81,9 @@ Public Class NavigationTests
                 File.WriteAllText(FilePath, "after")
                 File.SetLastWriteTime(FilePath, Now.AddMinutes(5))
                 GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
-                Assert.Contains("modified by another program", Messages.Last())
+                Assert.True(Said("modified by another program"))
                 Assert.Equal("after", EditorText())
+                CloseAll()
             End Sub)
     End Sub
 

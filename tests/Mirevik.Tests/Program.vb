@@ -73,6 +73,7 @@ Public Module Program
         End If
         Dim Failure As Exception = Nothing
         UI.Invoke(Sub()
+                      Messages.Clear()
                       Try
                           Body()
                           Application.DoEvents()
@@ -105,6 +106,11 @@ Public Module Program
             Thread.Sleep(50)
         End While
         Return Done()
+    End Function
+
+    ' Whether one of the program's message boxes said Text.
+    Public Function Said(ByVal Text As String) As Boolean
+        Return Messages.Any(Function(m) m.Contains(Text))
     End Function
 
     ' Search > Find, with the default options and What to find.
