@@ -45,7 +45,10 @@ Public Class EditorTests
     Public Sub InsertCodeFromTheCharacterPaletteLandsAtTheCaret()
         Run(Sub()
                 NewDocument("ab", 1, 1)
-                Main.InsertCode("&amp;")
+                Main.HTMLSpecialCharactersToolStripMenuItem.PerformClick()
+                Dim Palette As Character = Mirevik.My.MyProject.Forms.Character
+                GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Palette.Character1, New Object() {EventArgs.Empty})
+                Palette.Hide()
                 Assert.Equal("a&amp;b", EditorText())
             End Sub)
     End Sub
