@@ -198,3 +198,18 @@ Public Class MoreSearchTests
             End Sub)
     End Sub
 End Class
+
+Public Class ClipboardTests
+    <Fact>
+    Public Sub SelectAllCutAndPasteThroughTheEditMenu()
+        Run(Sub()
+                NewDocument("moved text")
+                Main.SelectAllToolStripMenuItem1.PerformClick()
+                Main.CutToolStripMenuItem1.PerformClick()
+                Assert.Equal("", If(Main.GetText(), ""))
+                Main.PasteToolStripMenuItem1.PerformClick()
+                Assert.Equal("moved text", EditorText())
+                Assert.Equal("moved text", Main.ListClipboard.Items(0))
+            End Sub)
+    End Sub
+End Class
