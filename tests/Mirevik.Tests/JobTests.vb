@@ -155,3 +155,24 @@ Public Class EditJobTests
             End Sub)
     End Sub
 End Class
+
+Public Class IndentJobTests
+    <Fact>
+    Public Sub IndentOutdentStreamCommentAndReindent()
+        Run(Sub()
+                NewDocument("a" & vbCrLf & "b" & vbCrLf, 0, 0)
+                Main.IncreaseLineIndentToolStripMenuItem1.PerformClick()
+                Assert.Equal(4, FormMain.SendMessage(sci, 2127, 0, 0))
+                Main.DecreaseLineIndentToolStripMenuItem1.PerformClick()
+                Assert.Equal(0, FormMain.SendMessage(sci, 2127, 0, 0))
+                FormMain.SendMessage(sci, SCI_SETSEL, 0, 1)
+                Main.StreamCommentToolStripMenuItem.PerformClick()
+                Assert.Contains("/*", EditorText())
+                Assert.Contains("*/", EditorText())
+                NewDocument("<?php" & vbCrLf & "if ($a)" & vbCrLf & "{" & vbCrLf & "echo 1;" & vbCrLf & "}" & vbCrLf & "?>")
+                Main.ReindentCodeToolStripMenuItem.PerformClick()
+                Assert.Equal(4, FormMain.SendMessage(sci, 2127, 3, 0))
+                Assert.Equal(0, FormMain.SendMessage(sci, 2127, 4, 0))
+            End Sub)
+    End Sub
+End Class
