@@ -176,3 +176,20 @@ Public Class IndentJobTests
             End Sub)
     End Sub
 End Class
+
+Public Class ExitTests
+    <Fact>
+    Public Sub ClosingTheWindowAsksForEachModifiedFileAndCancelKeepsItOpen()
+        Run(Sub()
+                CloseAll()
+                NewDocument("unsaved")
+                Answer = DialogResult.Cancel
+                Dim Closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
+                GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Closing})
+                Answer = DialogResult.Yes
+                Assert.True(Said("Save File """ & Main.TabControl1.SelectedTab.Text & """?"))
+                Assert.True(Closing.Cancel)
+                Assert.True(Main.Visible)
+            End Sub)
+    End Sub
+End Class
