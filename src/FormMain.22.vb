@@ -137,7 +137,16 @@ Partial Public Class FormMain
             Return
         End If
         FileSave()
-        Process.Start("http://localhost/" & FilePath.Substring(WWWPath.Length).TrimStart("\"c, "/"c).Replace("\", "/"))
+        OpenAddress("http://localhost/" & FilePath.Substring(WWWPath.Length).TrimStart("\"c, "/"c).Replace("\", "/"))
+    End Sub
+
+    ' Opens a web address in the browser.
+    Private Sub OpenAddress(ByVal Address As String)
+        Try
+            Process.Start(Address)
+        Catch ex As Exception
+            MsgBox(Address & vbCr & ex.Message.ToString & " [164]")
+        End Try
     End Sub
 
     ' Checks the current HTML document and lists what it finds in the footer's debug tree, which

@@ -415,11 +415,11 @@ Partial Public Class FormMain
             ItalianToolStripMenuItem.Click, SpanishToolStripMenuItem.Click, RussianToolStripMenuItem.Click, ArabicToolStripMenuItem.Click
         Dim Language As String = If(sender Is EnglishToolStripMenuItem, "en", If(sender Is FrenchToolStripMenuItem, "fr", If(sender Is GermanToolStripMenuItem, "de",
                                  If(sender Is ItalianToolStripMenuItem, "it", If(sender Is SpanishToolStripMenuItem, "es", If(sender Is RussianToolStripMenuItem, "ru", "ar"))))))
-        Process.Start("https://translate.google.com/?sl=auto&tl=" & Language & "&text=" & Uri.EscapeDataString(GetSelText()))
+        OpenAddress("https://translate.google.com/?sl=auto&tl=" & Language & "&text=" & Uri.EscapeDataString(GetSelText()))
     End Sub
 
     Private Sub ToolStripMenuItemGoogle_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemGoogle.Click
-        Process.Start("http://www.google.com/search?q=" & Uri.EscapeDataString(GetSelText()))
+        OpenAddress("http://www.google.com/search?q=" & Uri.EscapeDataString(GetSelText()))
     End Sub
 
     ' A web address opens in the browser; any other link is a file of the current file's folder.
@@ -427,7 +427,7 @@ Partial Public Class FormMain
         Dim Link As String = Trim(GetSelText())
         If Link = "" Then Return
         If Regex.IsMatch(Link, "^(https?://|www\.)") Then
-            Process.Start(If(Link.StartsWith("www."), "http://" & Link, Link))
+            OpenAddress(If(Link.StartsWith("www."), "http://" & Link, Link))
         ElseIf File.Exists(TabControl1.SelectedTab.ToolTipText) Then
             FileOpen(Path.Combine(Path.GetDirectoryName(TabControl1.SelectedTab.ToolTipText), Link.Replace("/", "\")))
         End If

@@ -160,3 +160,17 @@ Public Class ViewCommandTests
             End Sub)
     End Sub
 End Class
+
+Public Class WebAddressTests
+    ' No browser opens on this machine: the program says which address it could not open.
+    <Fact>
+    Public Sub TranslateAndGoogleBuildTheirAddressFromTheSelection()
+        Run(Sub()
+                NewDocument("bonjour le monde", 0, 16)
+                Main.EnglishToolStripMenuItem.PerformClick()
+                Main.ToolStripMenuItemGoogle.PerformClick()
+                Assert.True(Said("https://translate.google.com/?sl=auto&tl=en&text=bonjour%20le%20monde"))
+                Assert.True(Said("http://www.google.com/search?q=bonjour%20le%20monde"))
+            End Sub)
+    End Sub
+End Class
