@@ -205,11 +205,10 @@ Partial Public Class FormMain
                         'figure out the account info.
                         LocalPath = Trim(FTPAccountArray(4))
                         Dim TransferFilePath As String
-                        TransferFilePath = LocalPath & "\" & GetSelText()
-                        ' Joining can double a separator or mix slashes. LocalPath "C:\site\" plus
-                        ' selection "css/a.css" becomes "C:\site\css\a.css".
+                        TransferFilePath = LocalPath & "\" & GetSelText().Replace("/", "\")
+                        ' Joining can double a separator. LocalPath "C:\site\" plus selection
+                        ' "css/a.css" becomes "C:\site\css\a.css".
                         TransferFilePath = TransferFilePath.Replace("\\", "\")
-                        TransferFilePath = TransferFilePath.Replace("/", "\")
                         ' There is no Exit For, so every account with this name triggers an
                         ' upload.
                         Upload(sender.ToString, TransferFilePath)

@@ -83,7 +83,7 @@ Partial Public Class FormMain
 
             ' SCI_BRACEMATCH returns -1 when no matching brace exists. The character after the
             ' caret is tried first, then the one before it.
-            If After >= 1 Then                                   ' If there is a start to the corresponding brace
+            If After >= 0 Then                                   ' If there is a start to the corresponding brace
                 ' braces were found so highlight them
                 SendMessage(sci, SCI_BRACEHIGHLIGHT, Before, After)
                 'get column of brace so we can highlight it
@@ -95,7 +95,7 @@ Partial Public Class FormMain
                 GotoMatchingBraceToolStripMenuItem.Enabled = True
             Else                                                  ' Check character before the caret                          
                 After = SendMessage(sci, SCI_BRACEMATCH, Before - 1, 0)    ' Find start of corresponding brace, if any, character before the caret
-                If After >= 1 Then                                ' If there is a start to the corresponding brace
+                If After >= 0 Then                                ' If there is a start to the corresponding brace
                     ' braces were found so highlight them 
                     SendMessage(sci, SCI_BRACEHIGHLIGHT, Before - 1, After)
                     PosBefore = SendMessage(sci, 2129, Before - 1, 0)
@@ -422,7 +422,12 @@ Partial Public Class FormMain
                 Frm.Dispose()
                 Frm = Nothing
             Next I
-            Application.Exit()
+            ' Application.Exit raises FormClosing again; that closing must not call it again.
+            Static Exiting As Boolean
+            If Not Exiting Then
+                Exiting = True
+                Application.Exit()
+            End If
 
         Catch ex As Exception
             MsgBox(ex.Message.ToString + " [48]")

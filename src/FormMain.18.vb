@@ -58,9 +58,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub EXITToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles EXITToolStripMenuItem1.Click
-        ' FormClosing is called directly with Nothing for both arguments, so that handler must
-        ' not use sender or e.
-        Form1_FormClosing(Nothing, Nothing)
+        Me.Close()
     End Sub
 
     Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs)
@@ -148,9 +146,9 @@ Partial Public Class FormMain
         ' SCI_BEGINUNDOACTION and the matching SCI_ENDUNDOACTION at the end make the whole
         ' block undo as a single step.
         SendEditor(2078, 0, 0)
-        Dim Start As Integer = SendMessage(sci, 2008, 0, 0)
+        Dim Start As Integer = SendMessage(sci, 2143, 0, 0)
         Dim FirstLine As Integer = SendMessage(sci, 2166, Start, 0)
-        Start = SendMessage(sci, 2009, 0, 0)
+        Start = SendMessage(sci, 2145, 0, 0)
         ' The local LastLine shadows the class field, so commenting does not reset
         ' AutoIndent's tracking.
         Dim LastLine As Integer = SendMessage(sci, 2166, Start, 0)
@@ -167,9 +165,9 @@ Partial Public Class FormMain
 
     End Sub
     Public Sub Uncomment()
-        Dim Start As Integer = SendMessage(sci, 2008, 0, 0)
+        Dim Start As Integer = SendMessage(sci, 2143, 0, 0)
         Dim FirstLine As Integer = SendMessage(sci, 2166, Start, 0)
-        Start = SendMessage(sci, 2009, 0, 0)
+        Start = SendMessage(sci, 2145, 0, 0)
         ' The local LastLine shadows the class field, so uncommenting does not disturb the
         ' line tracking that AutoIndent relies on.
         Dim LastLine As Integer = SendMessage(sci, 2166, Start, 0)
@@ -201,9 +199,9 @@ Partial Public Class FormMain
         SendEditor(2078, 0, 0)
 
 
-        Dim Start As Integer = SendMessage(sci, 2008, 0, 0)
+        Dim Start As Integer = SendMessage(sci, 2143, 0, 0)
         Dim LastLine As Integer = SendMessage(sci, 2166, Start, 0)
-        Start = SendMessage(sci, 2009, 0, 0)
+        Start = SendMessage(sci, 2145, 0, 0)
         Dim FirstLine As Integer = SendMessage(sci, 2166, Start, 0)
         SendMessage(sci, 2024, LastLine, 0)
         SendMessage(sci, 2331, 0, 0)
@@ -508,10 +506,12 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub LineSplitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LineSplitToolStripMenuItem.Click
+        SendMessage(sci, 2287, 0, 0)
         SendMessage(sci, 2289, 0, 0)
     End Sub
 
     Private Sub LinesJoinToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LinesJoinToolStripMenuItem.Click
+        SendMessage(sci, 2287, 0, 0)
         SendMessage(sci, 2288, 0, 0)
     End Sub
 

@@ -31,8 +31,7 @@ Partial Public Class FormMain
             For I = 0 To SaveFileStamp.Items.Count - 1
                 Found = CStr(SaveFileStamp.Items(I))
                 Split = Strings.Split(Found, "|")
-                If File.Exists(Split(0)) Then
-                    CurrentByte = CStr((File.GetLastWriteTime(Split(0)).ToString))
+                If File.Exists(Split(0)) Then CurrentByte = CStr((File.GetLastWriteTime(Split(0)).ToString)) Else CurrentByte = ""
                     ' The file's write time, as text, is compared with the second field of the
                     ' entry, split on "|". Entries with an empty second field are never prompted
                     ' for, and neither are files under AppPath\temp\.
@@ -131,7 +130,6 @@ Partial Public Class FormMain
                             Return
                         End If
                     End If
-                End If
             Next
 
             TabControl1.Refresh()

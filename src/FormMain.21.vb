@@ -736,7 +736,7 @@ Partial Public Class FormMain
 
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<blockquote></blockquote>")
-        SendMessage(Constant.sci, 2160, pos + 5, pos + 5)
+        SendMessage(Constant.sci, 2160, pos + 12, pos + 12)
 
     End Sub
 

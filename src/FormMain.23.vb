@@ -6,6 +6,7 @@ Imports System.Drawing.Imaging
 
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
+    Implements IMessageFilter
 
     '___________________________________________________________________________________________________ Text tools
     Private Sub DeleteLeftWordToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteLeftWordToolStripMenuItem.Click
@@ -33,6 +34,8 @@ Partial Public Class FormMain
             End While
         ElseIf Pos + Look >= 0 And Pos + Look < Length And Pos = Caret Then
             Pos += Direction
+            ' A CRLF line end goes as one.
+            If SendMessage(sci, 2007, Math.Min(Pos, Caret) + Look, 0) = 13 And SendMessage(sci, 2007, Math.Min(Pos, Caret) + Look + 1, 0) = 10 Then Pos += Direction
         End If
         SendMessage(sci, SCI_SETSEL, Math.Min(Pos, Caret), Math.Max(Pos, Caret))
         ReplaceSel("")
@@ -52,7 +55,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub ReverseTextToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReverseTextToolStripMenuItem.Click
-        ReplaceSelection(StrReverse(GetSelText()))
+        ReplaceSelection(StrReverse(GetSelText()).Replace(vbLf & vbCr, vbCrLf))
     End Sub
 
     Private Sub MD5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MD5ToolStripMenuItem.Click
@@ -273,9 +276,10 @@ Partial Public Class FormMain
         If ListViewFiles.SelectedItems.Count > 0 Then ToolStripStatusBar.Text = ListViewFiles.SelectedItems(0).ToolTipText
     End Sub
 
-    ' Every open file is stamped UTF-8 without BOM and saved.
+    ' Every open file is stamped UTF-8 without BOM and saved; untitled tabs are left as they are.
     Private Sub ConvertAllOpenFilesToUTF8WithoutBOMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ConvertAllOpenFilesToUTF8WithoutBOMToolStripMenuItem.Click
         For i As Integer = 0 To TabControl1.TabPages.Count - 1
+            If TabControl1.TabPages(i).ToolTipText = "" Then Continue For
             SaveStamp(TabControl1.TabPages(i).ToolTipText, "UTF-8 without BOM", i)
             TabControl1.TabPages(i).ImageIndex = 1
         Next
@@ -375,15 +379,24 @@ Partial Public Class FormMain
         End Using
     End Sub
 
-    ' Inserts, as #RRGGBB, the colour of the screen pixel under the mouse pointer.
+    ' After Color Finder is chosen, the next click on the window inserts, as #RRGGBB, the colour
+    ' of the screen pixel under the mouse pointer.
     Private Sub ToolStripMenuItemColorFinder_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemColorFinder.Click
+        Application.AddMessageFilter(Me)
+    End Sub
+
+    Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+        Dim Clicked As Control = Control.FromHandle(m.HWnd)
+        If m.Msg <> &H201 OrElse Clicked Is Nothing OrElse Clicked.FindForm() IsNot Me Then Return False
+        Application.RemoveMessageFilter(Me)
         Using Pixel As New Bitmap(1, 1)
             Using g As Graphics = Graphics.FromImage(Pixel)
                 g.CopyFromScreen(Cursor.Position, Point.Empty, New Size(1, 1))
             End Using
             ReplaceSel(ColorTranslator.ToHtml(Color.FromArgb(Pixel.GetPixel(0, 0).ToArgb() Or &HFF000000)))
         End Using
-    End Sub
+        Return True
+    End Function
 
     Private Sub PaintToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PaintToolStripMenuItem.Click
         Try

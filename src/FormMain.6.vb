@@ -606,9 +606,9 @@ Partial Public Class FormMain
             Dim pl As String
             Dim maxcount As Integer
             For Each tab As TabPage In TabControl1.TabPages
-                ' Only tabs whose tooltip contains ":" are saved, so unsaved "New" tabs are left
-                ' out.
-                If tab.ToolTipText.Contains(":") Then
+                ' Only tabs with a file path in their tooltip are saved, so unsaved "New" tabs are
+                ' left out.
+                If tab.ToolTipText <> "" Then
                     maxcount += 1
                     If maxcount = 1 Then
                         pl = tab.ToolTipText

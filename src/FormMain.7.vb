@@ -200,6 +200,7 @@ FileCloseDone:
                 ' With AllDialogs the shell shows its own confirmation and progress. If the user
                 ' cancels there, this call throws and the tab stays.
                 My.Computer.FileSystem.DeleteFile(FileName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+                RemoveStamp(FileName)
                 ' The tab is closed only when the deleted path is the current tab's path, compared
                 ' case-insensitively.
                 If FileName = TabControl1.SelectedTab.ToolTipText Then
@@ -274,12 +275,12 @@ FileCloseDone:
                     SendMessage(sci, SCI_SETDOCPOINTER, 0, Pointer)
                     SendMessageString(sci, SCI_SETTEXT, 0, FileString)
                     SaveStamp(FileName, FileEncoding, -1)
-                    CheckRecovery()
                     ' The save point and undo buffer are reset after loading, so the freshly
                     ' loaded text counts as unmodified and cannot be undone back to an empty
                     ' document.
                     SendMessage(sci, SCI_SETSAVEPOINT, 0, 0)
                     SendMessage(sci, SCI_EMPTYUNDOBUFFER, 0, 0)
+                    CheckRecovery()
                 End If
             Next
             RestorePos()

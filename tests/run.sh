@@ -3,10 +3,11 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/Mirevik.Tests/Mirevik.Tests.vbproj -nologo -v q -clp:ErrorsOnly || exit 1
-# A registry of its own, so every run starts as a first run.
-export MONO_REGISTRY_PATH=$(mktemp -d) MONO_IOMAP=all
+Runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+# A home, and so a Mono registry (~/.mono/registry), of its own: every run starts as a first run.
+export HOME=$(mktemp -d) MONO_IOMAP=all
 cd tests/Mirevik.Tests/bin/Debug/net48 && find recovery -type f ! -name .gitkeep -delete
-timeout 1500 xvfb-run -a mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe Mirevik.Tests.dll | tee /tmp/mirevik-tests.log
+timeout 1500 xvfb-run -a mono "$Runner" Mirevik.Tests.dll | tee /tmp/mirevik-tests.log
 status=${PIPESTATUS[0]}
 summary=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' /tmp/mirevik-tests.log | tail -1)
 read -r total errors failed skipped < <(echo "$summary" | grep -oE '[0-9]+' | tr '\n' ' ')

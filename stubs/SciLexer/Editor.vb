@@ -15,6 +15,7 @@ Namespace SciLexer
         Public Redo As New List(Of String)
         Public SaveIndex As Integer
         Public Markers As New Dictionary(Of Integer, Integer)
+        Public Folded As New HashSet(Of Integer)
     End Class
 
     <StructLayout(LayoutKind.Sequential)>
@@ -59,6 +60,11 @@ Namespace SciLexer
         Private Shared Updating, UpdatePending As Boolean
         Private Shared Typed As Char
         Private Shared SelectionMode, ScrollWidth, XOffset As Integer
+        Private Shared EolMode, Zoom, WrapMode, Lexer As Integer
+        Private Shared StyleSize As Integer = 10
+        Private Shared LevelsText As String, LevelsLexer As Integer, Levels As Integer()
+        Private Shared ReadOnly TagPattern As New Regex("\G<(/?)([A-Za-z][\w:-]*)[^>]*?(/?)>")
+        Private Shared ReadOnly VoidElements As String() = {"area", "base", "br", "col", "embed", "hr", "img", "input", "link", "meta", "param", "source", "track", "wbr"}
 
         ' ---------------------------------------------------------------- user32 / kernel32
         Public Shared Function LoadLibrary(ByVal Name As Long) As Long
@@ -185,7 +191,7 @@ Namespace SciLexer
                     SyncSelection()
                     Edit(LineStart(W), IndentEnd(W) - LineStart(W), Indent)
                 Case 2353 : Return BraceMatch(ToChar(W))
-                Case 2152, 2168, 2325, 2288, 2289, 2231, 2102 : Return 0
+                Case 2152, 2168, 2325, 2102 : Return 0
                 Case 2370 : Return Math.Max(1, Box.ClientSize.Height \ Math.Max(1, Box.Font.Height))
                 Case 2221 : Return W
                 Case 2274 : ScrollWidth = W
@@ -195,6 +201,19 @@ Namespace SciLexer
                 Case 2422 : SelectionMode = W
                 Case 2423 : Return SelectionMode
                 Case 2036 : TabWidth = Math.Max(1, W)
+                Case 2030 : Return EolMode
+                Case 2031 : EolMode = W
+                Case 2268 ' SETWRAPMODE
+                    WrapMode = W
+                    Box.WordWrap = W <> 0
+                Case 2269 : Return WrapMode
+                Case 4001 : Lexer = W
+                ' ---- zoom: the default style's size plus the zoom level, in points
+                Case 2055 : If W = 32 Then StyleSize = L : SetZoom(Zoom)
+                Case 2333 : SetZoom(Math.Min(Zoom + 1, 20))
+                Case 2334 : SetZoom(Math.Max(Zoom - 1, -10))
+                Case 2373 : SetZoom(W)
+                Case 2374 : Return Zoom
                 ' ---- selection and caret
                 Case 2008 : SyncSelection() : Return Bytes(Doc.Caret)
                 Case 2009 : SyncSelection() : Return Bytes(Doc.Anchor)
@@ -258,7 +277,7 @@ Namespace SciLexer
                     End If
                 Case 2329 ' NEWLINE
                     SyncSelection()
-                    ReplaceSelection(vbCrLf)
+                    ReplaceSelection(Eol())
                 Case 2327, 2328 ' TAB, BACKTAB
                     SyncSelection()
                     Dim First As Integer = LineOf(Math.Min(Doc.Anchor, Doc.Caret)), Last As Integer = LineOf(Math.Max(Doc.Anchor, Doc.Caret))
@@ -284,19 +303,56 @@ Namespace SciLexer
                     Dim Line As Integer = LineOf(Doc.Caret)
                     Dim Copy As String = LineText(Line, False)
                     Dim Caret As Integer = Doc.Caret
-                    Edit(LineStart(Line) + Copy.Length, 0, vbCrLf & Copy)
+                    Edit(LineStart(Line) + Copy.Length, 0, Eol() & Copy)
                     SetSelection(Caret, Caret)
-                Case 2620, 2621 ' MOVESELECTEDLINESUP, MOVESELECTEDLINESDOWN
+                Case 2620, 2621 ' MOVESELECTEDLINESUP, MOVESELECTEDLINESDOWN: every line the selection touches
                     SyncSelection()
-                    Dim Line As Integer = LineOf(Doc.Caret)
-                    Dim First As Integer = If(Lo(Msg) = 2620, Line - 1, Line)
-                    If First >= 0 AndAlso First + 1 < LineCount() Then
-                        Dim Upper As String = LineText(First, False), Lower As String = LineText(First + 1, False)
-                        Dim Column As Integer = Doc.Caret - LineStart(Line)
-                        Edit(LineStart(First), LineStart(First + 1) + Lower.Length - LineStart(First), Lower & LineText(First, True).Substring(Upper.Length) & Upper)
-                        Dim Moved As Integer = If(Lo(Msg) = 2620, First, First + 1)
-                        SetSelection(LineStart(Moved) + Column, LineStart(Moved) + Column)
+                    Dim First As Integer = LineOf(Math.Min(Doc.Anchor, Doc.Caret)), Last As Integer = LineOf(Math.Max(Doc.Anchor, Doc.Caret))
+                    If Last > First AndAlso Math.Max(Doc.Anchor, Doc.Caret) = LineStart(Last) Then Last -= 1
+                    ' Lines Top to Split - 1 trade places with lines Split to Bottom.
+                    Dim Up As Boolean = Lo(Msg) = 2620
+                    Dim Top As Integer = If(Up, First - 1, First), Split As Integer = If(Up, First, Last + 1), Bottom As Integer = If(Up, Last, Last + 1)
+                    If Top >= 0 AndAlso Bottom < LineCount() Then
+                        Dim Between As String = LineText(Split - 1, True).Substring(LineText(Split - 1, False).Length)
+                        Dim Upper As String = Doc.Text.Substring(LineStart(Top), LineStart(Split) - Between.Length - LineStart(Top))
+                        Dim Lower As String = Doc.Text.Substring(LineStart(Split), LineStart(Bottom) + LineText(Bottom, False).Length - LineStart(Split))
+                        Dim Start As Integer = LineStart(Top)
+                        Edit(Start, Upper.Length + Between.Length + Lower.Length, Lower & Between & Upper)
+                        If Up Then SetSelection(Start, Start + Lower.Length) Else SetSelection(Start + Lower.Length + Between.Length, Start + Lower.Length + Between.Length + Upper.Length)
                     End If
+                Case 2288 ' LINESJOIN: the target's line ends become spaces
+                    Dim Start As Integer = ToChar(Math.Min(TargetStart, TargetEnd))
+                    Dim Joined As New StringBuilder(), NonBlank As Boolean = True
+                    For Each Part As Match In Regex.Matches(Doc.Text.Substring(Start, ToChar(Math.Max(TargetStart, TargetEnd)) - Start), "\r\n|\r|\n|[^\r\n]")
+                        If Part.Value.Trim(ControlChars.Cr, ControlChars.Lf) <> "" Then
+                            Joined.Append(Part.Value)
+                            NonBlank = Part.Value <> " "
+                        ElseIf NonBlank Then
+                            Joined.Append(" ")
+                        End If
+                    Next
+                    SyncSelection()
+                    Edit(Start, ToChar(Math.Max(TargetStart, TargetEnd)) - Start, Joined.ToString())
+                    TargetStart = Bytes(Start)
+                    TargetEnd = Bytes(Start + Joined.Length)
+                Case 2289 ' LINESSPLIT: the target's lines broken at blanks to the width, in pixels
+                    Dim Columns As Integer = Math.Max(1, If(W > 0, W, Box.ClientSize.Width) * 100 \ Math.Max(1, TextRenderer.MeasureText(New String("x"c, 100), Box.Font, Size.Empty, TextFormatFlags.NoPadding).Width))
+                    Dim First As Integer = LineOf(ToChar(Math.Min(TargetStart, TargetEnd))), Last As Integer = LineOf(ToChar(Math.Max(TargetStart, TargetEnd)))
+                    Dim Split As New StringBuilder()
+                    For Line As Integer = First To Last
+                        Dim Column As Integer = 0
+                        For Each Piece As Match In Regex.Matches(LineText(Line, False), "[^ \t]+[ \t]*|[ \t]+")
+                            If Column > 0 AndAlso Column + Piece.Value.TrimEnd().Length > Columns Then Split.Append(Eol()) : Column = 0
+                            Split.Append(Piece.Value)
+                            Column += Piece.Length
+                        Next
+                        If Line < Last Then Split.Append(LineText(Line, True).Substring(LineText(Line, False).Length))
+                    Next
+                    Dim Start As Integer = LineStart(First)
+                    SyncSelection()
+                    Edit(Start, LineStart(Last) + LineText(Last, False).Length - Start, Split.ToString())
+                    TargetStart = Bytes(Start)
+                    TargetEnd = Bytes(Start + Split.Length)
                 Case 2340, 2341 ' LOWERCASE, UPPERCASE
                     SyncSelection()
                     Dim Anchor As Integer = Doc.Anchor, Caret As Integer = Doc.Caret
@@ -368,10 +424,21 @@ Namespace SciLexer
                         If (MarkerMask(Line) And L) <> 0 Then Return Line
                     Next
                     Return -1
-                Case 2223 : Return 1024
-                Case 2224 : Return W
-                Case 2225 : Return -1
-                Case 2230 : Return 1
+                Case 2223 ' GETFOLDLEVEL
+                    Return If(W >= 0 AndAlso W < FoldLevels().Length, FoldLevels()(W), 1024)
+                Case 2224 ' GETLASTCHILD: the last line below W whose level is deeper
+                    If W < 0 OrElse W >= FoldLevels().Length Then Return W
+                    Dim Level As Integer = If(L = -1, FoldLevels()(W), L) And &HFFF
+                    Dim Child As Integer = W
+                    While Child + 1 < FoldLevels().Length AndAlso (FoldLevels()(Child + 1) And &HFFF) > Level
+                        Child += 1
+                    End While
+                    Return Child
+                Case 2225 : Return FoldParent(W)
+                Case 2230 : Return If(Doc.Folded.Contains(W), 0, 1) ' GETFOLDEXPANDED
+                Case 2231 ' TOGGLEFOLD: a line that is no header toggles its parent
+                    If W >= 0 AndAlso W < FoldLevels().Length AndAlso (FoldLevels()(W) And &H2000) = 0 Then W = FoldParent(W)
+                    If W >= 0 AndAlso Not Doc.Folded.Remove(W) Then Doc.Folded.Add(W)
                 ' ---- documents
                 Case 2357 : Return DocId
                 Case 2375 : Return NewDocument()
@@ -558,9 +625,15 @@ Namespace SciLexer
             Difference(Box.Text, Start, Length, Inserted)
             Dim Key As Char = Typed
             Typed = Nothing
-            Edit(Start, Length, Inserted, True)
-            Doc.Anchor = Box.SelectionStart
-            Doc.Caret = Box.SelectionStart + Box.SelectedText.Length
+            ' Line ends typed or pasted into the box take the document's end-of-line mode.
+            Dim Converted As String = Regex.Replace(Inserted, "\r\n|\r|\n", Eol())
+            Edit(Start, Length, Converted, Converted = Inserted)
+            If Converted = Inserted Then
+                Doc.Anchor = Box.SelectionStart
+                Doc.Caret = Box.SelectionStart + Box.SelectedText.Length
+            Else
+                SetSelection(Start + Converted.Length, Start + Converted.Length)
+            End If
             If Key <> Nothing AndAlso AscW(Key) <> 8 Then Notify(2001, AscW(Key))
         End Sub
 
@@ -620,19 +693,24 @@ Namespace SciLexer
             Catch ex As ArgumentException
                 Return -1
             End Try
-            Dim Candidate As Match = Finder.Match(Doc.Text, From, Upto - From)
-            While Candidate.Success
-                If Not (Candidate.Value.Contains(vbCr) OrElse Candidate.Value.Contains(vbLf)) Then
+            ' Scintilla matches within one line: each line of the range is searched on its own.
+            Dim Lines As List(Of Match) = Regex.Matches(Doc.Text, "(?<=\A|\n|\r(?!\n))[^\r\n]*").Cast(Of Match)().Where(Function(M) M.Index <= Upto AndAlso M.Index + M.Length >= From).ToList()
+            If Backwards Then Lines.Reverse()
+            Dim LineStartAt As Integer
+            For Each Line As Match In Lines
+                Dim Candidate As Match = Finder.Match(Line.Value.Substring(0, Math.Min(Line.Length, Upto - Line.Index)), Math.Max(0, From - Line.Index))
+                While Candidate.Success
                     Found = Candidate
+                    LineStartAt = Line.Index
                     If Not Backwards Then Exit While
-                End If
-                If Candidate.Index + Math.Max(1, Candidate.Length) > Upto Then Exit While
-                Candidate = Finder.Match(Doc.Text.Substring(0, Upto), Candidate.Index + Math.Max(1, Candidate.Length))
-            End While
+                    Candidate = Candidate.NextMatch()
+                End While
+                If Found IsNot Nothing Then Exit For
+            Next
             If Found Is Nothing Then Return -1
             Groups = (From G As Group In Found.Groups Select G.Value).ToArray()
-            TargetStart = Bytes(Found.Index)
-            TargetEnd = Bytes(Found.Index + Found.Length)
+            TargetStart = Bytes(LineStartAt + Found.Index)
+            TargetEnd = Bytes(LineStartAt + Found.Index + Found.Length)
             Return TargetStart
         End Function
 
@@ -676,6 +754,61 @@ Namespace SciLexer
                 End If
                 I += Direction
             End While
+            Return -1
+        End Function
+
+        ' ---------------------------------------------------------------- line ends, zoom and folding
+        Private Shared Function Eol() As String
+            Return {vbCrLf, vbCr, vbLf}(Math.Max(0, Math.Min(EolMode, 2)))
+        End Function
+
+        Private Shared Sub SetZoom(ByVal Level As Integer)
+            Zoom = Level
+            Box.Font = New Font(Box.Font.FontFamily, Math.Max(2, StyleSize + Zoom))
+        End Sub
+
+        ' Each line's fold level as Scintilla's lexers give it: SC_FOLDLEVELBASE plus the nesting at
+        ' the line's start, and SC_FOLDLEVELHEADERFLAG on a line that opens a level. The HTML (4) and
+        ' PHP (69) lexers nest elements and, between <? and ?>, braces; C++ (3) and CSS (38) braces.
+        Private Shared Function FoldLevels() As Integer()
+            If Object.ReferenceEquals(LevelsText, Doc.Text) AndAlso LevelsLexer = Lexer Then Return Levels
+            Dim Text As String = Doc.Text
+            Dim Html As Boolean = Lexer = 4 OrElse Lexer = 69, Braces As Boolean = Lexer = 3 OrElse Lexer = 38
+            Dim Result(LineCount() - 1) As Integer
+            Dim Depth, LineDepth, Line As Integer, InPhp As Boolean
+            For I As Integer = 0 To Text.Length
+                Dim C As Char = If(I < Text.Length, Text(I), ControlChars.NullChar)
+                If I = Text.Length OrElse (C = vbLf) OrElse (C = vbCr AndAlso Not (I + 1 < Text.Length AndAlso Text(I + 1) = vbLf)) Then
+                    Result(Line) = (1024 + LineDepth) Or If(Depth > LineDepth, &H2000, 0)
+                    Line += 1
+                    LineDepth = Depth
+                ElseIf Html AndAlso String.CompareOrdinal(Text, I, If(InPhp, "?>", "<?"), 0, 2) = 0 Then
+                    InPhp = Not InPhp
+                ElseIf (Braces OrElse InPhp) AndAlso (C = "{"c OrElse C = "}"c) Then
+                    Depth = Math.Max(0, Depth + If(C = "{"c, 1, -1))
+                ElseIf Html AndAlso C = "<"c Then
+                    Dim Tag As Match = TagPattern.Match(Text, I)
+                    If Tag.Success AndAlso Tag.Groups(1).Value = "/" Then
+                        Depth = Math.Max(0, Depth - 1)
+                    ElseIf Tag.Success AndAlso Tag.Groups(3).Value = "" AndAlso Not VoidElements.Contains(Tag.Groups(2).Value.ToLower()) Then
+                        Depth += 1
+                    End If
+                End If
+            Next
+            LevelsText = Text
+            LevelsLexer = Lexer
+            Levels = Result
+            Return Levels
+        End Function
+
+        Private Shared Function FoldParent(ByVal Line As Integer) As Integer
+            Dim Levels As Integer() = FoldLevels()
+            If Line < 0 OrElse Line >= Levels.Length Then Return -1
+            Dim Look As Integer = Line - 1
+            While Look > 0 AndAlso ((Levels(Look) And &H2000) = 0 OrElse (Levels(Look) And &HFFF) >= (Levels(Line) And &HFFF))
+                Look -= 1
+            End While
+            If Look >= 0 AndAlso (Levels(Look) And &H2000) <> 0 AndAlso (Levels(Look) And &HFFF) < (Levels(Line) And &HFFF) Then Return Look
             Return -1
         End Function
 

@@ -21,6 +21,9 @@ Public Class TextToolTests
                 NewDocument("abc", 0, 3)
                 Main.MD5ToolStripMenuItem.PerformClick()
                 Assert.Equal("900150983cd24fb0d6963f7d28e17f72", EditorText())
+                NewDocument("abc" & vbCrLf & "xyz", 0, 8)
+                Main.ReverseTextToolStripMenuItem.PerformClick()
+                Assert.Equal("zyx" & vbCrLf & "cba", EditorText())
             End Sub)
     End Sub
 
@@ -47,6 +50,12 @@ Public Class TextToolTests
                 Assert.Equal("one wo three", EditorText())
                 Main.DeleteRightWardToolStripMenuItem.PerformClick()
                 Assert.Equal("one  three", EditorText())
+                NewDocument("ab" & vbCrLf & "cd", 4, 4)
+                Main.DeleteLeftWordToolStripMenuItem.PerformClick()
+                Assert.Equal("abcd", EditorText())
+                NewDocument("ab" & vbCrLf & "cd", 2, 2)
+                Main.DeleteRightWardToolStripMenuItem.PerformClick()
+                Assert.Equal("abcd", EditorText())
             End Sub)
     End Sub
 
@@ -110,11 +119,14 @@ Public Class TabAndSnippetTests
                 GetType(FormMain).GetMethod("TimerRecovery_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
                 Dim Copy As String = Path.Combine(FormMain.AppPath, "recovery", Main.MD5Hash(FilePath))
                 Assert.Equal("unsaved text", File.ReadAllText(Copy))
-                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "saved")
+                ' The program ends without saving and leaves the copy behind.
+                CloseAll()
+                File.WriteAllText(Copy, "unsaved text")
                 File.SetLastWriteTime(FilePath, Now.AddMinutes(-1))
-                Main.CheckRecovery()
+                Main.FileOpen(FilePath)
                 Assert.True(Said("There is a newer file"))
                 Assert.Equal("unsaved text", EditorText())
+                Assert.Equal(1, Main.TabControl1.SelectedTab.ImageIndex)
                 Assert.False(File.Exists(Copy))
                 CloseAll()
             End Sub)
@@ -141,7 +153,10 @@ Public Class ViewCommandTests
         Run(Sub()
                 CloseAll()
                 Main.FileOpen(FilePath)
+                Main.ToolStripButtonNew.PerformClick()
+                Dim Untitled As TabPage = Main.TabControl1.SelectedTab
                 Main.ConvertAllOpenFilesToUTF8WithoutBOMToolStripMenuItem.PerformClick()
+                Assert.Equal(0, Untitled.ImageIndex)
             End Sub)
         Assert.Equal(New Byte() {&HC3, &HA9}, File.ReadAllBytes(FilePath))
     End Sub
@@ -157,6 +172,23 @@ Public Class ViewCommandTests
                 Main.CSSToolStripMenuItem.PerformClick()
                 Main.CToolStripMenuItem.PerformClick()
                 Assert.Equal("a" & vbCrLf & "</form>", EditorText())
+            End Sub)
+    End Sub
+End Class
+
+Public Class ColorFinderTests
+    <Fact>
+    Public Sub ColorFinderInsertsTheColourOfTheNextClickOnTheWindow()
+        Run(Sub()
+                NewDocument("")
+                Main.ToolStripMenuItemColorFinder.PerformClick()
+                Assert.Equal("", EditorText())
+                ' A left button press on the window, as X delivers it to the program's message loop.
+                Dim XplatUI As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+                Dim Msg As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+                XplatUI.GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), Msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, New Object() {Main.Handle, [Enum].ToObject(Msg, &H201), New IntPtr(1), IntPtr.Zero})
+                Assert.True(WaitFor(Function() EditorText() <> ""))
+                Assert.Matches("^#[0-9A-F]{6}$", EditorText())
             End Sub)
     End Sub
 End Class

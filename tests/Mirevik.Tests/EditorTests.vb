@@ -149,7 +149,8 @@ Public Class TypingTests
         Dim Box As TextBox = CType(Control.FromHandle(sci), TextBox)
         For Each Key As Char In Text
             GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, New Object() {New KeyPressEventArgs(Key)})
-            Box.SelectedText = If(Key = vbCr, vbCrLf, Key)
+            ' Enter puts a line feed into Mono's text box.
+            Box.SelectedText = If(Key = vbCr, vbLf, Key)
         Next
     End Sub
 

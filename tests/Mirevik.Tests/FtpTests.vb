@@ -66,6 +66,21 @@ Public Class FtpTests
     End Sub
 
     <Fact>
+    Public Sub UploadSelectedFileUploadsTheFileTheSelectionNames()
+        Directory.CreateDirectory(Path.Combine(Remote, "css"))
+        File.WriteAllText(Path.Combine(Directory.CreateDirectory(Path.Combine(Local, "css")).FullName, "s.css"), "p {}")
+        File.WriteAllText(Path.Combine(Local, "index.html"), "css/s.css")
+        Run(Sub()
+                SaveSite("selected", "127.0.0.1:2121")
+                Main.FileOpen(Path.Combine(Local, "index.html"))
+                FormMain.SendMessage(sci, SCI_SETSEL, 0, 9)
+                ClickSite(Main.UploadSelectedFileToolStripMenuItem, "selected")
+                Assert.False(Said("Out of Path"))
+                Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "css", "s.css")) And Not Main.ToolStripStatusBar.Available))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UploadAllOpenFilesAndUploadToAllSites()
         Directory.CreateDirectory(Path.Combine(Remote, "b"))
         For Each Name As String In {"x.php", "y.php"}

@@ -86,6 +86,38 @@ Public Class FileJobTests
                 Assert.Equal("<p>dropped</p>", EditorText())
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DeleteFromDiskDeletesTheFileOnYesAndClosesItsTab()
+        Dim Kept As String = TempFile("kept.txt", "k"), Deleted As String = TempFile("deleted.txt", "d")
+        Run(Sub()
+                Main.FileOpen(Kept)
+                Answer = DialogResult.No
+                Main.DeleteFromDiskToolStripMenuItem.PerformClick()
+                Answer = DialogResult.Yes
+                Main.FileOpen(Deleted)
+                Main.DeleteFromDiskToolStripMenuItem.PerformClick()
+                Assert.True(Said("will be deleted from your disk"))
+                Assert.DoesNotContain(Deleted, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
+                GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                Assert.False(Said("doesn't exist anymore"))
+            End Sub)
+        Assert.True(File.Exists(Kept))
+        Assert.False(File.Exists(Deleted))
+    End Sub
+
+    <Fact>
+    Public Sub OpenFilesComeBackAtTheNextStart()
+        Dim FilePath As String = TempFile("history.html", "<p>again</p>")
+        Run(Sub()
+                CloseAll()
+                Main.FileOpen(FilePath)
+                CloseAll()
+                Main.RestoreFileHistory()
+                Assert.Equal(FilePath, Main.TabControl1.TabPages(0).ToolTipText)
+                Assert.Equal("<p>again</p>", EditorText())
+            End Sub)
+    End Sub
 End Class
 
 Public Class EditJobTests
@@ -114,11 +146,61 @@ Public Class EditJobTests
     End Sub
 
     <Fact>
+    Public Sub CommentCommandsActOnASelectionMadeDownwards()
+        Dim Code As String = "int a;" & vbCrLf & "  int b;" & vbCrLf & vbCrLf & "int c;"
+        Dim Commented As String = "// int a;" & vbCrLf & "  // int b;" & vbCrLf & vbCrLf & "// int c;"
+        Run(Sub()
+                NewDocument(Code, 0, Code.Length)
+                Main.BlockCommentToolStripMenuItem.PerformClick()
+                Assert.Equal(Commented, EditorText())
+                Main.UndoToolStripMenuItem.PerformClick()
+                Assert.Equal(Code, EditorText())
+                NewDocument(Commented, 0, Commented.Length)
+                Main.BlockUncommentToolStripMenuItem.PerformClick()
+                Assert.Equal(Code, EditorText())
+                NewDocument(Code, 0, Code.Length)
+                Main.StreamCommentToolStripMenuItem.PerformClick()
+                Assert.StartsWith("/* " & vbCrLf & "int a;", EditorText())
+                Assert.EndsWith("int c;" & vbCrLf & " */", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LineSplitAndLinesJoinActOnTheSelection()
+        Dim Words As String = String.Join(" ", Enumerable.Repeat("word", 100))
+        Run(Sub()
+                NewDocument("keep" & vbCrLf & "a" & vbCrLf & "b" & vbCrLf & "c", 6, 13)
+                Main.LinesJoinToolStripMenuItem.PerformClick()
+                Assert.Equal("keep" & vbCrLf & "a b c", EditorText())
+                NewDocument(Words, 0, Words.Length)
+                Main.LineSplitToolStripMenuItem.PerformClick()
+                Assert.True(FormMain.SendMessage(sci, SCI_GETLINECOUNT, 0, 0) > 1)
+                FormMain.SendMessage(sci, SCI_SETSEL, 0, -1)
+                Main.LinesJoinToolStripMenuItem.PerformClick()
+                Assert.Equal(Words, EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MoveLineUpAndDownMoveEverySelectedLine()
+        Run(Sub()
+                NewDocument("a" & vbCrLf & "b" & vbCrLf & "c", 0, 4)
+                Main.MoveDownCurrentLineToolStripMenuItem.PerformClick()
+                Assert.Equal("c" & vbCrLf & "a" & vbCrLf & "b", EditorText())
+                Main.MoveUpCurrentLineToolStripMenuItem.PerformClick()
+                Assert.Equal("a" & vbCrLf & "b" & vbCrLf & "c", EditorText())
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PHPHelpersRewriteTheCode()
         Run(Sub()
                 NewDocument("$r = mysql_query($q);")
                 Main.MySQLToMySQLiToolStripMenuItem.PerformClick()
                 Assert.Contains("$mysqli->query($q)", EditorText())
+                NewDocument("$link = mysql_connect($h,$u,$p);" & vbCrLf & "mysql_select_db($db);")
+                Main.MySQLToMySQLiToolStripMenuItem.PerformClick()
+                Assert.DoesNotContain("mysql_select_db", EditorText())
                 NewDocument("<input name=""user"" >", 0, 0)
                 Main.AutomaticallyCreateREQUESTToolStripMenuItem.PerformClick()
                 Assert.StartsWith("$user=$_REQUEST[user];" & vbCr, EditorText())
@@ -137,6 +219,9 @@ Public Class EditJobTests
                 NewDocument("")
                 Main.CHelloWorldTutorialToolStripMenuItem.PerformClick()
                 Assert.Contains("#include", EditorText())
+                NewDocument("")
+                Main.BlockQuotationToolStripMenuItem.PerformClick()
+                Assert.Equal(12, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
             End Sub)
     End Sub
 
@@ -152,6 +237,11 @@ Public Class EditJobTests
                 Application.DoEvents()
                 Main.GotoMatchingBraceToolStripMenuItem.PerformClick()
                 Assert.Equal(3, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
+                NewDocument("{ab}", 4, 4)
+                Application.DoEvents()
+                Assert.True(Main.GotoMatchingBraceToolStripMenuItem.Enabled)
+                Main.GotoMatchingBraceToolStripMenuItem.PerformClick()
+                Assert.Equal(0, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0))
             End Sub)
     End Sub
 End Class
@@ -177,19 +267,62 @@ Public Class IndentJobTests
     End Sub
 End Class
 
+Public Class FoldTests
+    Private Shared ReadOnly Page As String = String.Join(vbCrLf, {"<html>", "<body>", "<div>", "<p>hi</p>", "</div>", "</body>", "</html>"})
+
+    <Fact>
+    Public Sub ReindentCodeIndentsEachNestedElementOneStepMore()
+        Run(Sub()
+                NewDocument(Page)
+                Main.ReindentCodeToolStripMenuItem.PerformClick()
+                Assert.Equal({"<html>", "<body>", "<div>", "<p>", "hi", "</p>", "</div>", "</body>", "</html>"}, EditorText().TrimEnd().Split(New String() {vbCrLf, vbCr, vbLf}, StringSplitOptions.None).Select(Function(l) l.Trim()))
+                Assert.Equal({0, 4, 8, 12, 16, 12, 8, 4, 0}, Enumerable.Range(0, 9).Select(Function(l) FormMain.SendMessage(sci, 2127, l, 0)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GotoMatchingLineAndFoldAllFollowTheElements()
+        Run(Sub()
+                NewDocument(Page)
+                Main.HTMLToolStripMenuItem.PerformClick()
+                FormMain.SendMessage(sci, SCI_GOTOLINE, 2, 0)
+                Main.GotoMatchingLineToolStripMenuItem.PerformClick()
+                Assert.Equal(4, FormMain.SendMessage(sci, SCI_LINEFROMPOSITION, FormMain.SendMessage(sci, SCI_GETCURRENTPOS, 0, 0), 0))
+                Main.FoldAllToolStripMenuItem.PerformClick()
+                Assert.Equal(0, FormMain.SendMessage(sci, 2230, 2, 0))
+                Main.UnfoldAllToolStripMenuItem.PerformClick()
+                Assert.Equal(1, FormMain.SendMessage(sci, 2230, 2, 0))
+            End Sub)
+    End Sub
+End Class
+
 Public Class ExitTests
     <Fact>
-    Public Sub ClosingTheWindowAsksForEachModifiedFileAndCancelKeepsItOpen()
+    Public Sub ExitAsksForEachModifiedFileAndCancelKeepsTheWindowOpen()
         Run(Sub()
                 CloseAll()
                 NewDocument("unsaved")
                 Answer = DialogResult.Cancel
-                Dim Closing As New FormClosingEventArgs(CloseReason.UserClosing, False)
-                GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Closing})
+                Main.EXITToolStripMenuItem1.PerformClick()
                 Answer = DialogResult.Yes
                 Assert.True(Said("Save File """ & Main.TabControl1.SelectedTab.Text & """?"))
-                Assert.True(Closing.Cancel)
+                Assert.False(Said("[48]"))
                 Assert.True(Main.Visible)
+            End Sub)
+    End Sub
+End Class
+
+Public Class ProgramEndTests
+    <Fact>
+    Public Sub ExitEndsTheProgramWithNoErrorBox()
+        Run(Sub()
+                Dim Form As FormMain = Main
+                NewDocument("unsaved")
+                Answer = DialogResult.No
+                Form.EXITToolStripMenuItem1.PerformClick()
+                Assert.True(Said("Save File"))
+                Assert.False(Said("[48]"))
+                Assert.True(Form.IsDisposed)
             End Sub)
     End Sub
 End Class

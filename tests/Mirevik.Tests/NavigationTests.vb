@@ -88,6 +88,31 @@ Public Class NavigationTests
     End Sub
 
     <Fact>
+    Public Sub AFileDeletedOnDiskIsKeptWithoutItsPathOnYesAndClosedOnNo()
+        Dim Kept As String = Path.Combine(TempFolder(), "kept.txt"), Closed As String = Path.Combine(TempFolder(), "closed.txt")
+        File.WriteAllText(Kept, "kept")
+        File.WriteAllText(Closed, "closed")
+        Dim Tick As Reflection.MethodInfo = GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Run(Sub()
+                CloseAll()
+                Main.FileOpen(Kept)
+                Dim KeptTab As TabPage = Main.TabControl1.SelectedTab
+                Main.FileOpen(Closed)
+                File.Delete(Kept)
+                Tick.Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                Assert.True(Said("kept.txt"" doesn't exist anymore"))
+                Assert.Contains(KeptTab, Main.TabControl1.TabPages.Cast(Of TabPage)())
+                Assert.Equal("", KeptTab.ToolTipText)
+                File.Delete(Closed)
+                Answer = DialogResult.No
+                Tick.Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                Answer = DialogResult.Yes
+                Assert.DoesNotContain(Closed, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
+                CloseAll()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub VariablesAndClassesPanelsListTheDocumentsNames()
         Run(Sub()
                 NewDocument("<?php $total = 1; function add() {} ?>")

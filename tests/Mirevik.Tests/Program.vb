@@ -1,8 +1,19 @@
 Imports System.Threading
 Imports Mirevik
 Imports Mirevik.Constant
+Imports Xunit.Abstractions
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: TestCollectionOrderer("Mirevik.Tests.ProgramEndLast", "Mirevik.Tests")>
+
+''' <summary>The test that ends the program runs after all the others.</summary>
+Public Class ProgramEndLast
+    Implements ITestCollectionOrderer
+
+    Public Function OrderTestCollections(ByVal Collections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
+        Return Collections.OrderBy(Function(c) c.DisplayName.EndsWith("ProgramEndTests"))
+    End Function
+End Class
 
 ''' <summary>
 ''' Runs every test on one UI thread, where the program's default form instances live, with the

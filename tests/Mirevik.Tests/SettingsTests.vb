@@ -60,6 +60,27 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub ZoomAndWordWrapChangeTheEditorsText()
+        Run(Sub()
+                Dim Box As TextBox = CType(Control.FromHandle(sci), TextBox)
+                Main.RestoreDefaultZoomToolStripMenuItem.PerformClick()
+                Dim Size As Single = Box.Font.Size
+                Main.ZoomInToolStripMenuItem.PerformClick()
+                Main.ZoomInToolStripMenuItem.PerformClick()
+                Main.ZoomOutToolStripMenuItem.PerformClick()
+                Assert.Equal(1, FormMain.SendMessage(sci, 2374, 0, 0))
+                Assert.Equal(Size + 1, Box.Font.Size)
+                Main.RestoreDefaultZoomToolStripMenuItem.PerformClick()
+                Assert.Equal(Size, Box.Font.Size)
+                For Each Turn As Integer In {1, 2}
+                    Main.WordWrapToolStripMenuItem.PerformClick()
+                    Assert.Equal(If(Main.WordWrapToolStripMenuItem.Checked, 1, 0), FormMain.SendMessage(sci, 2269, 0, 0))
+                    Assert.Equal(Main.WordWrapToolStripMenuItem.Checked, Box.WordWrap)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ChangeWebRootPathFillsTheApacheTemplates()
         Dim Conf As String = Directory.CreateDirectory(Path.Combine(FormMain.AppPath, "server", "apache", "conf", "extra")).Parent.FullName
         Dim Root As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-www")).FullName
