@@ -321,9 +321,9 @@ Namespace SciLexer
                         If Up Then SetSelection(Start, Start + Lower.Length) Else SetSelection(Start + Lower.Length + Between.Length, Start + Lower.Length + Between.Length + Upper.Length)
                     End If
                 Case 2288 ' LINESJOIN: the target's line ends become spaces
-                    Dim Start As Integer = ToChar(Math.Min(TargetStart, TargetEnd))
+                    Dim Start As Integer = ToChar(Math.Min(TargetStart, TargetEnd)), Finish As Integer = ToChar(Math.Max(TargetStart, TargetEnd))
                     Dim Joined As New StringBuilder(), NonBlank As Boolean = True
-                    For Each Part As Match In Regex.Matches(Doc.Text.Substring(Start, ToChar(Math.Max(TargetStart, TargetEnd)) - Start), "\r\n|\r|\n|[^\r\n]")
+                    For Each Part As Match In Regex.Matches(Doc.Text.Substring(Start, Finish - Start), "\r\n|\r|\n|[^\r\n]")
                         If Part.Value.Trim(ControlChars.Cr, ControlChars.Lf) <> "" Then
                             Joined.Append(Part.Value)
                             NonBlank = Part.Value <> " "
@@ -332,7 +332,7 @@ Namespace SciLexer
                         End If
                     Next
                     SyncSelection()
-                    Edit(Start, ToChar(Math.Max(TargetStart, TargetEnd)) - Start, Joined.ToString())
+                    Edit(Start, Finish - Start, Joined.ToString())
                     TargetStart = Bytes(Start)
                     TargetEnd = Bytes(Start + Joined.Length)
                 Case 2289 ' LINESSPLIT: the target's lines broken at blanks to the width, in pixels
@@ -427,10 +427,11 @@ Namespace SciLexer
                 Case 2223 ' GETFOLDLEVEL
                     Return If(W >= 0 AndAlso W < FoldLevels().Length, FoldLevels()(W), 1024)
                 Case 2224 ' GETLASTCHILD: the last line below W whose level is deeper
-                    If W < 0 OrElse W >= FoldLevels().Length Then Return W
-                    Dim Level As Integer = If(L = -1, FoldLevels()(W), L) And &HFFF
+                    Dim LineLevels As Integer() = FoldLevels()
+                    If W < 0 OrElse W >= LineLevels.Length Then Return W
+                    Dim Level As Integer = If(L = -1, LineLevels(W), L) And &HFFF
                     Dim Child As Integer = W
-                    While Child + 1 < FoldLevels().Length AndAlso (FoldLevels()(Child + 1) And &HFFF) > Level
+                    While Child + 1 < LineLevels.Length AndAlso (LineLevels(Child + 1) And &HFFF) > Level
                         Child += 1
                     End While
                     Return Child
@@ -802,13 +803,13 @@ Namespace SciLexer
         End Function
 
         Private Shared Function FoldParent(ByVal Line As Integer) As Integer
-            Dim Levels As Integer() = FoldLevels()
-            If Line < 0 OrElse Line >= Levels.Length Then Return -1
+            Dim LineLevels As Integer() = FoldLevels()
+            If Line < 0 OrElse Line >= LineLevels.Length Then Return -1
             Dim Look As Integer = Line - 1
-            While Look > 0 AndAlso ((Levels(Look) And &H2000) = 0 OrElse (Levels(Look) And &HFFF) >= (Levels(Line) And &HFFF))
+            While Look > 0 AndAlso ((LineLevels(Look) And &H2000) = 0 OrElse (LineLevels(Look) And &HFFF) >= (LineLevels(Line) And &HFFF))
                 Look -= 1
             End While
-            If Look >= 0 AndAlso (Levels(Look) And &H2000) <> 0 AndAlso (Levels(Look) And &HFFF) < (Levels(Line) And &HFFF) Then Return Look
+            If Look >= 0 AndAlso (LineLevels(Look) And &H2000) <> 0 AndAlso (LineLevels(Look) And &HFFF) < (LineLevels(Line) And &HFFF) Then Return Look
             Return -1
         End Function
 
