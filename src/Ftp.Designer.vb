@@ -58,7 +58,7 @@ Partial Class Ftp
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(22, 13)
         Me.Label5.TabIndex = 297
-        Me.Label5.Text = "ID:"
+        Me.Label5.Text = "Site URL:"
         '
         'SiteUrl
         '
@@ -95,7 +95,7 @@ Partial Class Ftp
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(66, 13)
         Me.Label2.TabIndex = 1
-        Me.Label2.Text = "Output Path"
+        Me.Label2.Text = "Host Name:"
         '
         'Label3
         '
@@ -209,7 +209,7 @@ Partial Class Ftp
         Me.LocalPathLabel.Name = "LocalPathLabel"
         Me.LocalPathLabel.Size = New System.Drawing.Size(70, 13)
         Me.LocalPathLabel.TabIndex = 5
-        Me.LocalPathLabel.Text = "Output Path:"
+        Me.LocalPathLabel.Text = "Local Path:"
         '
         'RemotePath
         '
