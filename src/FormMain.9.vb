@@ -125,7 +125,7 @@ Partial Public Class FormMain
 
 
                     If Waya = True Then
-                        Dim filename As String = FilePath.Replace(LocalPath + "\", "")
+                        Dim filename As String = FilePath.Replace(LocalPath + Path.DirectorySeparatorChar, "")
                         filename = "|" + filename.Replace("\", "/") + "|"
 
                         Dim request As WebRequest

@@ -6,6 +6,8 @@ dotnet build tests/Mirevik.Tests/Mirevik.Tests.vbproj -nologo -v q -clp:ErrorsOn
 Runner=~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
 # A home, and so a Mono registry (~/.mono/registry), of its own: every run starts as a first run.
 export HOME=$(mktemp -d) MONO_IOMAP=all
+# The web hosts the code names are reached through stubs/WebHost, which the tests start on this port.
+export http_proxy=http://127.0.0.1:8780
 cd tests/Mirevik.Tests/bin/Debug/net48 && find recovery -type f ! -name .gitkeep -delete
 timeout 1500 xvfb-run -a mono "$Runner" Mirevik.Tests.dll | tee /tmp/mirevik-tests.log
 status=${PIPESTATUS[0]}

@@ -161,6 +161,29 @@ Public Class FtpTests
     End Sub
 
     <Fact>
+    Public Sub AfterTheTreesDownloadAFileTheTreeListsAsOpenIsNotUploaded()
+        Dim Data As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-web-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim Pages As String = Directory.CreateDirectory(Path.Combine(Data, "tree.example", "include", "tree")).FullName
+        File.WriteAllText(Path.Combine(Pages, "index.php"), "<a href=""#page.php"">page.php</a>")
+        File.WriteAllText(Path.Combine(Pages, "upload.php"), "|page.php|")
+        File.WriteAllText(Path.Combine(Local, "page.php"), "open")
+        Dim Web As Process = HostTests.StartWebHost(Data)
+        Try
+            Run(Sub()
+                    SaveSite("locked", "127.0.0.1:2121", "http://tree.example")
+                    ClickSite(Main.ToolStripButtonDownload, "locked")
+                    Main.FileOpen(Path.Combine(Local, "page.php"))
+                    ClickSite(Main.UploadToolStripMenuItem, "locked")
+                    Assert.True(Said("File Open By Another One"))
+                    GetType(FormMain).GetField("Waya", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, False)
+                End Sub)
+        Finally
+            Web.Kill()
+        End Try
+        Assert.False(File.Exists(Path.Combine(Remote, "page.php")))
+    End Sub
+
+    <Fact>
     Public Sub ATransferToAStoppedServerShowsTheConnectionDialog()
         File.WriteAllText(Path.Combine(Local, "lost.php"), "x")
         Run(Sub()

@@ -28,6 +28,8 @@ Public Module Program
     Public Answer As DialogResult = DialogResult.Yes
     ' What the test's user types into the next InputBox.
     Public InputText As String = ""
+    ' The file the test's user picks in the next file dialog; "" cancels it.
+    Public ChosenFile As String = ""
     ' The file the first tab showed once the program had started.
     Public StartFile As String
     Private WithEvents Answerer As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -43,6 +45,11 @@ Public Module Program
                 ' Visual Basic's InputBox.
                 Open.Controls.OfType(Of TextBox)().First().Text = InputText
                 Open.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
+            ElseIf Open.GetType().Name.EndsWith("DialogForm") And ChosenFile <> "" Then
+                ' A file dialog: the test's user types ChosenFile's path and opens it.
+                Dim Controls As IEnumerable(Of Control) = Open.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c}))
+                Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ChosenFile
+                Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
             ElseIf Open.GetType().Name.EndsWith("DialogForm") Then
                 ' A file or colour dialog: the test's user cancels it.
                 Open.Close()
