@@ -9,7 +9,8 @@ export HOME=$(mktemp -d) MONO_IOMAP=all
 # The web hosts the code names are reached through stubs/WebHost, which the tests start on this port.
 export http_proxy=http://127.0.0.1:8780
 cd tests/Mirevik.Tests/bin/Debug/net48 && find recovery -type f ! -name .gitkeep -delete
-timeout 1500 xvfb-run -a mono "$Runner" Mirevik.Tests.dll | tee /tmp/mirevik-tests.log
+# A window manager (openbox) makes the program's window active, as Macro > Playback's SendKeys needs.
+timeout 1500 xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & mono "$0" Mirevik.Tests.dll' "$Runner" | tee /tmp/mirevik-tests.log
 status=${PIPESTATUS[0]}
 summary=$(grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' /tmp/mirevik-tests.log | tail -1)
 read -r total errors failed skipped < <(echo "$summary" | grep -oE '[0-9]+' | tr '\n' ' ')

@@ -174,4 +174,22 @@ Public Class MacroTests
                 Assert.True(Main.PlaybackToolStripMenuItem.Enabled)
             End Sub)
     End Sub
+
+    ' SendKeys types into the active window: tests/run.sh runs a window manager for it.
+    <Fact>
+    Public Sub PlaybackTypesTheRecordedKeysIntoTheEditor()
+        Run(Sub()
+                NewDocument("", 0, 0)
+                Main.StartRecordingToolStripMenuItem.PerformClick()
+                Dim Press = GetType(FormMain).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                For Each Key As Keys In {Keys.A, Keys.B, Keys.Return, Keys.Shift Or Keys.C, Keys.D}
+                    Press.Invoke(Main, New Object() {Message.Create(Main.Handle, &H100, New IntPtr(Key And Keys.KeyCode), IntPtr.Zero), Key})
+                Next
+                Main.StopRecordingToolStripMenuItem.PerformClick()
+                NewDocument("", 0, 0)
+                Main.Activate()
+                Main.PlaybackToolStripMenuItem.PerformClick()
+                Assert.True(WaitFor(Function() EditorText() = "ab" & vbCrLf & "Cd"), EditorText())
+            End Sub)
+    End Sub
 End Class
