@@ -175,7 +175,9 @@ Public Class MacroTests
             End Sub)
     End Sub
 
-    ' SendKeys types into the active window: tests/run.sh runs a window manager for it.
+    ' SendKeys types into the active window: tests/run.sh runs a window manager for it, and this
+    ' class runs first (Program.vb), before tests answer message boxes in code, after which Mono
+    ' no longer learns which window the window manager made active.
     <Fact>
     Public Sub PlaybackTypesTheRecordedKeysIntoTheEditor()
         Run(Sub()
@@ -188,6 +190,7 @@ Public Class MacroTests
                 Main.StopRecordingToolStripMenuItem.PerformClick()
                 NewDocument("", 0, 0)
                 Main.Activate()
+                Assert.True(WaitFor(Function() Form.ActiveForm Is Main))
                 Main.PlaybackToolStripMenuItem.PerformClick()
                 Assert.True(WaitFor(Function() EditorText() = "ab" & vbCrLf & "Cd"), EditorText())
             End Sub)

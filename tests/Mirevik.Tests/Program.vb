@@ -6,12 +6,12 @@ Imports Xunit.Abstractions
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 <Assembly: TestCollectionOrderer("Mirevik.Tests.ProgramEndLast", "Mirevik.Tests")>
 
-''' <summary>The test that ends the program runs after all the others.</summary>
+''' <summary>The macro tests run first, and the test that ends the program after all the others.</summary>
 Public Class ProgramEndLast
     Implements ITestCollectionOrderer
 
     Public Function OrderTestCollections(ByVal Collections As IEnumerable(Of ITestCollection)) As IEnumerable(Of ITestCollection) Implements ITestCollectionOrderer.OrderTestCollections
-        Return Collections.OrderBy(Function(c) c.DisplayName.EndsWith("ProgramEndTests"))
+        Return Collections.OrderBy(Function(c) If(c.DisplayName.EndsWith("MacroTests"), 0, If(c.DisplayName.EndsWith("ProgramEndTests"), 2, 1)))
     End Function
 End Class
 
