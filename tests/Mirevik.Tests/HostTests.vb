@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Threading
 Imports Mirevik
-Imports Mirevik.Constant
 
 ''' <summary>
 ''' The jobs that reach the hosts the code names, against their stand-ins: stubs/WebHost on the port

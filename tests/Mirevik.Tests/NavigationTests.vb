@@ -160,16 +160,21 @@ Public Class SessionTests
 End Class
 
 Public Class MacroTests
+    ' Macro > Start Recording in a fresh document, the keys pressed, then Stop Recording.
+    Private Sub Record(ByVal ParamArray Pressed() As Keys)
+        NewDocument("", 0, 0)
+        Main.StartRecordingToolStripMenuItem.PerformClick()
+        Dim Press = GetType(FormMain).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each Key As Keys In Pressed
+            Press.Invoke(Main, New Object() {Message.Create(Main.Handle, &H100, New IntPtr(Key And Keys.KeyCode), IntPtr.Zero), Key})
+        Next
+        Main.StopRecordingToolStripMenuItem.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub RecordingKeepsTheKeysPressed()
         Run(Sub()
-                NewDocument("", 0, 0)
-                Main.StartRecordingToolStripMenuItem.PerformClick()
-                Dim Press = GetType(FormMain).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                For Each Key As Keys In {Keys.A, Keys.Control Or Keys.S, Keys.Home}
-                    Press.Invoke(Main, New Object() {Message.Create(Main.Handle, &H100, New IntPtr(Key And Keys.KeyCode), IntPtr.Zero), Key})
-                Next
-                Main.StopRecordingToolStripMenuItem.PerformClick()
+                Record(Keys.A, Keys.Control Or Keys.S, Keys.Home)
                 Assert.Equal({"a", "CTRL+S", "HOME"}, Main.Macro.Items.Cast(Of String)().ToArray())
                 Assert.True(Main.PlaybackToolStripMenuItem.Enabled)
             End Sub)
@@ -181,13 +186,7 @@ Public Class MacroTests
     <Fact>
     Public Sub PlaybackTypesTheRecordedKeysIntoTheEditor()
         Run(Sub()
-                NewDocument("", 0, 0)
-                Main.StartRecordingToolStripMenuItem.PerformClick()
-                Dim Press = GetType(FormMain).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                For Each Key As Keys In {Keys.A, Keys.B, Keys.Return, Keys.Shift Or Keys.C, Keys.D}
-                    Press.Invoke(Main, New Object() {Message.Create(Main.Handle, &H100, New IntPtr(Key And Keys.KeyCode), IntPtr.Zero), Key})
-                Next
-                Main.StopRecordingToolStripMenuItem.PerformClick()
+                Record(Keys.A, Keys.B, Keys.Return, Keys.Shift Or Keys.C, Keys.D)
                 NewDocument("", 0, 0)
                 Main.Activate()
                 Assert.True(WaitFor(Function() Form.ActiveForm Is Main))
