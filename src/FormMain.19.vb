@@ -121,7 +121,7 @@ Partial Public Class FormMain
                                             ResetEditor()
                                         Else
                                             TabControl1.TabPages.Remove(TabControl1.TabPages(PGIndex))
-                                            TabControl1_MouseDown(sender, e)
+                                            TabControl1_MouseDown(Nothing, Nothing)
                                         End If
                                     End If
                                 Next

@@ -125,7 +125,7 @@ Partial Public Class FormMain
 
 
                     If Waya = True Then
-                        Dim filename As String = FilePath.Replace(LocalPath + Path.DirectorySeparatorChar, "")
+                        Dim filename As String = FilePath.Replace(LocalPath + "\", "").Replace(LocalPath + "/", "")
                         filename = "|" + filename.Replace("\", "/") + "|"
 
                         Dim request As WebRequest

@@ -5,7 +5,7 @@
 ' - http://files.example/admin/editor.php, the online file store of Open File Online and Save Online:
 '   Action=List answers the folder's file names one a line, Open the file's text, Save stores FileText
 '   under FileName, Delete removes the file. A folder is made by its first Save, with that request's
-'   FolderPassword; a request with another password is refused (403).
+'   FolderPassword; a request with another password is refused (403), one with no folder name gets 404.
 ' - any other request: the file DATA-FOLDER/host/path (such as vendor.example/editor/latest.txt), or 404.
 Imports System.Collections.Specialized
 Imports System.IO
@@ -47,6 +47,11 @@ Module WebHost
 
     ' Each folder of the store is a folder under Root; its password is kept beside it in FOLDER.password.
     Private Function Store(ByVal Fields As NameValueCollection, ByVal Root As String, ByVal Response As HttpListenerResponse) As String
+        ' A request with no folder name names no folder: the root, with the password files, is never served.
+        If String.IsNullOrEmpty(Fields("FolderName")) Then
+            Response.StatusCode = 404
+            Return ""
+        End If
         Dim Folder As String = Path.Combine(Root, Fields("FolderName"))
         Dim PasswordFile As String = Folder & ".password"
         If File.Exists(PasswordFile) Then

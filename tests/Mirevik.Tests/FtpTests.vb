@@ -164,9 +164,12 @@ Public Class FtpTests
     Public Sub AfterTheTreesDownloadAFileTheTreeListsAsOpenIsNotUploaded()
         Dim Data As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "mirevik-web-" & Guid.NewGuid().ToString("N"))).FullName
         Dim Pages As String = Directory.CreateDirectory(Path.Combine(Data, "tree.example", "include", "tree")).FullName
-        File.WriteAllText(Path.Combine(Pages, "index.php"), "<a href=""#page.php"">page.php</a>")
-        File.WriteAllText(Path.Combine(Pages, "upload.php"), "|page.php|")
+        File.WriteAllText(Path.Combine(Pages, "index.php"), "<a href=""#page.php"">page.php</a><a href=""#new/fresh.html"">fresh</a>")
+        File.WriteAllText(Path.Combine(Pages, "upload.php"), "|page.php|new/fresh.html|")
         File.WriteAllText(Path.Combine(Local, "page.php"), "open")
+        File.WriteAllText(Path.Combine(Directory.CreateDirectory(Path.Combine(Remote, "new")).FullName, "fresh.html"), "theirs")
+        ' The local site has the folder; Mono's My.Computer.Network.DownloadFile makes none.
+        Directory.CreateDirectory(Path.Combine(Local, "new"))
         Dim Web As Process = HostTests.StartWebHost(Data)
         Try
             Run(Sub()
@@ -175,12 +178,22 @@ Public Class FtpTests
                     Main.FileOpen(Path.Combine(Local, "page.php"))
                     ClickSite(Main.UploadToolStripMenuItem, "locked")
                     Assert.True(Said("File Open By Another One"))
+                    ' A file the Download panel opened, under LocalPath & "\new\fresh.html".
+                    Dim Links As ListBox = CType(Main.AxWebBrowser1.Controls(0), ListBox)
+                    Links.SelectedIndex = 1
+                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Links, New Object() {EventArgs.Empty})
+                    Assert.True(WaitFor(Function() EditorText() = "theirs"))
+                    FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "mine")
+                    Messages.Clear()
+                    ClickSite(Main.UploadToolStripMenuItem, "locked")
+                    Assert.True(Said("File Open By Another One"))
                     GetType(FormMain).GetField("Waya", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, False)
                 End Sub)
         Finally
             Web.Kill()
         End Try
         Assert.False(File.Exists(Path.Combine(Remote, "page.php")))
+        Assert.Equal("theirs", File.ReadAllText(Path.Combine(Remote, "new", "fresh.html")))
     End Sub
 
     <Fact>

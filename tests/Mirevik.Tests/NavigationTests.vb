@@ -89,15 +89,17 @@ Public Class NavigationTests
 
     <Fact>
     Public Sub AFileDeletedOnDiskIsKeptWithoutItsPathOnYesAndClosedOnNo()
-        Dim Kept As String = Path.Combine(TempFolder(), "kept.txt"), Closed As String = Path.Combine(TempFolder(), "closed.txt")
-        File.WriteAllText(Kept, "kept")
-        File.WriteAllText(Closed, "closed")
+        Dim Kept As String = Path.Combine(TempFolder(), "kept.txt"), Closed As String = Path.Combine(TempFolder(), "closed.txt"), Other As String = Path.Combine(TempFolder(), "other.txt")
+        For Each Name As String In {Kept, Closed, Other}
+            File.WriteAllText(Name, Path.GetFileName(Name))
+        Next
         Dim Tick As Reflection.MethodInfo = GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Run(Sub()
                 CloseAll()
                 Main.FileOpen(Kept)
                 Dim KeptTab As TabPage = Main.TabControl1.SelectedTab
                 Main.FileOpen(Closed)
+                Main.FileOpen(Other)
                 File.Delete(Kept)
                 Tick.Invoke(Main, New Object() {Nothing, EventArgs.Empty})
                 Assert.True(Said("kept.txt"" doesn't exist anymore"))
@@ -108,6 +110,11 @@ Public Class NavigationTests
                 Tick.Invoke(Main, New Object() {Nothing, EventArgs.Empty})
                 Answer = DialogResult.Yes
                 Assert.DoesNotContain(Closed, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
+                Assert.False(Said("[4]"))
+                ' The timer watches the other file again.
+                File.WriteAllText(Other, "changed")
+                File.SetLastWriteTime(Other, Now.AddMinutes(5))
+                Assert.True(WaitFor(Function() Said("modified by another program")))
                 CloseAll()
             End Sub)
     End Sub
