@@ -22,12 +22,18 @@ Public Class PanelTests
                     Assert.Equal(Folder, Form.FlatTabTarget.SelectedTab.Text)
                     Form.ComboBoxFileURL.Text = "http://127.0.0.1:8766/logo.txt"
                     Form.ButtonDownload.PerformClick()
-                    WaitFor(Function() Not Main.ToolStripStatusBar.Available)
+                    ' The download runs on its own thread; the file can be read once it has closed it.
+                    Assert.True(WaitFor(Function()
+                                            Try
+                                                Return File.ReadAllText(Path.Combine(Folder, "logo.txt")) = "served"
+                                            Catch ex As IOException
+                                                Return False
+                                            End Try
+                                        End Function))
                 End Sub)
         Finally
             Web.Kill()
         End Try
-        Assert.Equal("served", File.ReadAllText(Path.Combine(Folder, "logo.txt")))
     End Sub
 
     <Fact>
