@@ -69,7 +69,7 @@ Public Class TextToolTests
                 Assert.True(Main.ListClipboard.Visible)
                 FormMain.SendMessage(sci, SCI_SETSEL, 3, 3)
                 Main.ListClipboard.SelectedIndex = 0
-                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.ListClipboard, New Object() {EventArgs.Empty})
+                DoubleClick(Main.ListClipboard)
                 Assert.Equal("abcab", EditorText())
             End Sub)
     End Sub

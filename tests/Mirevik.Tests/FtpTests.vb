@@ -47,6 +47,11 @@ Public Class FtpTests
         Site.Hide()
     End Sub
 
+    ' The tree page's mode checks a web host before each upload; the other tests upload.
+    Private Sub EndTreeMode()
+        GetType(FormMain).GetField("Waya", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, False)
+    End Sub
+
     Private Sub ClickSite(ByVal Menu As ToolStripDropDownItem, ByVal Name As String)
         Menu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = Name).PerformClick()
     End Sub
@@ -149,10 +154,9 @@ Public Class FtpTests
                     Dim Links As ListBox = CType(Main.AxWebBrowser1.Controls(0), ListBox)
                     Assert.Equal("http://127.0.0.1:8765/include/tree/index.php?Nickname=" & Environment.MachineName & "#tree.php", Links.Items(0))
                     Links.SelectedIndex = 0
-                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Links, New Object() {EventArgs.Empty})
+                    DoubleClick(Links)
                     Assert.True(WaitFor(Function() EditorText() = "<?php tree(); ?>"))
-                    ' The tree page's mode checks a web host before each upload; the other tests upload.
-                    GetType(FormMain).GetField("Waya", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, False)
+                    EndTreeMode()
                 End Sub)
         Finally
             Web.Kill()
@@ -181,13 +185,13 @@ Public Class FtpTests
                     ' A file the Download panel opened, under LocalPath & "\new\fresh.html".
                     Dim Links As ListBox = CType(Main.AxWebBrowser1.Controls(0), ListBox)
                     Links.SelectedIndex = 1
-                    GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Links, New Object() {EventArgs.Empty})
+                    DoubleClick(Links)
                     Assert.True(WaitFor(Function() EditorText() = "theirs"))
                     FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "mine")
                     Messages.Clear()
                     ClickSite(Main.UploadToolStripMenuItem, "locked")
                     Assert.True(Said("File Open By Another One"))
-                    GetType(FormMain).GetField("Waya", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(Main, False)
+                    EndTreeMode()
                 End Sub)
         Finally
             Web.Kill()

@@ -99,7 +99,7 @@ Public Class FileJobTests
                 Main.DeleteFromDiskToolStripMenuItem.PerformClick()
                 Assert.True(Said("will be deleted from your disk"))
                 Assert.DoesNotContain(Deleted, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
-                GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                TickFileStamp()
                 Assert.False(Said("doesn't exist anymore"))
             End Sub)
         Assert.True(File.Exists(Kept))

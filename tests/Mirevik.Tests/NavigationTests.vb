@@ -47,7 +47,7 @@ Public Class NavigationTests
                 Dim Hits = Main.TreeViewFind.Nodes.Cast(Of TreeNode)().Last().Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)()).ToList()
                 Assert.Equal(2, Hits.Count)
                 Main.TreeViewFind.SelectedNode = Hits(0)
-                GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.TreeViewFind, New Object() {EventArgs.Empty})
+                DoubleClick(Main.TreeViewFind)
                 Assert.Equal("alpha", Main.GetSelText())
             End Sub)
     End Sub
@@ -80,7 +80,7 @@ Public Class NavigationTests
                 Main.FileOpen(FilePath)
                 File.WriteAllText(FilePath, "after")
                 File.SetLastWriteTime(FilePath, Now.AddMinutes(5))
-                GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                TickFileStamp()
                 Assert.True(Said("modified by another program"))
                 Assert.Equal("after", EditorText())
                 CloseAll()
@@ -93,7 +93,6 @@ Public Class NavigationTests
         For Each Name As String In {Kept, Closed, Other}
             File.WriteAllText(Name, Path.GetFileName(Name))
         Next
-        Dim Tick As Reflection.MethodInfo = GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Run(Sub()
                 CloseAll()
                 Main.FileOpen(Kept)
@@ -101,13 +100,13 @@ Public Class NavigationTests
                 Main.FileOpen(Closed)
                 Main.FileOpen(Other)
                 File.Delete(Kept)
-                Tick.Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                TickFileStamp()
                 Assert.True(Said("kept.txt"" doesn't exist anymore"))
                 Assert.Contains(KeptTab, Main.TabControl1.TabPages.Cast(Of TabPage)())
                 Assert.Equal("", KeptTab.ToolTipText)
                 File.Delete(Closed)
                 Answer = DialogResult.No
-                Tick.Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+                TickFileStamp()
                 Answer = DialogResult.Yes
                 Assert.DoesNotContain(Closed, Main.TabControl1.TabPages.Cast(Of TabPage)().Select(Function(p) p.ToolTipText))
                 Assert.False(Said("[4]"))

@@ -109,6 +109,16 @@ Public Module Program
         GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.TabControl1, New Object() {New MouseEventArgs(MouseButtons.Left, 1, Bounds.X + 2, Bounds.Y + 2, 0)})
     End Sub
 
+    ' A double click on Target, as the mouse gives it.
+    Public Sub DoubleClick(ByVal Target As Control)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, New Object() {EventArgs.Empty})
+    End Sub
+
+    ' One tick of the program's file-change timer.
+    Public Sub TickFileStamp()
+        GetType(FormMain).GetMethod("TimerFileStamp_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Nothing, EventArgs.Empty})
+    End Sub
+
     ' File > Close All, answering No to each save prompt: a test starts from one empty tab.
     Public Sub CloseAll()
         Answer = DialogResult.No
