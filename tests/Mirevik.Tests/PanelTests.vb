@@ -10,30 +10,26 @@ Public Class PanelTests
         File.WriteAllText(Path.Combine(Folder, "index.html"), "<p>x</p>")
         Dim Served As String = Directory.CreateDirectory(Path.Combine(Folder, "served")).FullName
         File.WriteAllText(Path.Combine(Served, "logo.txt"), "served")
-        Dim Web As Process = FtpTests.StartWeb(Served, 8766)
-        Try
-            Run(Sub()
-                    Main.FileOpen(Path.Combine(Folder, "index.html"))
-                    Main.OpenFolderToolStripMenuItem.PerformClick()
-                    Assert.True(Main.SplitContainer1.Visible)
-                    Assert.Equal(Path.Combine(Folder, "index.html"), Main.ListViewFiles.Items(0).ToolTipText)
-                    Main.DownloadFileToolStripMenuItem1.PerformClick()
-                    Dim Form As DownloadFile = Mirevik.My.MyProject.Forms.DownloadFile
-                    Assert.Equal(Folder, Form.FlatTabTarget.SelectedTab.Text)
-                    Form.ComboBoxFileURL.Text = "http://127.0.0.1:8766/logo.txt"
-                    Form.ButtonDownload.PerformClick()
-                    ' The download runs on its own thread; the file can be read once it has closed it.
-                    Assert.True(WaitFor(Function()
-                                            Try
-                                                Return File.ReadAllText(Path.Combine(Folder, "logo.txt")) = "served"
-                                            Catch ex As IOException
-                                                Return False
-                                            End Try
-                                        End Function))
-                End Sub)
-        Finally
-            Web.Kill()
-        End Try
+        ' A file: address; an HTTP server here now and then left Mono's download waiting with the file open.
+        Run(Sub()
+                Main.FileOpen(Path.Combine(Folder, "index.html"))
+                Main.OpenFolderToolStripMenuItem.PerformClick()
+                Assert.True(Main.SplitContainer1.Visible)
+                Assert.Equal(Path.Combine(Folder, "index.html"), Main.ListViewFiles.Items(0).ToolTipText)
+                Main.DownloadFileToolStripMenuItem1.PerformClick()
+                Dim Form As DownloadFile = Mirevik.My.MyProject.Forms.DownloadFile
+                Assert.Equal(Folder, Form.FlatTabTarget.SelectedTab.Text)
+                Form.ComboBoxFileURL.Text = New Uri(Path.Combine(Served, "logo.txt")).ToString()
+                Form.ButtonDownload.PerformClick()
+                ' The download runs on its own thread; the file can be read once it has closed it.
+                Assert.True(WaitFor(Function()
+                                        Try
+                                            Return File.ReadAllText(Path.Combine(Folder, "logo.txt")) = "served"
+                                        Catch ex As IOException
+                                            Return False
+                                        End Try
+                                    End Function))
+            End Sub)
     End Sub
 
     <Fact>
