@@ -10,6 +10,7 @@ Public Class FTPClient
     Dim DownloadFileName As String
     Dim UserName As String
     Dim Password As String
+    Dim ListingLock As New Object
 
     ''' <summary>
     ''' Looks up the user name and password of the saved entry whose name matches the selected tab,
@@ -38,6 +39,7 @@ Public Class FTPClient
         Control.CheckForIllegalCrossThreadCalls = False
         Dim index As Integer
         index = 0
+        SyncLock ListingLock
         Try
             Dim fileinfolist() As String
             Dim FtpWebRequestObject As FtpWebRequest
@@ -57,6 +59,8 @@ Public Class FTPClient
             StreamObject = FtpWebResponseObject.GetResponseStream()
             StreamReaderObject = New StreamReader(StreamObject)
             fileinfolist = Split(StreamReaderObject.ReadToEnd, vbCrLf)
+            StreamReaderObject.Close()
+            FtpWebResponseObject.Close()
             For Each itemInListLine As String In fileinfolist
                 ' Collapses runs of spaces so each column of a Unix-style listing becomes exactly
                 ' one field.
@@ -104,6 +108,7 @@ Public Class FTPClient
         Finally
             ThreadExist = False
         End Try
+        End SyncLock
     End Sub
 
 
@@ -119,6 +124,7 @@ Public Class FTPClient
         Dim startInfoLineArray() As String = Split(AppPath, "|")
         For Each itemInListLine As String In startInfoLineArray
             Dim startInfo() As String = Split(itemInListLine, "^")
+            If startInfo.Length < 2 Then Continue For
             ' Each registry entry has "^"-separated fields: tab name, host path, user name and
             ' password. The tab's ToolTipText holds the folder URL currently being browsed.
             TabControlFolder.TabPages.Add(startInfo(0))
@@ -129,7 +135,7 @@ Public Class FTPClient
             End If
             TabControlFolder.TabPages.Item(index).ToolTipText = FtpDir
         Next
-        Connect()
+        If TabControlFolder.SelectedTab IsNot Nothing Then Connect()
     End Sub
 
     Private Sub ListFiles_DoubleClick(sender As Object, e As System.EventArgs) Handles ListFiles.DoubleClick
@@ -148,7 +154,10 @@ Public Class FTPClient
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim tempString As String
-        tempString = TabControlFolder.SelectedTab.ToolTipText
+        tempString = TabControlFolder.SelectedTab.ToolTipText.TrimEnd("/"c)
+        If tempString.LastIndexOf("/") <= tempString.IndexOf("//") + 1 Then
+            Exit Sub
+        End If
         While Not tempString.Substring(tempString.Length - 1, 1) = "/"
             tempString = tempString.Substring(0, tempString.Length - 1)
         End While
@@ -179,6 +188,8 @@ Public Class FTPClient
         ' The file is read as UTF-8 text and saved as UTF-8 without a BOM.
         Dim StreamReaderObject As New StreamReader(StreamObject, Encoding.UTF8)
         FormMain.FileSaveEncoding(LocalFilePath, StreamReaderObject.ReadToEnd(), "UTF-8 without BOM")
+        StreamReaderObject.Close()
+        FtpWebResponseObject.Close()
         FormMain.FileOpen(LocalFilePath)
         FormMain.TextBoxFTPTempFileName.Text = DownloadFileName
         FormMain.TextBoxFTPHostNamePath.Text = TabControlFolder.SelectedTab.ToolTipText
