@@ -7,7 +7,7 @@ Partial Public Class FormMain
         Try
             Dim Ext As String
 
-            Dim UserName2 As String
+            Dim UserName2 As String = ""
             WM_NOTIFY = 0
             Dim ServerUserNameArray() As String = Split(UserName, ",")
             Dim UserNameItem As String
@@ -36,10 +36,9 @@ Partial Public Class FormMain
                         ftpRequest.UseBinary = True
                     End If
                     Dim MyFileContent As Byte() = System.IO.File.ReadAllBytes(ServerFilePath)
-                    Dim rs As IO.Stream = ftpRequest.GetRequestStream
-                    rs.Write(MyFileContent, 0, MyFileContent.Length)
-                    rs.Close()
-                    rs.Dispose()
+                    Using rs As IO.Stream = ftpRequest.GetRequestStream
+                        rs.Write(MyFileContent, 0, MyFileContent.Length)
+                    End Using
                     My.Computer.Audio.Play(AppPath & "\done.wav")
                 Catch ex As Exception
 
@@ -57,10 +56,9 @@ Partial Public Class FormMain
                             ftpRequest.UseBinary = True
                         End If
                         Dim MyFileContent As Byte() = System.IO.File.ReadAllBytes(ServerFilePath)
-                        Dim rs As IO.Stream = ftpRequest.GetRequestStream
-                        rs.Write(MyFileContent, 0, MyFileContent.Length)
-                        rs.Close()
-                        rs.Dispose()
+                        Using rs As IO.Stream = ftpRequest.GetRequestStream
+                            rs.Write(MyFileContent, 0, MyFileContent.Length)
+                        End Using
                         My.Computer.Audio.Play(AppPath & "\done.wav")
                     Catch ex2 As Exception
                         ' A user name lands here only when both the passive and the active upload
@@ -81,6 +79,7 @@ Partial Public Class FormMain
             ToolStripStatusBar.Visible = False
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ToolStripStatusBar.Visible = False
             ' Set in Finally so the value is restored even when the upload loop throws.
@@ -355,9 +354,9 @@ Partial Public Class FormMain
             Dim FileVariable As String
             For Each FileVariable In FavoritesArray
                 If IO.Directory.Exists(FileVariable) Then
-                    ' Folders that no longer exist are dropped. The duplicate test is a substring
-                    ' match on the joined list.
-                    If Not Favorites.Contains(FileVariable) Then
+                    ' Folders that no longer exist are dropped. The duplicate test matches whole
+                    ' entries in the joined list.
+                    If Not ("|" & Favorites & "|").Contains("|" & FileVariable & "|") Then
                         If Favorites = "" Then
                             Favorites = FileVariable
                         Else
