@@ -21,6 +21,7 @@ Partial Public Class FormMain
         Dim reader As New System.Xml.XmlTextReader(AppPath + "\theme\" + Theme)
         ' No external DTDs or entities are fetched while reading the theme.
         reader.XmlResolver = Nothing
+        Try
         While reader.Read()
             k += 1
             Dim type As System.Xml.XmlNodeType = reader.NodeType
@@ -50,7 +51,9 @@ Partial Public Class FormMain
                 End If
             End If
         End While
+        Finally
         reader.Close()
+        End Try
 
         ' The theme must define entry 258. Its fore and back values are copied onto style numbers
         ' 25 to 31.
@@ -223,9 +226,9 @@ Partial Public Class FormMain
             Dim dra As IO.FileInfo
             For Each dra In fi1
                 k += 1
-                ' Every ".s" in the name is removed, and Snippets appends one back. A name like
-                ' "a.sql.s" lists as "aql" and would not find its file again.
-                Dim t As String = dra.Name.Replace(".s", "")
+                ' The trailing ".s" is removed, and Snippets appends one back. A name like
+                ' "a.sql.s" lists as "a.sql".
+                Dim t As String = Path.GetFileNameWithoutExtension(dra.Name)
                 Dim rowItem As ToolStripItem = ToolStripDropDownSnippet.DropDownItems.Add(t, Nothing,
                New EventHandler(AddressOf Snippets))
             Next
@@ -282,9 +285,9 @@ Partial Public Class FormMain
             If System.IO.File.Exists(FileName) Then RecentFilesList = FileName
             For Each s1 As String In s
                 If System.IO.File.Exists(s1) Then
-                    ' An entry is skipped when its text already appears anywhere in the joined
-                    ' list. This is a case-sensitive substring test, not a whole-path comparison.
-                    If Not RecentFilesList.Contains(s1) Then
+                    ' An entry is skipped when it already appears as a whole path in the joined
+                    ' list. This is a case-sensitive comparison.
+                    If Array.IndexOf(Split(RecentFilesList, "|"), s1) < 0 Then
                         If RecentFilesList = "" Then
                             RecentFilesList = s1
                         Else
@@ -335,10 +338,9 @@ Partial Public Class FormMain
             Else
                 RecentFiles = FindWhatString
                 For Each s1 As String In s
-                    ' This is a case-sensitive substring test on the joined text. If the new term
-                    ' is "abc", an old entry "ab" is dropped. An old empty entry is always
-                    ' dropped.
-                    If Not RecentFiles.Contains(s1) Then
+                    ' This is a case-sensitive test against each whole term already in the list.
+                    ' An old empty entry is always dropped.
+                    If s1 <> "" AndAlso Array.IndexOf(Split(RecentFiles, "|"), s1) < 0 Then
                         i += 1
                         RecentFiles = RecentFiles + "|" + s1
                         ' Only old entries that get appended are counted, so the history holds at
@@ -381,7 +383,7 @@ Partial Public Class FormMain
                 Else
                     RecentFiles = ReplaceWithString
                     For Each s1 As String In s
-                        If Not RecentFiles.Contains(s1) Then
+                        If s1 <> "" AndAlso Array.IndexOf(Split(RecentFiles, "|"), s1) < 0 Then
                             i += 1
                             RecentFiles = RecentFiles + "|" + s1
                             If i = 19 Then Exit For
@@ -546,6 +548,7 @@ Partial Public Class FormMain
 
             For j = 1 To 999999999
                 Dim pos As Integer
+                Dim AtEnd As Boolean = False
 
                 ' OccurrencesNo is both the running count and the first-pass flag. A match is
                 ' marked at the top of the next pass, while its target range is still set. So the
@@ -576,11 +579,18 @@ Partial Public Class FormMain
                     End If
                 Else
                     Dim Temp As Integer = SendMessage(sci, 2193, 0, 0)
+                    ' After an empty match the next search starts one character later. An empty
+                    ' match at the end of the text is the last one.
+                    If Temp = SendMessage(sci, Constant.SCI_GETTARGETSTART, 0, 0) Then
+                        AtEnd = (SendMessage(sci, 2418, Temp, 0) = Temp)
+                        Temp = SendMessage(sci, 2418, Temp, 0)
+                    End If
                     SendMessage(sci, Constant.SCI_SETTARGETSTART, Temp, 0)
                     SendMessage(sci, Constant.SCI_SETTARGETEND, SearchToPos, 0)
                 End If
 
                 Start = SendMessageString(sci, SCI_SEARCHINTARGET, FindWhat.Length, FindWhat)
+                If AtEnd Then Start = -1
 
                 If Not Start = -1 Then
                     OccurrencesNo = OccurrencesNo + 1

@@ -163,6 +163,7 @@ Namespace SciLexer
                 ' ---- positions and lines
                 Case 2154 : Return LineCount()
                 Case 2166 : Return LineOf(ToChar(W))
+                Case 2418 : Return Bytes(Math.Min(ToChar(W) + 1, Doc.Text.Length)) ' POSITIONAFTER
                 Case 2167 ' POSITIONFROMLINE
                     If W < 0 Then SyncSelection() : Return Bytes(LineStart(LineOf(Math.Min(Doc.Anchor, Doc.Caret))))
                     If W > LineCount() Then Return -1
