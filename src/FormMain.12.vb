@@ -80,6 +80,7 @@ Partial Public Class FormMain
                     TreeViewFind.Nodes(RootFindNo).Nodes.Add(TabItem.Text)
                 End If
                 For x As Integer = 1 To 999999999
+                    Dim AtEnd As Boolean = False
                     ' The hit handled here was found by the previous pass and is still held in the
                     ' target. The first pass only searches because OccurrencesNo is 0.
                     If OccurrencesNo <> 0 Then
@@ -117,11 +118,18 @@ Partial Public Class FormMain
                         SendMessage(sci, SCI_SETTARGETEND, SearchToPos, 0)
                     Else
                         FindStartPos = SendMessage(sci, SCI_GETTARGETEND, 0, 0)
+                        ' After an empty match the next search starts one character later. An
+                        ' empty match at the end of the text is the last one.
+                        If FindStartPos = SendMessage(sci, SCI_GETTARGETSTART, 0, 0) Then
+                            AtEnd = (SendMessage(sci, 2418, FindStartPos, 0) = FindStartPos)
+                            FindStartPos = SendMessage(sci, 2418, FindStartPos, 0)
+                        End If
                         SendMessage(sci, SCI_SETTARGETSTART, CType(FindStartPos, Integer), 0)
                         SendMessage(sci, SCI_SETTARGETEND, SearchToPos, 0)
                     End If
 
                     FindReturn = SendMessageString(sci, SCI_SEARCHINTARGET, FindWhat.Length, FindWhat)
+                    If AtEnd Then FindReturn = -1
 
                     If FindReturn <> -1 Then
                         OccurrencesNo = OccurrencesNo + 1
@@ -291,7 +299,7 @@ Partial Public Class FormMain
             FontName = "Fixedsys"
         End If
 
-        Dim inputBytes As Byte() = Encoding.UTF8.GetBytes(FontName)
+        Dim inputBytes As Byte() = Encoding.UTF8.GetBytes(FontName & vbNullChar)
         SendEditor(SCI_STYLESETFONT, StyleNo, VarPtr(inputBytes))
 
         SendEditor(SCI_STYLESETSIZE, StyleNo, FontSize)
@@ -320,6 +328,7 @@ Partial Public Class FormMain
 
             SendMessage(sci, SCI_SETSEARCHFLAGS, FindFlags, 0)
 
+            Dim EmptyMatch As Boolean
             For x As Integer = 1 To 999999999
 
                 ' A nonzero OccurrencesNo means the previous pass left a match in the target, so
@@ -343,9 +352,9 @@ Partial Public Class FormMain
 
                 If OccurrencesNo = 0 Then
                     If InSelection Then 'Start new search as within selection
-                        ' The caret and the selection end are kept so the selection can be rebuilt
+                        ' The selection start and end are kept so the selection can be rebuilt
                         ' afterwards.
-                        SearchFromPos = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
+                        SearchFromPos = SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0)
                         SearchToPos = SendMessage(sci, SCI_GETSELECTIONEND, 0, 0)
                         SendMessage(sci, SCI_TARGETFROMSELECTION, 0, 0)
                     Else 'Start new search for all
@@ -356,6 +365,12 @@ Partial Public Class FormMain
                 Else
                     Dim FindStartPos As Integer
                     FindStartPos = SendMessage(sci, SCI_GETTARGETEND, 0, 0)
+                    ' After an empty match the next search starts one character after the inserted
+                    ' text. An empty match at the end of the text is the last one.
+                    If EmptyMatch Then
+                        If SendMessage(sci, 2418, FindStartPos, 0) = FindStartPos Then Exit For
+                        FindStartPos = SendMessage(sci, 2418, FindStartPos, 0)
+                    End If
                     SendMessage(sci, SCI_SETTARGETSTART, FindStartPos, 0)
                     ' The search stops once the next start lies past the limit.
                     If SearchToPos < FindStartPos Then
@@ -369,6 +384,7 @@ Partial Public Class FormMain
 
                 Dim FindReturn As Integer
                 FindReturn = SendMessageString(sci, SCI_SEARCHINTARGET, ReplaceWhat.Length, ReplaceWhat)
+                EmptyMatch = (FindReturn = SendMessage(sci, SCI_GETTARGETEND, 0, 0))
                 If FindReturn <> -1 Then
                     OccurrencesNo = OccurrencesNo + 1
                 Else
@@ -421,6 +437,7 @@ Partial Public Class FormMain
             ' is left alone.
             Dim ReplaceLength, TotalOccurrencesNo As Integer
             Dim FindReturn, BackupTab, FindFlags As Integer
+            Dim EmptyMatch As Boolean
 
 
             WM_NOTIFY = 0
@@ -482,6 +499,12 @@ ReplaceInDocument:
                     Else
                         Dim FindStartPos As Integer
                         FindStartPos = SendMessage(sci, SCI_GETTARGETEND, 0, 0)
+                        ' After an empty match the next search starts one character after the inserted
+                        ' text. An empty match at the end of the text is the last one.
+                        If EmptyMatch Then
+                            If SendMessage(sci, 2418, FindStartPos, 0) = FindStartPos Then Exit For
+                            FindStartPos = SendMessage(sci, 2418, FindStartPos, 0)
+                        End If
                         SendMessage(sci, SCI_SETTARGETSTART, FindStartPos, 0)
                         If SearchToPos < FindStartPos Then
                             SearchToPos = SearchToPos + ReplaceLength
@@ -493,6 +516,7 @@ ReplaceInDocument:
                     End If
 
                     FindReturn = SendMessageString(sci, SCI_SEARCHINTARGET, ReplaceWhat.Length, ReplaceWhat)
+                    EmptyMatch = (FindReturn = SendMessage(sci, SCI_GETTARGETEND, 0, 0))
                     If FindReturn <> -1 Then
                         OccurrencesNo = OccurrencesNo + 1
                         TotalOccurrencesNo = TotalOccurrencesNo + 1
@@ -529,6 +553,7 @@ ReplaceInDocument:
         Catch ex As Exception
             MsgBox(ex.Message.ToString() + " [17]")
         Finally
+            OccurrencesNo = 0
             WM_NOTIFY = 78
         End Try
 
