@@ -7,9 +7,7 @@ Partial Public Class FormMain
 
     Public Sub Border(ByVal CLS As Integer)
         Try
-            Dim penDark As New Pen(Color.FromArgb(160, 160, 160), 1)
-            Dim penLight As New Pen(Color.FromArgb(242, 242, 242), 1)
-            Dim penDark2 As New Pen(Color.FromArgb(160, 160, 160), 1)
+            Using penDark As New Pen(Color.FromArgb(160, 160, 160), 1), penLight As New Pen(Color.FromArgb(242, 242, 242), 1), penDark2 As New Pen(Color.FromArgb(160, 160, 160), 1)
             Dim f As Integer
 
             Dim X As Integer
@@ -88,21 +86,24 @@ Partial Public Class FormMain
 
             ' CreateGraphics draws straight onto the form, so these borders last only until the
             ' next repaint. CLS = 1 wipes the old lines first.
-            If CLS = 1 Then Me.CreateGraphics.Clear(Color.FromArgb(242, 242, 242))
+            Using g As Graphics = Me.CreateGraphics
+            If CLS = 1 Then g.Clear(Color.FromArgb(242, 242, 242))
             ' There are three nested rectangles, each 1 px further in and 2 px smaller. The
             ' innermost edge is at 7,82, so the editor at 8,83 sits just inside it.
-            Me.CreateGraphics.DrawRectangle(penDark, 5, 80, (Me.Width - 27) + FullScreenWidth, (Me.Height - 161) + FullScreenHeight)
-            Me.CreateGraphics.DrawRectangle(penLight, 6, 81, (Me.Width - 29) + FullScreenWidth, (Me.Height - 163) + FullScreenHeight)
-            Me.CreateGraphics.DrawRectangle(penDark2, 7, 82, (Me.Width - 31) + FullScreenWidth, (Me.Height - 165) + FullScreenHeight)
+            g.DrawRectangle(penDark, 5, 80, (Me.Width - 27) + FullScreenWidth, (Me.Height - 161) + FullScreenHeight)
+            g.DrawRectangle(penLight, 6, 81, (Me.Width - 29) + FullScreenWidth, (Me.Height - 163) + FullScreenHeight)
+            g.DrawRectangle(penDark2, 7, 82, (Me.Width - 31) + FullScreenWidth, (Me.Height - 165) + FullScreenHeight)
 
             TabControlView.Left = 3
             TabControlView.Top = Me.Height - 80
             If PanelMacro.Visible = True Then
                 ' This divider fills the 3 px gap between the side panel, which ends at 8 + f, and
                 ' the editor, which starts at f + 12.
-                Me.CreateGraphics.DrawRectangle(penDark, f + 9, 82, 2, (Me.Height - 165) + FullScreenHeight)
-                Me.CreateGraphics.DrawLine(penLight, f + 10, 81, f + 10, Me.Height - 63 + FullScreenHeight)
+                g.DrawRectangle(penDark, f + 9, 82, 2, (Me.Height - 165) + FullScreenHeight)
+                g.DrawLine(penLight, f + 10, 81, f + 10, Me.Height - 63 + FullScreenHeight)
             End If
+            End Using
+            End Using
         Catch ex As Exception
             ' Layout errors are shown to the user and not rethrown.
             MsgBox(ex.Message.ToString & " [25]")
