@@ -26,13 +26,13 @@ Partial Public Class FormMain
             End If
         End If
 
-        ' This must stay ahead of every SetStyle and style message below. If it ran after them, it
-        ' would reset what they set.
-        SendMessage(sci, 2050, 0, 0) ' clear all styles
         ' StyleNo indexes the theme arrays directly. Across this method the arrays must hold
         ' entries up to 261.
         StyleNo = 32
         SetStyle(StyleNo, BackArray(StyleNo), ForeArray(StyleNo), FontNameArray(StyleNo), FontSizeArray(StyleNo), BoldArray(StyleNo), ItalicArray(StyleNo), UnderlineArray(StyleNo))
+        ' This must follow style 32 and stay ahead of every other SetStyle and style message below.
+        ' If it ran after them, it would reset what they set.
+        SendMessage(sci, 2050, 0, 0) ' clear all styles
         SendMessage(sci, 2036, 4, 0) ' tab width
 
         StyleNo = 33
@@ -164,7 +164,7 @@ Partial Public Class FormMain
                 SendMessage(sci, SCI_STYLESETBACK, 16, RGB(255, 255, 255))
             Else
                 For StyleNo = 0 To 16
-                    SetStyle(StyleNo, BackArray(StyleNo), ForeArray(StyleNo), FontNameArray(StyleNo), FontSizeArray(StyleNo), BoldArray(0), ItalicArray(StyleNo), UnderlineArray(StyleNo))
+                    SetStyle(StyleNo, BackArray(StyleNo), ForeArray(StyleNo), FontNameArray(StyleNo), FontSizeArray(StyleNo), BoldArray(StyleNo), ItalicArray(StyleNo), UnderlineArray(StyleNo))
                 Next
             End If
         End If
@@ -215,7 +215,7 @@ Partial Public Class FormMain
                 SendMessage(sci, SCI_STYLESETBACK, 19, RGB(255, 255, 255))
             Else
                 For StyleNo = 0 To 19
-                    SetStyle(StyleNo, BackArray(StyleNo), ForeArray(StyleNo), FontNameArray(StyleNo), FontSizeArray(StyleNo), BoldArray(0), ItalicArray(StyleNo), UnderlineArray(StyleNo))
+                    SetStyle(StyleNo, BackArray(StyleNo), ForeArray(StyleNo), FontNameArray(StyleNo), FontSizeArray(StyleNo), BoldArray(StyleNo), ItalicArray(StyleNo), UnderlineArray(StyleNo))
                 Next
             End If
         End If
