@@ -369,7 +369,7 @@ Partial Public Class FormMain
                         If File.FullName.EndsWith("php.api") Or File.FullName.EndsWith("cliprz.api") Then
                             Dim Element As String() = Split(tok, "|")
                             'find php commands
-                            If PHPCommands.Contains(" " & Element(0) & " ") = False And PHPCommands.Contains("-") = False And PHPCommands.Contains(">") = False Then
+                            If PHPCommands.Contains(" " & Element(0) & " ") = False And Element(0).Contains("-") = False And Element(0).Contains(">") = False Then
                                 PHPCommands = PHPCommands & " " & Element(0)
                             End If
                         End If
@@ -407,10 +407,10 @@ Partial Public Class FormMain
                 Dim Element As String = ApiListBox(i)
                 Dim SpSplit As String() = Split(Element, "|")
                 If AutoCompleteApiList = "" Then
-                    AutoCompleteApiList = SpSplit(0)
+                    AutoCompleteApiList = Trim(SpSplit(0))
                 Else
                     'add only if not already in the list
-                    If AutoCompleteApiList.Contains("|" & Trim(SpSplit(0)) & "|") = False And AutoCompleteApiList.EndsWith("|" & Trim(SpSplit(0))) = False Then
+                    If AutoCompleteApiList.Contains("|" & Trim(SpSplit(0)) & "|") = False And AutoCompleteApiList.EndsWith("|" & Trim(SpSplit(0))) = False And AutoCompleteApiList.StartsWith(Trim(SpSplit(0)) & "|") = False And AutoCompleteApiList.Equals(Trim(SpSplit(0))) = False Then
                         AutoCompleteApiList = AutoCompleteApiList & "|" & Trim(SpSplit(0))
                     End If
                 End If
