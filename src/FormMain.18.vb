@@ -14,7 +14,7 @@ Partial Public Class FormMain
         Try
             ' Entries are kept as one "|"-separated string. A candidate is skipped when it
             ' already appears as a whole entry, either in the middle or at the end.
-            AutoCompleteCustomList = "jsmith"
+            AutoCompleteCustomList = ""
             Dim dstSort(1000) As String
 
             Dim bundary(20) As Integer
@@ -40,6 +40,8 @@ Partial Public Class FormMain
                     End If
                 End If
             Next
+            ' Each entry was added after a "|"; the one before the first entry is dropped.
+            AutoCompleteCustomList = Mid(AutoCompleteCustomList, 2)
 
         Catch myError As Exception
             MsgBox(myError.Message.ToString + " [56]")
