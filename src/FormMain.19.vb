@@ -512,6 +512,7 @@ Partial Public Class FormMain
 
         WM_NOTIFY = 0
         SendEditor(SCI_BEGINUNDOACTION, 0, 0)
+        Try
         SetFocus(sci)
         Dim Send As String
         Dim CurrentByte As String, SplitByte() As String
@@ -572,12 +573,14 @@ Partial Public Class FormMain
                     End If
                 End If
             End If
-            SendKeys.Send(Send)
+            SendKeys.SendWait(Send)
 
         Next
 
-        SendEditor(SCI_ENDUNDOACTION, 0, 0)
-        WM_NOTIFY = 78
+        Finally
+            SendEditor(SCI_ENDUNDOACTION, 0, 0)
+            WM_NOTIFY = 78
+        End Try
     End Sub
 
     Private Sub ContinueRecordingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ContinueRecordingToolStripMenuItem.Click
