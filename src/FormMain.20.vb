@@ -67,6 +67,7 @@ Partial Public Class FormMain
         If ClipboardText <> "" Then
             Clipboard.SetText(ClipboardText)
         End If
+        Constant.WM_NOTIFY = 78
     End Sub
 
     Private Sub DeleteBookmarkedLinesToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteBookmarkedLinesToolStripMenuItem1.Click
@@ -503,7 +504,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub TreeViewFind_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles TreeViewFind.DoubleClick
-        If TreeViewFind.SelectedNode.ToolTipText.Contains("|") Then
+        If TreeViewFind.SelectedNode IsNot Nothing AndAlso TreeViewFind.SelectedNode.ToolTipText.Contains("|") Then
             Dim SearchDetails() As String
             Dim Position As Integer
             SearchDetails = Strings.Split(TreeViewFind.SelectedNode.ToolTipText, "|")
@@ -563,12 +564,15 @@ Partial Public Class FormMain
             Dim myResponse As System.Net.WebResponse = myRequest.GetResponse()
             Dim sRead As IO.StreamReader = New IO.StreamReader(myResponse.GetResponseStream())
             Version = sRead.ReadToEnd
+            sRead.Close()
+            myResponse.Close()
 
             If Version <> About.LabelVersion.Text.Replace("E++ v", "") Then
                 Dim wr As System.Net.WebRequest = System.Net.WebRequest.Create(New System.Uri("http://www.vendor.example/editor/epp.exe"))
                 Dim Response As System.Net.WebResponse
                 Response = wr.GetResponse
                 TotalFileSize = Response.ContentLength
+                Response.Close()
                 UpdateEToolStripMenuItem.Enabled = False
                 UpdateForm.Visible = False
                 UpdateForm.Show(Me)
