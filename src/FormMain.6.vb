@@ -303,7 +303,7 @@ Partial Public Class FormMain
                         WM_NOTIFY = 0
                         TabControl1.SelectedTab.ImageIndex = 0
                         ToolStripButtonSave.Enabled = False
-                        MenuFileSave.Enabled = True
+                        MenuFileSave.Enabled = False
                         MenuControlSave.Enabled = False
                         SaveAllStatus()
                         Can()
