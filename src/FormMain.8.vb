@@ -172,9 +172,9 @@ Partial Public Class FormMain
                 End If
                 If FileEncoding = "" Then MsgBox("Can not get file format.")
                 FileSaveEncoding(SaveFileDialog1.FileName, FileString, FileEncoding)
-                ' RenameFile must differ from the chosen name, or the file just written is
-                ' deleted. An exception from the write skips this delete.
-                If Not RenameFile = "" Then
+                ' RenameFile is not deleted when it is the chosen name. An exception from the
+                ' write skips this delete.
+                If Not RenameFile = "" AndAlso Not RenameFile = SaveFileDialog1.FileName Then
                     RemoveStamp(RenameFile)
                     IO.File.Delete(RenameFile)
                 End If
@@ -304,9 +304,9 @@ Partial Public Class FormMain
             For i As Integer = 0 To SaveFileStamp.Items.Count - 1
                 'find the positions of the item
                 line = SaveFileStamp.Items.Item(i)
-                ' Matching is by substring: the first entry that contains FileName anywhere is the
-                ' one replaced, and an empty FileName matches the first entry.
-                res = line.IndexOf(FileName, 0, line.Length)
+                ' Matching is by the name field: the first entry whose name is FileName is the
+                ' one replaced.
+                res = If(line.StartsWith(FileName & "|"), 0, -1)
                 If res >= 0 Then
                     'item already exist,remove it from the list
                     SaveFileStamp.Items.RemoveAt(i)
@@ -329,8 +329,8 @@ Partial Public Class FormMain
             Dim Line As String
             For i As Integer = 0 To SaveFileStamp.Items.Count - 1
                 Line = SaveFileStamp.Items.Item(i)
-                ' Same substring match as SaveStamp; at most one entry is removed.
-                res = Line.IndexOf(FileName, 0, Line.Length)
+                ' Same name-field match as SaveStamp; at most one entry is removed.
+                res = If(Line.StartsWith(FileName & "|"), 0, -1)
                 If res >= 0 Then
                     SaveFileStamp.Items.RemoveAt(i)
                     Exit For
@@ -409,7 +409,7 @@ Partial Public Class FormMain
                 End If
                 Dim lineMarkerList As String = GetMarkerLines()
 
-                My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp\SavePos")
+                My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp\SavePos").Close()
                 ' Fields are stored in this order: PosTopLine, PosColumn, PosSelUIEnd,
                 ' PosFoldLine, PosSelUIStart, PosSelUIAnchor, PosCurrentLine, then the marker
                 ' list. Anything reading the value depends on this order.
