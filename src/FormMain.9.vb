@@ -17,7 +17,7 @@ Partial Public Class FormMain
                 If FTPInfo <> "" Then Sites = FTPInfo
                 For Each SiteLine As String In SitesArray
                     FTPAccountArray = Split(SiteLine, "^", , vbTextCompare)
-                    If Not Sites.Contains(FTPAccountArray(0)) Then
+                    If FTPAccountArray(0) <> "" And Not ("|" + Sites).Contains("|" + FTPAccountArray(0) + "^") Then
                         If Sites = "" Then
                             Sites = SiteLine
                         Else
@@ -42,6 +42,7 @@ Partial Public Class FormMain
                 End If
             Next
         End If
+        If Sites = "" And DeleteSiteName <> "" Then My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "FTP", "")
         If Sites <> "" Then
             My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "FTP", Sites)
@@ -136,6 +137,8 @@ Partial Public Class FormMain
                         response = request.GetResponse()
                         reader = New StreamReader(response.GetResponseStream())
                         Dim FileName1 As String = reader.ReadToEnd()
+                        reader.Close()
+                        response.Close()
                         If FileName1.Contains(filename) = True Then
                             MsgBox("File Open By Another One", MsgBoxStyle.Information, "Waya Message")
                             Exit Sub
@@ -181,9 +184,13 @@ Partial Public Class FormMain
             End If
             Dim bf As Byte() = File.ReadAllBytes(UploadFilePath)
             Dim RequestStream As Stream = request.GetRequestStream()
-            RequestStream.Write(bf, 0, bf.Length)
-            RequestStream.Close()
+            Try
+                RequestStream.Write(bf, 0, bf.Length)
+            Finally
+                RequestStream.Close()
+            End Try
             RequestStream.Dispose()
+            request.GetResponse().Close()
             My.Computer.Audio.Play(AppPath + "\done.wav")
             ToolStripStatusBar.Visible = 0
         Catch ex As Exception
@@ -220,6 +227,7 @@ Partial Public Class FormMain
     End Sub
     Sub BackgroundUploadAllSites()
         Dim Extension As String
+        Dim FailedSite As String = ""
         Try
             Constant.WM_NOTIFY = 0
             Dim Sites As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "FTP", Nothing)
@@ -276,10 +284,24 @@ Partial Public Class FormMain
                 End If
 
                 Dim bf As Byte() = File.ReadAllBytes(UploadFilePath)
-                Dim RequestStream As Stream = request.GetRequestStream()
-                RequestStream.Write(bf, 0, bf.Length)
-                RequestStream.Close()
-                RequestStream.Dispose()
+                Try
+                    Dim RequestStream As Stream = request.GetRequestStream()
+                    RequestStream.Write(bf, 0, bf.Length)
+                    RequestStream.Close()
+                    RequestStream.Dispose()
+                Catch ex As Exception
+                    ConnectionError = FTPStieName + ":" + ex.Message
+                    If ConnectionError.Contains(" PASV ") Then
+                        Try
+                            UploadCurrentSiteActive(Extension)
+                            My.Computer.Audio.Play(AppPath + "\done.wav")
+                        Catch ex2 As Exception
+                            FailedSite = FTPStieName
+                        End Try
+                    Else
+                        FailedSite = FTPStieName
+                    End If
+                End Try
                 ToolStripStatusBar.Visible = 0
             Next
         Catch ex As Exception
@@ -311,6 +333,11 @@ Partial Public Class FormMain
                 ConnectionShow = True
             End If
         Finally
+            ' The connection dialog retries the site it is titled with.
+            If FailedSite <> "" Then
+                FTPStieName = FailedSite
+                ConnectionShow = True
+            End If
             Constant.WM_NOTIFY = 78
         End Try
     End Sub
@@ -408,6 +435,23 @@ Partial Public Class FormMain
         ToolStripStatusBar.Visible = True
         Dim ftpThread As New System.Threading.Thread(AddressOf BackgroundServerUpload)
         ftpThread.Start()
+    End Sub
+
+    Private Sub UploadCurrentSiteActive(ByVal Extension As String)
+        Dim request As System.Net.FtpWebRequest = CType(WebRequest.Create(HostName + RemotePath + RemoteFilePath), FtpWebRequest)
+        request.Credentials = New NetworkCredential(UserName, Password)
+        request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
+        request.UsePassive = False
+        If "|.php|.html|.htm|.css|.js|.xml|".Contains("|" + Extension + "|") Then
+            request.UseBinary = False
+        Else
+            request.UseBinary = True
+        End If
+        Dim bf As Byte() = File.ReadAllBytes(UploadFilePath)
+        Dim RequestStream As Stream = request.GetRequestStream()
+        RequestStream.Write(bf, 0, bf.Length)
+        RequestStream.Close()
+        RequestStream.Dispose()
     End Sub
 
 End Class
