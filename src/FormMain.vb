@@ -294,7 +294,7 @@ Partial Public Class FormMain
     ''' context's clipping region returns CLR_INVALID (&amp;HFFFFFFFF). The declaration is Private,
     ''' so only code inside FormMain can call it.
     ''' </summary>
-    Private Declare Function GetPixel Lib "gdi32" (ByVal hdc As Long, ByVal x As Long, ByVal y As Long) As Long
+    Private Declare Function GetPixel Lib "gdi32" (ByVal hdc As IntPtr, ByVal x As Integer, ByVal y As Integer) As Integer
 
     ''' <summary>
     ''' Default Ansi marshalling resolves this entry point to LoadLibraryA, so the path must be
