@@ -13,22 +13,27 @@ Partial Class MyApplication
             My.Forms.FormMain.WindowState = FormWindowState.Maximized
 
             For Each Str In e.CommandLine
-                ' Lower-casing makes the extension test case-insensitive, so "Pack.EM" is
-                ' installed as a plug-in.
-                If Str.ToLower.EndsWith(".em") Then
-                    My.Forms.FormMain.InstallPlugin(Str)
-                Else
-                    My.Forms.FormMain.FileOpen(Str)
-                End If
+                Try
+                    ' Lower-casing makes the extension test case-insensitive, so "Pack.EM" is
+                    ' installed as a plug-in.
+                    If Str.ToLower.EndsWith(".em") Then
+                        My.Forms.FormMain.InstallPlugin(Str)
+                    Else
+                        My.Forms.FormMain.FileOpen(Str)
+                    End If
+                Catch ex As Exception
+                    MsgBox(ex.Message.ToString & " [42]")
+                End Try
             Next
 
             My.Forms.FormMain.EditorFocus()
             My.Forms.FormMain.Border(1)
-            My.Forms.FormMain.TopMost = False
 
         Catch ex As Exception
-            ' A failure skips the remaining arguments and the TopMost reset.
+            ' A failure here skips the remaining steps; TopMost is still reset below.
             MsgBox(ex.Message.ToString & " [42]")
+        Finally
+            My.Forms.FormMain.TopMost = False
         End Try
     End Sub
 End Class
