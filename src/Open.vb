@@ -12,10 +12,11 @@ Public Class Open
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim wc As New System.Net.WebClient()
+        Using wc As New System.Net.WebClient()
         wc.Headers.Add("Content-Type", "application/x-www-form-urlencoded")
         Dim Files As Byte() = System.Text.Encoding.UTF8.GetBytes("Action=Delete" & "&FolderName=" & Uri.EscapeDataString(FolderName.Text) & "&FolderPassword=" & Uri.EscapeDataString(FolderPassword.Text) & "&FileName=" & Uri.EscapeDataString(ListFiles.Text))
         Dim D = wc.UploadData("http://files.example/admin/editor.php", "POST", Files)
         ListFiles.Items.Remove(ListFiles.SelectedItem)
+        End Using
     End Sub
 End Class
