@@ -7,7 +7,7 @@ Option Compare Text
 Public Class Preferences
 
     Private Sub EnableAutoCompletion_CheckedChanged(sender As Object, e As EventArgs) Handles EnableAutoCompletion.CheckedChanged
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").Dispose()
         If EnableAutoCompletion.Checked = True Then
             ' Flags are stored as the strings "1" and "0", not as numbers.
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "AutoCompletion", "1")
@@ -17,6 +17,7 @@ Public Class Preferences
     End Sub
 
     Private Sub Preferences_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason <> CloseReason.UserClosing Then Return
         Me.Hide()
         FormMain.EditorFocus()
         ' Cancelling the close keeps this instance and its control states alive, so the window can
@@ -37,7 +38,7 @@ Public Class Preferences
     End Sub
 
     Private Sub EnableAutoRunDebug_CheckedChanged(sender As Object, e As EventArgs) Handles EnableAutoRunDebug.CheckedChanged
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").Dispose()
         If EnableAutoRunDebug.Checked = True Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "AutoRunDebug", "1")
         Else
@@ -46,7 +47,7 @@ Public Class Preferences
     End Sub
 
     Private Sub CheckBoxSpace_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxSpace.CheckedChanged
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").Dispose()
         If CheckBoxSpace.Checked = True Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "AutoCompletionSpace", "1")
         Else
