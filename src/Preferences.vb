@@ -8,7 +8,7 @@ Public Class Preferences
     Private Sub EnableAutoCompletion_CheckedChanged(sender As Object, e As EventArgs) Handles EnableAutoCompletion.CheckedChanged
         ' Makes sure the Software\epp key under the current user exists before the value is
         ' written.
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").Close()
         If EnableAutoCompletion.Checked = True Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "AutoCompletion", "1")
         Else
@@ -17,13 +17,16 @@ Public Class Preferences
     End Sub
 
     ''' <summary>
-    ''' Cancelling the close and hiding the form keeps this instance and its control states alive,
-    ''' so reopening it shows the same choices; focus goes back to the main form's editor.
+    ''' When the user closes the form, cancelling the close and hiding it keeps this instance and
+    ''' its control states alive, so reopening it shows the same choices; focus goes back to the
+    ''' main form's editor.
     ''' </summary>
     Private Sub Preferences_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        Me.Hide()
-        FormMain.EditorFocus()
-        e.Cancel = True
+        If e.CloseReason = CloseReason.UserClosing Then
+            Me.Hide()
+            FormMain.EditorFocus()
+            e.Cancel = True
+        End If
     End Sub
 
     Private Sub Preferences_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -43,7 +46,7 @@ Public Class Preferences
 
     Private Sub EnableAutoRunDebug_CheckedChanged(sender As Object, e As EventArgs) Handles EnableAutoRunDebug.CheckedChanged
         ' Same pattern as auto-completion: ensure the key exists, then store "1" or "0".
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").Close()
         If EnableAutoRunDebug.Checked = True Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "AutoRunDebug", "1")
         Else
@@ -52,7 +55,7 @@ Public Class Preferences
     End Sub
 
     Private Sub CheckBoxSpace_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxSpace.CheckedChanged
-        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp")
+        My.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").Close()
         If CheckBoxSpace.Checked = True Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\epp", "AutoCompletionSpace", "1")
         Else
@@ -67,12 +70,15 @@ Public Class Preferences
     Private Sub Startup_CheckedChanged(sender As Object, e As EventArgs) Handles Startup.CheckedChanged
         Try
             If Startup.Checked = True Then
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run",
-                    True).
-                    SetValue("EPP", "C:\Mirevik\E++\E++.exe")
+                Using runKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run",
+                    True)
+                    runKey.SetValue("EPP", Application.ExecutablePath)
+                End Using
             Else
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run",
-                            True).DeleteValue("EPP")
+                Using runKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run",
+                            True)
+                    runKey.DeleteValue("EPP")
+                End Using
             End If
 
 
