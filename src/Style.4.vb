@@ -61,6 +61,7 @@ Partial Public Class Style
         Dim installedFontCollection As New System.Drawing.Text.InstalledFontCollection
         ' Get the array of FontFamily objects.
         Dim fontArray As FontFamily() = FontFamily.Families
+        installedFontCollection.Dispose()
         ' If no families are returned, count is 0 and the loop below does not run, leaving
         ' Fixedsys as the only name in each list.
         Dim count As Integer = fontArray.Length
