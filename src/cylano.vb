@@ -7,10 +7,13 @@ Public Class cylano
     Dim DeleteFileName As String
     Dim ThreadExist As Boolean = False
     Dim DownloadFileName As String
+    Dim UploadFolder As String
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonConnect.Click
 
         ButtonConnect.Enabled = False
+        ToolStripButtonUpload.Enabled = False
+        ToolStripButtonDelete.Enabled = False
         ToolStripStatusBar.Visible = True
 
         ListInc.Items.Clear()
@@ -40,6 +43,8 @@ Public Class cylano
             Dim stream1 As System.IO.Stream = response1.GetResponseStream()
             Dim reader1 As New System.IO.StreamReader(stream1)
             Dim infos1() As String = Split(reader1.ReadToEnd, vbCrLf)
+            reader1.Close()
+            response1.Close()
 
             For Each info As String In infos1
                 If info.StartsWith(".") = False And info <> "" Then
@@ -56,6 +61,8 @@ Public Class cylano
             Dim stream2 As System.IO.Stream = response2.GetResponseStream()
             Dim reader2 As New System.IO.StreamReader(stream2)
             Dim infos2() As String = Split(reader2.ReadToEnd, vbCrLf)
+            reader2.Close()
+            response2.Close()
 
             For Each info As String In infos2
                 If info.StartsWith(".") = False And info <> "" Then
@@ -72,6 +79,8 @@ Public Class cylano
             Dim stream3 As System.IO.Stream = response3.GetResponseStream()
             Dim reader3 As New System.IO.StreamReader(stream3)
             Dim infos3() As String = Split(reader3.ReadToEnd, vbCrLf)
+            reader3.Close()
+            response3.Close()
 
             For Each info As String In infos3
                 If info.StartsWith(".") = False And info <> "" Then
@@ -88,6 +97,8 @@ Public Class cylano
             Dim stream4 As System.IO.Stream = response4.GetResponseStream()
             Dim reader4 As New System.IO.StreamReader(stream4)
             Dim infos4() As String = Split(reader4.ReadToEnd, vbCrLf)
+            reader4.Close()
+            response4.Close()
 
             For Each info As String In infos4
                 If info.StartsWith(".") = False And info <> "" Then
@@ -106,10 +117,8 @@ Public Class cylano
             ToolStripStatusBar.Visible = False
 
             ButtonConnect.Enabled = True
-            ToolStripButtonUpload.Enabled = True
-            ToolStripButtonDelete.Enabled = True
 
-            MsgBox("Connection Error.")
+            MsgBox("Connection Error." & vbCrLf & ex.Message)
 
         Finally
             ThreadExist = False
@@ -184,6 +193,8 @@ Public Class cylano
         End If
 
         If Trim(UploadFileName) <> "" Then
+            ButtonConnect.Enabled = False
+            UploadFolder = TabControlFolder.SelectedTab.Text
             ToolStripStatusBar.Visible = True
             Dim DoLoadThreadUpload As New Threading.Thread(AddressOf BackgroundUpload)
             DoLoadThreadUpload.Start()
@@ -202,16 +213,19 @@ Public Class cylano
             ThreadExist = True
 
             'Upload Inc folder
-            If TabControlFolder.SelectedTab.Text = "Inc Folder" Then
+            If UploadFolder = "Inc Folder" Then
 
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://cylano.net/" & FileInfoName)
                 request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
                 request.Credentials = New System.Net.NetworkCredential("inc@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                 Dim stuff1 As Byte() = System.IO.File.ReadAllBytes(UploadFileName)
                 Dim thing As System.IO.Stream = request.GetRequestStream()
-                thing.Write(stuff1, 0, stuff1.Length)
-                thing.Close()
-                thing.Dispose()
+                Try
+                    thing.Write(stuff1, 0, stuff1.Length)
+                Finally
+                    thing.Close()
+                    thing.Dispose()
+                End Try
 
                 If ListInc.Items.Contains(FileInfoName) = False Then
                     Me.ListInc.Items.Add(FileInfoName)
@@ -220,16 +234,19 @@ Public Class cylano
             End If
 
             'Upload Images folder
-            If TabControlFolder.SelectedTab.Text = "Images Folder" Then
+            If UploadFolder = "Images Folder" Then
 
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://cylano.net/" & FileInfoName)
                 request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
                 request.Credentials = New System.Net.NetworkCredential("images@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                 Dim stuff1 As Byte() = System.IO.File.ReadAllBytes(UploadFileName)
                 Dim thing As System.IO.Stream = request.GetRequestStream()
-                thing.Write(stuff1, 0, stuff1.Length)
-                thing.Close()
-                thing.Dispose()
+                Try
+                    thing.Write(stuff1, 0, stuff1.Length)
+                Finally
+                    thing.Close()
+                    thing.Dispose()
+                End Try
 
                 If ListImages.Items.Contains(FileInfoName) = False Then
                     Me.ListImages.Items.Add(FileInfoName)
@@ -238,16 +255,19 @@ Public Class cylano
             End If
 
             'Upload MP3 folder
-            If TabControlFolder.SelectedTab.Text = "MP3 Folder" Then
+            If UploadFolder = "MP3 Folder" Then
 
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://cylano.net/" & FileInfoName)
                 request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
                 request.Credentials = New System.Net.NetworkCredential("mp3@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                 Dim stuff1 As Byte() = System.IO.File.ReadAllBytes(UploadFileName)
                 Dim thing As System.IO.Stream = request.GetRequestStream()
-                thing.Write(stuff1, 0, stuff1.Length)
-                thing.Close()
-                thing.Dispose()
+                Try
+                    thing.Write(stuff1, 0, stuff1.Length)
+                Finally
+                    thing.Close()
+                    thing.Dispose()
+                End Try
 
                 If ListMP3.Items.Contains(FileInfoName) = False Then
                     Me.ListMP3.Items.Add(FileInfoName)
@@ -256,16 +276,19 @@ Public Class cylano
             End If
 
             'Upload Videos folder
-            If TabControlFolder.SelectedTab.Text = "Videos Folder" Then
+            If UploadFolder = "Videos Folder" Then
 
                 Dim request As System.Net.FtpWebRequest = System.Net.WebRequest.Create("ftp://cylano.net/" & FileInfoName)
                 request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
                 request.Credentials = New System.Net.NetworkCredential("videos@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                 Dim stuff1 As Byte() = System.IO.File.ReadAllBytes(UploadFileName)
                 Dim thing As System.IO.Stream = request.GetRequestStream()
-                thing.Write(stuff1, 0, stuff1.Length)
-                thing.Close()
-                thing.Dispose()
+                Try
+                    thing.Write(stuff1, 0, stuff1.Length)
+                Finally
+                    thing.Close()
+                    thing.Dispose()
+                End Try
 
                 If ListVideos.Items.Contains(FileInfoName) = False Then
                     Me.ListVideos.Items.Add(FileInfoName)
@@ -279,6 +302,7 @@ Public Class cylano
         Finally
             ToolStripButtonUpload.Enabled = True
             ToolStripButtonDelete.Enabled = True
+            ButtonConnect.Enabled = True
             ToolStripStatusBar.Visible = False
             ThreadExist = False
         End Try
@@ -302,6 +326,7 @@ Public Class cylano
                     request1.Credentials = New System.Net.NetworkCredential("inc@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                     request1.Method = System.Net.WebRequestMethods.Ftp.DeleteFile
                     response1 = request1.GetResponse
+                    response1.Close()
                     ListInc.Items.Remove(ListInc.SelectedItem)
                 End If
 
@@ -321,6 +346,7 @@ Public Class cylano
                     request2.Credentials = New System.Net.NetworkCredential("images@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                     request2.Method = System.Net.WebRequestMethods.Ftp.DeleteFile
                     response2 = request2.GetResponse
+                    response2.Close()
                     ListImages.Items.Remove(ListImages.SelectedItem)
                 End If
 
@@ -340,6 +366,7 @@ Public Class cylano
                     request3.Credentials = New System.Net.NetworkCredential("mp3@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                     request3.Method = System.Net.WebRequestMethods.Ftp.DeleteFile
                     response3 = request3.GetResponse
+                    response3.Close()
                     ListMP3.Items.Remove(ListMP3.SelectedItem)
                 End If
 
@@ -359,6 +386,7 @@ Public Class cylano
                     request4.Credentials = New System.Net.NetworkCredential("videos@" & Trim(UserName.Text) & ".cylano.net", Password.Text)
                     request4.Method = System.Net.WebRequestMethods.Ftp.DeleteFile
                     response4 = request4.GetResponse
+                    response4.Close()
                     ListVideos.Items.Remove(ListVideos.SelectedItem)
                 End If
 
@@ -393,6 +421,7 @@ Public Class cylano
 
     Private Sub ToolStripButtonEdit_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonEdit.Click
 
+        Try
 
         If TabControlFolder.SelectedTab.Text = "Inc Folder" Then
 
@@ -409,7 +438,12 @@ Public Class cylano
             Dim response1 As System.Net.FtpWebResponse = request1.GetResponse
             Dim responseStream1 As System.IO.Stream = response1.GetResponseStream
             Dim reader1 As New System.IO.StreamReader(responseStream1, System.Text.Encoding.UTF8)
-            FormMain.FileSaveEncoding(tempPath1, reader1.ReadToEnd, "UTF-8 without BOM")
+            Try
+                FormMain.FileSaveEncoding(tempPath1, reader1.ReadToEnd, "UTF-8 without BOM")
+            Finally
+                reader1.Close()
+                response1.Close()
+            End Try
             FormMain.FileOpen(tempPath1)
             FormMain.TextBoxFTPTempFileName.Text = DownloadFileName
             FormMain.TextBoxFTPHostNamePath.Text = "ftp://cylano.net"
@@ -433,7 +467,12 @@ Public Class cylano
             Dim response5 As System.Net.FtpWebResponse = request5.GetResponse
             Dim responseStream5 As System.IO.Stream = response5.GetResponseStream
             Dim reader5 As New System.IO.StreamReader(responseStream5, System.Text.Encoding.UTF8)
-            FormMain.FileSaveEncoding(tempPath5, reader5.ReadToEnd, "UTF-8 without BOM")
+            Try
+                FormMain.FileSaveEncoding(tempPath5, reader5.ReadToEnd, "UTF-8 without BOM")
+            Finally
+                reader5.Close()
+                response5.Close()
+            End Try
             FormMain.FileOpen(tempPath5)
             FormMain.TextBoxFTPTempFileName.Text = DownloadFileName
             FormMain.TextBoxFTPHostNamePath.Text = "ftp://cylano.net"
@@ -453,6 +492,10 @@ Public Class cylano
         FormMain.TreeViewDebug.Visible = False
         FormMain.PanelFTPEditFile.Visible = True
         FormMain.Border(0)
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
