@@ -30,6 +30,25 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub RenameOntoItsOwnNameKeepsTheFile()
+        Dim FilePath As String = Path.Combine(Path.GetTempPath(), "mirevik-rename.php")
+        File.WriteAllText(FilePath, "kept")
+        Try
+            Run(Sub()
+                    Main.FileOpen(FilePath)
+                    ' The test's user would answer the overwrite prompt with OK.
+                    Main.SaveFileDialog1.OverwritePrompt = False
+                    ChosenFile = FilePath
+                    Main.RenameToolStripMenuItem1.PerformClick()
+                End Sub)
+        Finally
+            ChosenFile = ""
+            Main.SaveFileDialog1.OverwritePrompt = True
+        End Try
+        Assert.Equal("kept", File.ReadAllText(FilePath))
+    End Sub
+
+    <Fact>
     Public Sub UndoAndRedoWalkTheEdits()
         Run(Sub()
                 NewDocument("abc", 3, 3)
@@ -68,6 +87,15 @@ Public Class SearchAndBookmarkTests
                 Find.ReplaceReplaceAll.PerformClick()
                 Assert.Equal("1 two 1", EditorText())
                 Assert.True(Said("2 Occurrences were replaced"))
+                ' A regular expression that matches empty text, here each line's end, is
+                ' replaced once in each place.
+                NewDocument("a" & vbCrLf & "b")
+                Find.ReplaceWhat.Text = "$"
+                Find.ReplaceWith.Text = ";"
+                Find.ReplaceUseRegularExpressions.Checked = True
+                Find.ReplaceReplaceAll.PerformClick()
+                Find.ReplaceUseRegularExpressions.Checked = False
+                Assert.Equal("a;" & vbCrLf & "b;", EditorText())
                 Find.Hide()
             End Sub)
     End Sub
@@ -184,6 +212,12 @@ Public Class MoreSearchTests
                 Main.InverseBookmarkToolStripMenuItem.PerformClick()
                 Main.DeleteUnmarkedLinesToolStripMenuItem.PerformClick()
                 Assert.Equal("y" & vbCrLf, EditorText())
+                ' A regular expression that also matches empty text counts each place once.
+                Find = OpenFind("y*")
+                Find.FindUseRegularExpressions.Checked = True
+                Find.FindAll.PerformClick()
+                Find.Hide()
+                Assert.True(Said("3 Match(es) Occurrence(s)"))
             End Sub)
     End Sub
 

@@ -99,8 +99,15 @@ Public Class FtpTests
                 ClickSite(Main.UploadAllToolStripMenuItem, "sitea")
                 Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "x.php")) And File.Exists(Path.Combine(Remote, "y.php"))))
                 File.Delete(Path.Combine(Remote, "y.php"))
+                ' The first site in the list fails; the others still get the file, and the
+                ' connection dialog offers the failed one.
+                SaveSite("stopped", "127.0.0.1:2199")
                 ClickSite(Main.UploadToolStripMenuItem, "All Sites")
                 Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "y.php")) And File.Exists(Path.Combine(Remote, "b", "y.php"))))
+                Dim Dialog As Connection = Mirevik.My.MyProject.Forms.Connection
+                Assert.True(WaitFor(Function() Dialog.Visible))
+                Assert.Equal("stopped", Dialog.Text)
+                Dialog.Hide()
             End Sub)
     End Sub
 
@@ -119,6 +126,8 @@ Public Class FtpTests
                 Form.RemotePath.Text = ""
                 Form.ButtonUpload.PerformClick()
                 Assert.True(WaitFor(Function() File.Exists(Path.Combine(Remote, "server.php"))))
+                ' No account failed, so the stored list of failed accounts is emptied.
+                Assert.True(WaitFor(Function() CStr(Mirevik.My.MyProject.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "ServerUserNames", Nothing)) = ""))
             End Sub)
     End Sub
 
@@ -126,6 +135,11 @@ Public Class FtpTests
     Public Sub FTPClientOpensARemoteFileAndSaveChangesPutsItBack()
         File.WriteAllText(Path.Combine(Remote, "remote.html"), "<p>old</p>")
         Run(Sub()
+                ' With no saved site, as at the first start, the client opens with no tab.
+                Mirevik.My.MyProject.Computer.Registry.CurrentUser.CreateSubKey("Software\epp").DeleteValue("FTP", False)
+                Main.FTPClientToolStripMenuItem.PerformClick()
+                Assert.Equal(0, Mirevik.My.MyProject.Forms.FTPClient.TabControlFolder.TabCount)
+                Mirevik.My.MyProject.Forms.FTPClient.Close()
                 SaveSite("client", "127.0.0.1:2121")
                 Main.FTPClientToolStripMenuItem.PerformClick()
                 Dim Client As FTPClient = Mirevik.My.MyProject.Forms.FTPClient

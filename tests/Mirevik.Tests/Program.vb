@@ -46,10 +46,10 @@ Public Module Program
                 Open.Controls.OfType(Of TextBox)().First().Text = InputText
                 Open.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK").PerformClick()
             ElseIf Open.GetType().Name.EndsWith("DialogForm") And ChosenFile <> "" Then
-                ' A file dialog: the test's user types ChosenFile's path and opens it.
+                ' A file dialog: the test's user types ChosenFile's path and opens or saves it.
                 Dim Controls As IEnumerable(Of Control) = Open.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)().Concat({c}))
                 Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ChosenFile
-                Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                Controls.OfType(Of Button)().First(Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))).PerformClick()
             ElseIf Open.GetType().Name.EndsWith("DialogForm") Then
                 ' A file or colour dialog: the test's user cancels it.
                 Open.Close()
