@@ -665,7 +665,7 @@ Partial Public Class FormMain
         FileOpen("")
     End Sub
 
-    Private Sub SitmireVikrToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SitmireVikrToolStripMenuItem.Click
+    Private Sub SiteManagerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SiteManagerToolStripMenuItem.Click
         Ftp.Visible = False
         Ftp.Show(Me)
     End Sub

@@ -38,7 +38,7 @@ Partial Class FormMain
     Friend WithEvents UploadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents FTPToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SitmireVikrToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SiteManagerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileUploadMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton12 As System.Windows.Forms.ToolStripButton

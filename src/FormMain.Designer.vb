@@ -244,7 +244,7 @@ Partial Class FormMain
         Me.OpenWebPageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripSeparator()
         Me.FTPToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SitmireVikrToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SiteManagerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UploadToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FileUploadMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripSeparator()
@@ -1760,14 +1760,14 @@ Partial Class FormMain
         '
         'FTPToolStripMenuItem1
         '
-        Me.FTPToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SitmireVikrToolStripMenuItem, Me.UploadToolStripMenuItem1})
+        Me.FTPToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SiteManagerToolStripMenuItem, Me.UploadToolStripMenuItem1})
         Me.FTPToolStripMenuItem1.Name = "FTPToolStripMenuItem1"
         resources.ApplyResources(Me.FTPToolStripMenuItem1, "FTPToolStripMenuItem1")
         '
-        'SitmireVikrToolStripMenuItem
+        'SiteManagerToolStripMenuItem
         '
-        Me.SitmireVikrToolStripMenuItem.Name = "SitmireVikrToolStripMenuItem"
-        resources.ApplyResources(Me.SitmireVikrToolStripMenuItem, "SitmireVikrToolStripMenuItem")
+        Me.SiteManagerToolStripMenuItem.Name = "SiteManagerToolStripMenuItem"
+        resources.ApplyResources(Me.SiteManagerToolStripMenuItem, "SiteManagerToolStripMenuItem")
         '
         'UploadToolStripMenuItem1
         '

@@ -34,7 +34,7 @@ Public Class FtpTests
 
     ' Saves a site through the site manager, as a user does.
     Private Sub SaveSite(ByVal Name As String, ByVal Host As String, Optional ByVal Url As String = "", Optional ByVal RemotePath As String = "")
-        Main.SitmireVikrToolStripMenuItem.PerformClick()
+        Main.SiteManagerToolStripMenuItem.PerformClick()
         Dim Site As Ftp = Mirevik.My.MyProject.Forms.Ftp
         Site.SiteName.Text = Name
         Site.HostName.Text = Host

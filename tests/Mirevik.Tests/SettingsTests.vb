@@ -120,7 +120,7 @@ Public Class SettingsTests
                 Dim Forms = Mirevik.My.MyProject.Forms
                 Dim Places As New Dictionary(Of ToolStripItem, Func(Of Form)) From {
                     {Main.HTMLSpecialCharactersToolStripMenuItem, Function() Forms.Character}, {Main.FindToolStripMenuItem, Function() Forms.Find},
-                    {Main.SitmireVikrToolStripMenuItem, Function() Forms.Ftp}, {Main.AboutMirevikToolStripMenuItem, Function() Forms.About},
+                    {Main.SiteManagerToolStripMenuItem, Function() Forms.Ftp}, {Main.AboutMirevikToolStripMenuItem, Function() Forms.About},
                     {Main.ToolStripButtonServer, Function() Forms.Server}, {Main.DeleteAllTextToolStripMenuItem, Function() Forms.DeleteForm},
                     {Main.StripSpecifyTagToolStripMenuItem, Function() Forms.DialogTag}, {Main.SaveOnlineToolStripMenuItem, Function() Forms.Save},
                     {Main.OpenFileOnlineToolStripMenuItem, Function() Forms.Open}, {Main.ConnectToCylanonetToolStripMenuItem, Function() Forms.cylano},
