@@ -91,7 +91,7 @@ Partial Public Class FormMain
     Public Sub Download(ByVal SiteName As String)
         'This sub will try to connect a ftp account and then display the files.
 
-        FTPStieName = SiteName
+        FTPSiteName = SiteName
         ' FTP accounts are stored as "|"-separated entries with "^"-separated fields: name, host,
         ' user, password, local path, remote path and site URL. If the value is missing, Split
         ' returns one empty entry.
@@ -315,7 +315,7 @@ Partial Public Class FormMain
                 End If
             Next
 
-            FTPStieName = sender.ToString
+            FTPSiteName = sender.ToString
 
             UploadMultiFiles = ""
             For L As Integer = 0 To ListViewFiles.SelectedItems.Count - 1

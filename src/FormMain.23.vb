@@ -490,7 +490,7 @@ Partial Public Class FormMain
         RemoteFilePath = TextBoxFTPTempFileName.Text
         UserName = TextBoxFTPUserName.Text
         Password = TextBoxFTPPassword.Text
-        FTPStieName = TextBoxFTPHostNamePath.Text
+        FTPSiteName = TextBoxFTPHostNamePath.Text
         ToolStripStatusBar.Visible = True
         Dim ftpThread As New System.Threading.Thread(AddressOf BackgroundUpload)
         ftpThread.Start()
@@ -501,7 +501,7 @@ Partial Public Class FormMain
         If Not ConnectionShow Then Return
         ConnectionShow = False
         ToolStripStatusBar.Visible = False
-        Connection.Text = FTPStieName
+        Connection.Text = FTPSiteName
         Connection.ToolStripStatus.Text = ConnectionError
         Connection.Visible = False
         Connection.Show(Me)

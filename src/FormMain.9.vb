@@ -93,7 +93,7 @@ Partial Public Class FormMain
 
     Sub Upload(ByVal SiteName As String, ByVal FilePath As String)
         FileSave()
-        FTPStieName = SiteName
+        FTPSiteName = SiteName
         Try
             Constant.WM_NOTIFY = 0
             Dim Sites As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\epp", "FTP", Nothing)
@@ -234,7 +234,7 @@ Partial Public Class FormMain
             Dim SitesArray() As String = Split(Sites, "|", , vbTextCompare)
             For Each SiteLine As String In SitesArray
                 FTPAccountArray = Split(SiteLine, "^", , vbTextCompare)
-                FTPStieName = FTPAccountArray(0)
+                FTPSiteName = FTPAccountArray(0)
                 HostName = Trim(FTPAccountArray(1))
                 UserName = Trim(FTPAccountArray(2))
                 Password = Trim(FTPAccountArray(3))
@@ -271,7 +271,7 @@ Partial Public Class FormMain
                 ToolStripStatusBar.Visible = True
                 Constant.FTPAction = "Upload"
                 Dim UploadFile As New System.IO.FileInfo(UploadFilePath)
-                ToolStripStatusBar.Text = FTPStieName + ": Uploading " + UploadFile.Name
+                ToolStripStatusBar.Text = FTPSiteName + ": Uploading " + UploadFile.Name
                 Extension = UploadFile.Extension
                 Dim request As System.Net.FtpWebRequest = CType(WebRequest.Create(HostName + RemotePath + RemoteFilePath), FtpWebRequest)
                 request.Credentials = New NetworkCredential(UserName, Password)
@@ -290,22 +290,22 @@ Partial Public Class FormMain
                     RequestStream.Close()
                     RequestStream.Dispose()
                 Catch ex As Exception
-                    ConnectionError = FTPStieName + ":" + ex.Message
+                    ConnectionError = FTPSiteName + ":" + ex.Message
                     If ConnectionError.Contains(" PASV ") Then
                         Try
                             UploadCurrentSiteActive(Extension)
                             My.Computer.Audio.Play(AppPath + "\done.wav")
                         Catch ex2 As Exception
-                            FailedSite = FTPStieName
+                            FailedSite = FTPSiteName
                         End Try
                     Else
-                        FailedSite = FTPStieName
+                        FailedSite = FTPSiteName
                     End If
                 End Try
                 ToolStripStatusBar.Visible = 0
             Next
         Catch ex As Exception
-            ConnectionError = FTPStieName + ":" + ex.Message
+            ConnectionError = FTPSiteName + ":" + ex.Message
             If ConnectionError.Contains(" PASV ") Then
                 Try
                     Dim request As System.Net.FtpWebRequest = CType(WebRequest.Create(HostName + RemotePath + RemoteFilePath), FtpWebRequest)
@@ -335,7 +335,7 @@ Partial Public Class FormMain
         Finally
             ' The connection dialog retries the site it is titled with.
             If FailedSite <> "" Then
-                FTPStieName = FailedSite
+                FTPSiteName = FailedSite
                 ConnectionShow = True
             End If
             Constant.WM_NOTIFY = 78
@@ -390,7 +390,7 @@ Partial Public Class FormMain
                 If HostName.Contains("ftp://") = False Then HostName = "ftp://" + HostName
             End If
         Next
-        FTPStieName = sender.ToString
+        FTPSiteName = sender.ToString
         UploadMultiFiles = ""
         For Each page As TabPage In TabControl1.TabPages
             If page.ToolTipText.Contains(LocalPath) = True Then

@@ -244,7 +244,7 @@ Partial Public Class FormMain
     Dim ConnectionError As String
     Private UploadMultiFiles As String
     Private LocalPath As String
-    Private FTPStieName As String
+    Private FTPSiteName As String
     Private UploadFilePath As String
     Private DownloadFileName As String
     Private DownloadRemoteFilePath As String
