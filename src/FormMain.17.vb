@@ -299,12 +299,12 @@ Partial Public Class FormMain
                 SendMessage(sci, 2106, 124, 0)
                 ' The word length is passed to SCI_AUTOCSHOW as the number of characters already
                 ' typed. An empty word shows nothing.
-                Dim CurrentWordLenght As Integer = GetCurrentWord().length
-                If CurrentWordLenght >= 1 Then
+                Dim CurrentWordLength As Integer = GetCurrentWord().length
+                If CurrentWordLength >= 1 Then
                     ' Contains tests for a substring anywhere in the joined list, not for a whole
                     ' entry.
                     If CurrentCharacter <> " " And AutoCompleteApiList.Contains(GetCurrentWord) Then
-                        SendMessageString(sci, SCI_AUTOCSHOW, CurrentWordLenght, AutoCompleteApiList)
+                        SendMessageString(sci, SCI_AUTOCSHOW, CurrentWordLength, AutoCompleteApiList)
                         WM_NOTIFY = 78
                         BreakAutocompletion = False
                         Exit Sub
@@ -319,11 +319,11 @@ Partial Public Class FormMain
                     SendMessage(sci, 2106, 124, 0)
                     ' One is added to the word length here. The test below therefore needs a word
                     ' of at least 2 characters, for example "ab" gives 3.
-                    Dim CurrentWordLenght As Integer = GetCurrentWord().length + 1
+                    Dim CurrentWordLength As Integer = GetCurrentWord().length + 1
 
-                    If CurrentWordLenght >= 3 Then
+                    If CurrentWordLength >= 3 Then
                         If CurrentCharacter <> " " And AutoCompleteCustomList.Contains(GetCurrentWord) Then
-                            SendMessageString(sci, SCI_AUTOCSHOW, CurrentWordLenght, AutoCompleteCustomList)
+                            SendMessageString(sci, SCI_AUTOCSHOW, CurrentWordLength, AutoCompleteCustomList)
                             WM_NOTIFY = 78
                             BreakAutocompletion = False
                             Exit Sub
