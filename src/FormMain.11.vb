@@ -58,22 +58,22 @@ Partial Public Class FormMain
         ' The theme must define entry 258. Its fore and back values are copied onto style numbers
         ' 25 to 31.
         SendMessage(sci, 2041, 30, ForeArray(258))
-        SendMessage(sci, 2042, 30, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 30, BackArray(258))
         SendMessage(sci, 2041, 31, ForeArray(258))
-        SendMessage(sci, 2042, 31, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 31, BackArray(258))
 
-        SendMessage(sci, 2042, 27, BackArray(258))
-        SendMessage(sci, 2042, 29, BackArray(258))
-        SendMessage(sci, 2042, 28, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 27, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 29, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 28, BackArray(258))
 
         SendMessage(sci, 2041, 31, ForeArray(258))
         SendMessage(sci, 2041, 27, ForeArray(258))
         SendMessage(sci, 2041, 29, ForeArray(258))
         SendMessage(sci, 2041, 28, ForeArray(258))
 
-        SendMessage(sci, 2042, 26, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 26, BackArray(258))
         SendMessage(sci, 2041, 26, ForeArray(258))
-        SendMessage(sci, 2042, 25, BackArray(258))
+        SendMessage(sci, SCI_MARKERSETBACK, 25, BackArray(258))
         SendMessage(sci, 2041, 25, ForeArray(258))
     End Sub
 
@@ -438,16 +438,16 @@ Partial Public Class FormMain
 
         SendMessage(sci, SCI_SETSEARCHFLAGS, Flags, 0)
         If FindDown = True Then
-            lngStartPos = SendMessage(sci, 2143, 0, 0)
-            lngEndPos = SendMessage(sci, 2145, 0, 0)
+            lngStartPos = SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0)
+            lngEndPos = SendMessage(sci, SCI_GETSELECTIONEND, 0, 0)
         Else
             If Find.FindSearchUp.Checked = False Then
-                lngStartPos = SendMessage(sci, 2145, 0, 0)
+                lngStartPos = SendMessage(sci, SCI_GETSELECTIONEND, 0, 0)
                 lngEndPos = SendMessage(sci, Constant.SCI_GETTEXTLENGTH, 0, 0)
             Else
                 ' Searching up uses a target whose start is above its end, which makes the search
                 ' run toward the beginning.
-                lngStartPos = SendMessage(sci, 2143, 0, 0)
+                lngStartPos = SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0)
                 lngEndPos = 0
             End If
         End If
@@ -517,7 +517,7 @@ Partial Public Class FormMain
                 If Not m.Success Then
                     ' CharsNoLabel.Text is converted to Integer for this call. The label must hold
                     ' a plain number, or the conversion throws into the Catch.
-                    SendMessage(sci, 2505, 0, CharsNoLabel.Text)
+                    SendMessage(sci, SCI_INDICATORCLEARRANGE, 0, CharsNoLabel.Text)
                     WM_NOTIFY = &H4E
                     Return False
                 End If
@@ -557,14 +557,14 @@ Partial Public Class FormMain
                     Dim lngStartPos As Long = SendMessage(sci, Constant.SCI_GETTARGETSTART, 0, 0)
                     Dim lngEndPos As Long = SendMessage(sci, Constant.SCI_GETTARGETEND, 0, 0)
                     ' The length is end minus start, e.g. a target of 10..15 gives 5.
-                    SendMessage(sci, 2504, lngStartPos, (lngEndPos - lngStartPos))
-                    pos = SendMessage(sci, 2166, lngStartPos, 0)
+                    SendMessage(sci, SCI_INDICATORFILLRANGE, lngStartPos, (lngEndPos - lngStartPos))
+                    pos = SendMessage(sci, SCI_LINEFROMPOSITION, lngStartPos, 0)
                     If Find.CheckBoxMarkLine.Checked = True And Count = True Then SendMessage(sci, SCI_MARKERADD, pos, 2)
                 End If
 
                 If OccurrencesNo = 0 Then
                     If Not Count Then
-                        Start = SendMessage(sci, 2152, 0, 0)
+                        Start = SendMessage(sci, SCI_GETFIRSTVISIBLELINE, 0, 0)
                         SearchFromPos = SendMessage(sci, 2167, Start, 0)
                         SearchToPos = SendMessage(sci, 2167, Start + LinesOnScreen + 1, 0)
                         ' An end below the start is widened to 999999999 so the search still
@@ -578,7 +578,7 @@ Partial Public Class FormMain
                         SendMessage(sci, Constant.SCI_SETTARGETEND, SearchToPos, 0)
                     End If
                 Else
-                    Dim Temp As Integer = SendMessage(sci, 2193, 0, 0)
+                    Dim Temp As Integer = SendMessage(sci, SCI_GETTARGETEND, 0, 0)
                     ' After an empty match the next search starts one character later. An empty
                     ' match at the end of the text is the last one.
                     If Temp = SendMessage(sci, Constant.SCI_GETTARGETSTART, 0, 0) Then
@@ -595,7 +595,7 @@ Partial Public Class FormMain
                 If Not Start = -1 Then
                     OccurrencesNo = OccurrencesNo + 1
                 Else
-                    If OccurrencesNo = 0 Then SendMessage(sci, 2505, 0, CharsNoLabel.Text)
+                    If OccurrencesNo = 0 Then SendMessage(sci, SCI_INDICATORCLEARRANGE, 0, CharsNoLabel.Text)
                     If Count = True Then
                         MessageBox.Show(OccurrencesNo.ToString + " Match(es) Occurrence(s)", "Match", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Me.Focus()

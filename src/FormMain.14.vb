@@ -350,7 +350,7 @@ Partial Public Class FormMain
             SendMessage(sci, SCI_STYLESETBACK, 83, RGB(255, 255, 255))
             SendMessage(sci, SCI_STYLESETFORE, 84, RGB(128, 128, 0))
             SendMessage(sci, SCI_STYLESETBACK, 84, RGB(255, 255, 255))
-            SendMessage(sci, 2053, 84, 1) ' bold
+            SendMessage(sci, SCI_STYLESETBOLD, 84, 1) ' bold
             SendMessage(sci, SCI_STYLESETFORE, 85, RGB(255, 255, 255))
             SendMessage(sci, SCI_STYLESETBACK, 85, RGB(255, 255, 255))
             SendMessage(sci, SCI_STYLESETFORE, 86, &H103000)
@@ -425,7 +425,7 @@ Partial Public Class FormMain
 
         ' This runs after style 32 was set at the top, so size 10 replaces FontSizeArray(32) for
         ' the default style. Styles already set keep their own size.
-        SendMessage(sci, 2055, 32, 10) ' default style size
+        SendMessage(sci, SCI_STYLESETSIZE, 32, 10) ' default style size
 
         ' Margins: line numbers and folding
         SendMessage(sci, 2240, 0, 1)

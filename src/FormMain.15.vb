@@ -87,7 +87,7 @@ Partial Public Class FormMain
                 ' braces were found so highlight them
                 SendMessage(sci, SCI_BRACEHIGHLIGHT, Before, After)
                 'get column of brace so we can highlight it
-                PosAfter = SendMessage(sci, 2129, Before, 0)
+                PosAfter = SendMessage(sci, SCI_GETCOLUMN, Before, 0)
                 SendMessage(sci, 2134, PosAfter, 0)
 
                 MatchingBracePos = After                         ' Caret next to a matching brace
@@ -98,7 +98,7 @@ Partial Public Class FormMain
                 If After >= 0 Then                                ' If there is a start to the corresponding brace
                     ' braces were found so highlight them 
                     SendMessage(sci, SCI_BRACEHIGHLIGHT, Before - 1, After)
-                    PosBefore = SendMessage(sci, 2129, Before - 1, 0)
+                    PosBefore = SendMessage(sci, SCI_GETCOLUMN, Before - 1, 0)
                     SendMessage(sci, 2134, PosBefore, 0)
 
                     MatchingBracePos = After                     ' Caret next to a matching brace
@@ -275,9 +275,9 @@ Partial Public Class FormMain
                             TabControl1.SelectTab(Ind)            ' Select Created New Tab
                             AtTab.Width = Me.Width
                             AtTab.Height = Me.Height
-                            Pointer = SendMessage(sci, 2357, 0, 0)
-                            SendMessage(sci, 2376, 0, Pointer)
-                            Pointer = SendMessage(sci, 2375, 0, 0) ' Get pointer value               
+                            Pointer = SendMessage(sci, SCI_GETDOCPOINTER, 0, 0)
+                            SendMessage(sci, SCI_ADDREFDOCUMENT, 0, Pointer)
+                            Pointer = SendMessage(sci, SCI_CREATEDOCUMENT, 0, 0) ' Get pointer value               
                             ' The pointer is stored as the tab Name string and read back with CInt
                             ' when the same file is dropped again.
                             AtTab.Name = Pointer
@@ -285,7 +285,7 @@ Partial Public Class FormMain
                             TabControl1.TabPages(Ind).Text = myFileInfo.Name
                             TabControl1.TabPages(Ind).Name = Pointer
                             TabControl1.TabPages(Ind).ToolTipText = Files(I)
-                            SendMessage(sci, 2358, 0, Pointer)
+                            SendMessage(sci, SCI_SETDOCPOINTER, 0, Pointer)
 
                             SendMessageString(sci, SCI_SETTEXT, 0, FileString)
 

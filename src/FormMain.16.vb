@@ -126,7 +126,7 @@ Partial Public Class FormMain
             End If
             ' Space with the list open (message 2102 non-zero) and the Space preference on sends
             ' 2104 instead of typing.
-            If keyData = Keys.Space And SendMessage(sci, 2102, 0, 0) <> 0 And Preferences.CheckBoxSpace.Checked = True Then
+            If keyData = Keys.Space And SendMessage(sci, SCI_AUTOCACTIVE, 0, 0) <> 0 And Preferences.CheckBoxSpace.Checked = True Then
                 SendMessage(sci, 2104, 0, 0)
                 If GetOneCharacter() = ":" And BreakAutocompletion = False Then
                     Autocompletion()
@@ -219,7 +219,7 @@ Partial Public Class FormMain
         SendMessage(sci, 2040, 25, 12)
         ' Each tab's Name stores the value from message 2357 for its document, and later code maps
         ' tabs to documents through it.
-        Pointer = SendMessage(sci, 2357, 0, 0)
+        Pointer = SendMessage(sci, SCI_GETDOCPOINTER, 0, 0)
         SendMessage(sci, 2115, 1, 0)
         SendMessage(sci, 2274, 1000, 0)
         TabControl1.TabPages(0).Text = "New 1"
@@ -242,11 +242,11 @@ Partial Public Class FormMain
                     TabControl1.TabPages(0).ToolTipText = My.Application.CommandLineArgs.Item(0).ToString
                     Dim FCode As String = DetectFileEncoding(My.Application.CommandLineArgs.Item(0).ToString)
                     FileString = FileOpenEncoding(My.Application.CommandLineArgs.Item(0).ToString, FCode)
-                    SendMessageString(sci, 2181, 0, FileString)
+                    SendMessageString(sci, SCI_SETTEXT, 0, FileString)
                     ' After loading from the command line, messages 2014 and 2175 are sent so the
                     ' new text starts from a clean editor state.
-                    SendMessage(sci, 2014, 0, 0)
-                    SendMessage(sci, 2175, 0, 0)
+                    SendMessage(sci, SCI_SETSAVEPOINT, 0, 0)
+                    SendMessage(sci, SCI_EMPTYUNDOBUFFER, 0, 0)
                     SaveStamp(My.Application.CommandLineArgs.Item(0).ToString, FCode, -1)
                     SetFormTitle()
                 Else
@@ -347,14 +347,14 @@ Partial Public Class FormMain
                         ' The document value from 2375 is stored in the tab Name and passed to
                         ' 2358 before the text is set. The recovered text and the tab therefore
                         ' share one value.
-                        Pointer = SendMessage(sci, 2357, 0, 0)
-                        SendMessage(sci, 2376, 0, Pointer)
-                        Pointer = SendMessage(sci, 2375, 0, 0)
+                        Pointer = SendMessage(sci, SCI_GETDOCPOINTER, 0, 0)
+                        SendMessage(sci, SCI_ADDREFDOCUMENT, 0, Pointer)
+                        Pointer = SendMessage(sci, SCI_CREATEDOCUMENT, 0, 0)
                         Page.Name = Pointer
                         TabControl1.TabPages(PageIndex).Text = "New " & F.ToString
                         TabControl1.TabPages(PageIndex).Name = Pointer
-                        SendMessage(sci, 2358, 0, Pointer)
-                        SendMessageString(sci, 2181, 0, FileString)
+                        SendMessage(sci, SCI_SETDOCPOINTER, 0, Pointer)
+                        SendMessageString(sci, SCI_SETTEXT, 0, FileString)
                         SaveStamp(Nothing, "UTF-8 without BOM", -1)
                         SetFormTitle()
                     End If
@@ -380,7 +380,7 @@ Partial Public Class FormMain
                 If DialogRes = vbYes Then
                     Format = DetectFileEncoding(AppPath & "\recovery\" & MD5Hash(TabControl1.SelectedTab.ToolTipText))
                     FileString = FileOpenEncoding(AppPath & "\recovery\" & MD5Hash(TabControl1.SelectedTab.ToolTipText), Format)
-                    SendMessageString(sci, 2181, 0, FileString)
+                    SendMessageString(sci, SCI_SETTEXT, 0, FileString)
                     ' The recovered text is not on disk, so the tab is marked modified and saving
                     ' is enabled.
                     TabControl1.SelectedTab.ImageIndex = 1
@@ -403,10 +403,10 @@ Partial Public Class FormMain
             ' The menu check mirrors the margin state: 34 is sent when turning it on, 0 when
             ' turning it off.
             If LineNuToolStripMenuItem.Checked = True Then
-                SendMessage(sci, 2242, 0, 0)
+                SendMessage(sci, SCI_SETMARGINWIDTHN, 0, 0)
                 LineNuToolStripMenuItem.Checked = False
             Else
-                SendMessage(sci, 2242, 0, 34)
+                SendMessage(sci, SCI_SETMARGINWIDTHN, 0, 34)
                 LineNuToolStripMenuItem.Checked = True
             End If
         Catch ex As Exception

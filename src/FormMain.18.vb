@@ -148,35 +148,35 @@ Partial Public Class FormMain
         ' SCI_BEGINUNDOACTION and the matching SCI_ENDUNDOACTION at the end make the whole
         ' block undo as a single step.
         SendEditor(2078, 0, 0)
-        Dim Start As Integer = SendMessage(sci, 2143, 0, 0)
-        Dim FirstLine As Integer = SendMessage(sci, 2166, Start, 0)
-        Start = SendMessage(sci, 2145, 0, 0)
+        Dim Start As Integer = SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0)
+        Dim FirstLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0)
+        Start = SendMessage(sci, SCI_GETSELECTIONEND, 0, 0)
         ' The local LastLine shadows the class field, so commenting does not reset
         ' AutoIndent's tracking.
-        Dim LastLine As Integer = SendMessage(sci, 2166, Start, 0)
+        Dim LastLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0)
         For i As Integer = FirstLine To LastLine
-            SendMessage(sci, 2024, i, 0)
+            SendMessage(sci, SCI_GOTOLINE, i, 0)
             ' SCI_VCHOME puts the caret after the indentation, so the marker is inserted there
             ' rather than at column 0. Blank lines are skipped.
             SendMessage(sci, 2331, 0, 0)
-            Start = SendMessage(sci, 2008, 0, 0)
-            If Trim(GetCurrentLine()) <> "" Then SendMessageString(sci, 2003, Start, "// ")
+            Start = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
+            If Trim(GetCurrentLine()) <> "" Then SendMessageString(sci, SCI_INSERTTEXT, Start, "// ")
         Next
         SendEditor(2079, 0, 0)
 
 
     End Sub
     Public Sub Uncomment()
-        Dim Start As Integer = SendMessage(sci, 2143, 0, 0)
-        Dim FirstLine As Integer = SendMessage(sci, 2166, Start, 0)
-        Start = SendMessage(sci, 2145, 0, 0)
+        Dim Start As Integer = SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0)
+        Dim FirstLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0)
+        Start = SendMessage(sci, SCI_GETSELECTIONEND, 0, 0)
         ' The local LastLine shadows the class field, so uncommenting does not disturb the
         ' line tracking that AutoIndent relies on.
-        Dim LastLine As Integer = SendMessage(sci, 2166, Start, 0)
+        Dim LastLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0)
         For i As Integer = FirstLine To LastLine
-            SendMessage(sci, 2024, i, 0)
+            SendMessage(sci, SCI_GOTOLINE, i, 0)
             SendMessageString(sci, 2331, 0, 0)
-            Start = SendMessage(sci, 2008, 0, 0)
+            Start = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
             ' The "// " test must come before the bare "//" test. Otherwise the space after
             ' the marker would be left behind.
             If SendMessage(sci, 2007, Start, 0) = Asc("/") And SendMessage(sci, 2007, Start + 1, 0) = Asc("/") And SendMessage(sci, 2007, Start + 2, 0) = Asc(" ") Then
@@ -201,25 +201,25 @@ Partial Public Class FormMain
         SendEditor(2078, 0, 0)
 
 
-        Dim Start As Integer = SendMessage(sci, 2143, 0, 0)
-        Dim LastLine As Integer = SendMessage(sci, 2166, Start, 0)
-        Start = SendMessage(sci, 2145, 0, 0)
-        Dim FirstLine As Integer = SendMessage(sci, 2166, Start, 0)
-        SendMessage(sci, 2024, LastLine, 0)
+        Dim Start As Integer = SendMessage(sci, SCI_GETSELECTIONSTART, 0, 0)
+        Dim LastLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0)
+        Start = SendMessage(sci, SCI_GETSELECTIONEND, 0, 0)
+        Dim FirstLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0)
+        SendMessage(sci, SCI_GOTOLINE, LastLine, 0)
         SendMessage(sci, 2331, 0, 0)
         SendMessage(sci, 2329, 0, 0)
         SendMessage(sci, 2302, 0, 0)
         SendMessage(sci, 2331, 0, 0)
-        Start = SendMessage(sci, 2008, 0, 0)
-        SendMessageString(sci, 2003, Start, "/* ")
+        Start = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
+        SendMessageString(sci, SCI_INSERTTEXT, Start, "/* ")
         ' Line numbers below the caret line have shifted down by one, because of the line just
         ' inserted above it.
-        SendMessage(sci, 2024, FirstLine + 1, 0)
+        SendMessage(sci, SCI_GOTOLINE, FirstLine + 1, 0)
         SendMessage(sci, 2314, 0, 0)
         SendMessage(sci, 2329, 0, 0)
         SendMessage(sci, 2331, 0, 0)
-        Start = SendMessage(sci, 2008, 0, 0)
-        SendMessageString(sci, 2003, Start, " */")
+        Start = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
+        SendMessageString(sci, SCI_INSERTTEXT, Start, " */")
 
 
         SendEditor(2079, 0, 0)
@@ -229,13 +229,13 @@ Partial Public Class FormMain
     Private Sub TabControl1_MouseDown(sender As Object, e As MouseEventArgs) Handles TabControl1.MouseDown
         Try
 
-            Pointer = SendMessage(sci, 2357, 0, 0)
+            Pointer = SendMessage(sci, SCI_GETDOCPOINTER, 0, 0)
             ' Each tab's Name holds its Scintilla document pointer. The document is swapped,
             ' and its state restored, only when it differs from the one the editor currently
             ' shows. Clicking the active tab again leaves the document and its state
             ' untouched.
             If Pointer <> TabControl1.SelectedTab.Name Then
-                SendMessage(sci, 2358, 1, TabControl1.SelectedTab.Name)
+                SendMessage(sci, SCI_SETDOCPOINTER, 1, TabControl1.SelectedTab.Name)
                 Highlight("", "")
                 RestorePos()
                 Can()
@@ -322,23 +322,23 @@ Partial Public Class FormMain
 
             Dim Start As Integer
 
-            Start = SendMessage(sci, 2008, 0, 0)
+            Start = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
             Dim FirstLine As Integer
             ' SCI_GETCOLUMN plus one, so FirstLine is 1 only when the caret is at column 0, as
             ' it is right after a new line.
-            FirstLine = SendMessage(sci, 2129, Start, 0) + 1
+            FirstLine = SendMessage(sci, SCI_GETCOLUMN, Start, 0) + 1
 
-            Dim CurrentLine As Integer = SendMessage(sci, 2166, Start, 0) + 1
+            Dim CurrentLine As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, Start, 0) + 1
             ' The indent is copied once per line change. LastLine is updated even when the
             ' caret is not at column 0.
             If LastLine <> CurrentLine Then
                 If FirstLine = 1 Then
-                    Start = SendMessage(sci, 2127, CurrentLine - 2, 0)
-                    SendMessage(sci, 2126, CurrentLine - 1, Start)
+                    Start = SendMessage(sci, SCI_GETLINEINDENTATION, CurrentLine - 2, 0)
+                    SendMessage(sci, SCI_SETLINEINDENTATION, CurrentLine - 1, Start)
 
                     Start = SendMessage(sci, 2128, CurrentLine - 1, 0)
 
-                    SendMessage(sci, 2160, Start, Start)
+                    SendMessage(sci, SCI_SETSEL, Start, Start)
 
 
                 End If
@@ -431,7 +431,7 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem1.Click, CopyToolStripMenuItem2.Click, ToolStripButtonCopy.Click
-        SendMessage(sci, 2178, 0, 0)
+        SendMessage(sci, SCI_COPY, 0, 0)
         UpdateClipboard()
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class FormMain
         WM_NOTIFY = 0
 
 
-        SendMessage(sci, 2179, 0, 0)
+        SendMessage(sci, SCI_PASTE, 0, 0)
         WM_NOTIFY = 78
     End Sub
 
@@ -498,22 +498,22 @@ Partial Public Class FormMain
         SendMessage(sci, 2328, 0, 0)
     End Sub
     Private Sub UPPERCASEToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles UPPERCASEToolStripMenuItem1.Click
-        SendMessage(sci, 2341, 0, 0)
+        SendMessage(sci, SCI_UPPERCASE, 0, 0)
     End Sub
     Private Sub LowercaseToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles LowercaseToolStripMenuItem1.Click
-        SendMessage(sci, 2340, 0, 0)
+        SendMessage(sci, SCI_LOWERCASE, 0, 0)
     End Sub
     Private Sub DuplicateCurrentLineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DuplicateCurrentLineToolStripMenuItem.Click
         SendMessage(sci, 2404, 0, 0)
     End Sub
 
     Private Sub LineSplitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LineSplitToolStripMenuItem.Click
-        SendMessage(sci, 2287, 0, 0)
+        SendMessage(sci, SCI_TARGETFROMSELECTION, 0, 0)
         SendMessage(sci, 2289, 0, 0)
     End Sub
 
     Private Sub LinesJoinToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LinesJoinToolStripMenuItem.Click
-        SendMessage(sci, 2287, 0, 0)
+        SendMessage(sci, SCI_TARGETFROMSELECTION, 0, 0)
         SendMessage(sci, 2288, 0, 0)
     End Sub
 

@@ -511,7 +511,7 @@ Partial Public Class FormMain
             SetPointer(CInt(SearchDetails(0)))
             SendMessage(sci, Constant.SCI_GOTOLINE, CInt(SearchDetails(1)), 0)
             Position = SendMessage(sci, Constant.SCI_FINDCOLUMN, CInt(SearchDetails(1)), CInt(SearchDetails(2)))
-            SendMessage(sci, 2160, Position, Position)
+            SendMessage(sci, SCI_SETSEL, Position, Position)
             Find.FindWhat.Text = SearchDetails(4)
             Find.FindMatchCase.Checked = CBool(SearchDetails(5))
             Find.FindMatchWholeWord.Checked = CBool(SearchDetails(6))

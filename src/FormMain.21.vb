@@ -100,7 +100,7 @@ Partial Public Class FormMain
                 ' A line with no markers gives 0 here; a line with any marker at all is kept.
                 If Marker = 0 Then
 
-                    SendMessage(Constant.sci, 2024, LineNumber, 0)
+                    SendMessage(Constant.sci, Constant.SCI_GOTOLINE, LineNumber, 0)
                     SendMessage(Constant.sci, Constant.SCI_LINEDELETE, 0, 0)
 
                 Else
@@ -215,7 +215,7 @@ Partial Public Class FormMain
     End Sub
 
     Public Sub MatchLine()
-        SendMessage(Constant.sci, 2045, 3, 0)
+        SendMessage(Constant.sci, Constant.SCI_MARKERDELETEALL, 3, 0)
         Dim CurrentPos As Integer
         Dim CurrentLine As Integer
         Dim LineNew As Integer
@@ -710,7 +710,7 @@ Partial Public Class FormMain
         ' The offset 10 is the length of <img src=", so the caret lands between the empty quotes.
         ' The offsets below follow the same rule and must change with their snippet text.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<img src=""" + """" + " border=0 alt=" + Chr(34) + Chr(34) + ">")
-        SendMessage(Constant.sci, 2160, pos + 10, pos + 10)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 10, pos + 10)
 
     End Sub
 
@@ -719,7 +719,7 @@ Partial Public Class FormMain
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         ' The offset 9 is the length of <a href=", between the empty quotes.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<a href=" + Chr(34) + Chr(34) + "></a>")
-        SendMessage(Constant.sci, 2160, pos + 9, pos + 9)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 9, pos + 9)
 
     End Sub
 
@@ -728,7 +728,7 @@ Partial Public Class FormMain
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         ' The offset 5 is the length of "<!-- ", between the two spaces.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<!--  -->")
-        SendMessage(Constant.sci, 2160, pos + 5, pos + 5)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 5, pos + 5)
 
     End Sub
 
@@ -736,7 +736,7 @@ Partial Public Class FormMain
 
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<blockquote></blockquote>")
-        SendMessage(Constant.sci, 2160, pos + 12, pos + 12)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 12, pos + 12)
 
     End Sub
 
@@ -746,7 +746,7 @@ Partial Public Class FormMain
         ' The offset 25 covers <style type="text/css"> (23 characters) plus CR LF, so the caret
         ' lands on the empty line.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<style type=" + Chr(34) + "text/css" + Chr(34) + ">" + vbCrLf + vbCrLf + "</style>")
-        SendMessage(Constant.sci, 2160, pos + 25, pos + 25)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 25, pos + 25)
 
     End Sub
 
@@ -756,7 +756,7 @@ Partial Public Class FormMain
         ' The offset 33 covers <script type="text/javascript"> (31 characters) plus CR LF, so the
         ' caret lands on the empty line.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<script type=" + Chr(34) + "text/javascript" + Chr(34) + ">" + vbCrLf + vbCrLf + "</script>")
-        SendMessage(Constant.sci, 2160, pos + 33, pos + 33)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 33, pos + 33)
 
     End Sub
 
@@ -766,7 +766,7 @@ Partial Public Class FormMain
         ' The offset 22 covers <div id="" class=""> (20 characters) plus CR LF, so the caret lands
         ' on the empty line.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<div id=" + Chr(34) + Chr(34) + " class=" + Chr(34) + Chr(34) + ">" + vbCrLf + vbCrLf + "</div>")
-        SendMessage(Constant.sci, 2160, pos + 22, pos + 22)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 22, pos + 22)
 
     End Sub
 
@@ -776,7 +776,7 @@ Partial Public Class FormMain
         ' The offset 15 is the length of <span class="">, so the caret lands between the opening
         ' and closing tags.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<span class=" + Chr(34) + Chr(34) + "></span>")
-        SendMessage(Constant.sci, 2160, pos + 15, pos + 15)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 15, pos + 15)
 
     End Sub
 
@@ -785,7 +785,7 @@ Partial Public Class FormMain
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         ' The offset 25 is the length of <input type="text" name=", between the name quotes.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<input type=" + Chr(34) + "text" + Chr(34) + " name=" + Chr(34) + Chr(34) + ">")
-        SendMessage(Constant.sci, 2160, pos + 25, pos + 25)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 25, pos + 25)
 
     End Sub
 
@@ -794,7 +794,7 @@ Partial Public Class FormMain
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         ' The offset 14 is the length of <select name=", between the name quotes.
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, "<select name=" + Chr(34) + Chr(34) + ">" + vbCrLf + "<option value=" + Chr(34) + Chr(34) + " selected>" + vbCrLf + "<option value=" + Chr(34) + Chr(34) + ">" + vbCrLf + "</select>")
-        SendMessage(Constant.sci, 2160, pos + 14, pos + 14)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + 14, pos + 14)
 
     End Sub
 

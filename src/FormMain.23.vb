@@ -317,7 +317,7 @@ Partial Public Class FormMain
     Private Sub InsertSnippet(ByVal Snippet As String, ByVal Offset As Integer)
         Dim pos As Integer = SendMessage(Constant.sci, Constant.SCI_GETCURRENTPOS, 0, 0)
         SendMessageString(Constant.sci, Constant.SCI_INSERTTEXT, pos, Snippet)
-        SendMessage(Constant.sci, 2160, pos + Offset, pos + Offset)
+        SendMessage(Constant.sci, Constant.SCI_SETSEL, pos + Offset, pos + Offset)
     End Sub
 
     Private Sub FormControlToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ButtonToolStripMenuItem.Click, CheckboxToolStripMenuItem.Click, RadioButtonToolStripMenuItem.Click,

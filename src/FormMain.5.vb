@@ -130,7 +130,7 @@ Partial Public Class FormMain
     End Sub
 
     Public Sub GotoOffset(ByVal OffsetNo As Integer)
-        SendMessage(sci, 2160, OffsetNo, OffsetNo)
+        SendMessage(sci, SCI_SETSEL, OffsetNo, OffsetNo)
     End Sub
 
     Public Function GetSelText() As String
@@ -164,7 +164,7 @@ Partial Public Class FormMain
     End Function
 
     Public Function GetCurrentWord()
-        Dim Pos As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim Pos As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         Dim wrd As String = ""
         Dim cr As Integer
         Dim chr As String
@@ -193,7 +193,7 @@ Partial Public Class FormMain
     End Function
 
     Public Function GetCurrentHTMLCode()
-        Dim Pos As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim Pos As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         Dim wrd As String = ""
         Dim cr As Integer
         Dim chr As String
@@ -217,7 +217,7 @@ Partial Public Class FormMain
 
     Public Function GetOneCharacter()
         Dim cr As Integer
-        Dim p As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim p As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         cr = SendMessage(sci, 2007, p, 0)
         If cr > 0 Then
             Dim chr As String = Microsoft.VisualBasic.Chr(cr)
@@ -231,7 +231,7 @@ Partial Public Class FormMain
 
     Public Function GetCurrentTag()
         Dim p1 As Integer = 0
-        Dim Pos As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim Pos As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         Dim wrd As String = ""
         Dim Cr As Integer
         Dim Chr As String

@@ -25,7 +25,7 @@ Partial Public Class FormMain
         ' Walks backwards from one before the value of message 2008, collecting characters. A
         ' space discards what was collected so far, and the scan stops at "<", ">", tab, LF or CR.
         ' Example: "<div class" gives "div".
-        Dim position As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim position As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         Dim word = ""
         Dim charcodeword As Integer
         Dim currentchar As String
@@ -65,7 +65,7 @@ Partial Public Class FormMain
         ' 1 or 2, and a space at i 2, reset the word instead of ending it. Example: "x = foo("
         ' returns "foo".
         Dim i = 0
-        Dim position As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim position As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         Dim word = ""
         Dim charcodeword As Integer
         Dim currentchar As String
@@ -106,7 +106,7 @@ Partial Public Class FormMain
     '___________________________________________________________________________________________________ GetCurrentAttribute
     Function GetCurrentAttribute()
 
-        Dim position As Integer = SendMessage(sci, 2008, 0, 0) - 1
+        Dim position As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0) - 1
         Dim word = ""
         Dim charcodeword As Integer
         Dim currentchar As String
@@ -231,7 +231,7 @@ Partial Public Class FormMain
                         WM_NOTIFY = 0
                         ' Handlers are skipped when message 2183 reports 500000 or more, so large
                         ' documents get no per-keystroke work.
-                        If SendMessage(sci, 2183, 0, 0) < 500000 Then
+                        If SendMessage(sci, SCI_GETTEXTLENGTH, 0, 0) < 500000 Then
                             AutoIndent()
                             If Preferences.EnableAutoCompletion.Checked And GetCurrentWord.length >= Convert.ToInt32(Preferences.AutoCompletionFromChar.Text) And BreakAutocompletion = False Then Autocompletion()
                             If GetOneCharacter() = "(" Then CallTips()
@@ -245,31 +245,31 @@ Partial Public Class FormMain
                     Case 2010
 
                         WM_NOTIFY = 0
-                        Dim lineClick As Integer = SendMessage(sci, 2166, nm.position, 0)
+                        Dim lineClick As Integer = SendMessage(sci, SCI_LINEFROMPOSITION, nm.position, 0)
                         ' Margin 1 toggles marker 2 on the clicked line, depending on whether
                         ' message 2046 returns 0 for it.
                         If nm.margin = 1 Then
-                            SendMessage(sci, 2045, 3, 0)
-                            Dim PointMarkers As Integer = SendMessage(sci, 2046, lineClick, 0)
+                            SendMessage(sci, SCI_MARKERDELETEALL, 3, 0)
+                            Dim PointMarkers As Integer = SendMessage(sci, SCI_MARKERGET, lineClick, 0)
                             If PointMarkers = 0 Then
-                                SendMessage(sci, 2043, lineClick, 2)
+                                SendMessage(sci, SCI_MARKERADD, lineClick, 2)
                             Else
-                                SendMessage(sci, 2044, lineClick, 2)
+                                SendMessage(sci, SCI_MARKERDELETE, lineClick, 2)
                             End If
                         End If
                         If nm.margin = 2 Then
-                            Dim foldlevel = SendMessage(sci, 2223, lineClick, 0)
+                            Dim foldlevel = SendMessage(sci, SCI_GETFOLDLEVEL, lineClick, 0)
                             ' Only lines whose value from message 2223 exceeds 9200 are acted on;
                             ' other clicks in margin 2 do nothing.
                             If foldlevel > 9200 Then
-                                SendMessage(sci, 2231, lineClick, 0)
+                                SendMessage(sci, SCI_TOGGLEFOLD, lineClick, 0)
                             End If
                         End If
 
                     Case 2006
                         WM_NOTIFY = 0
-                        If SendMessage(sci, 2183, 0, 0) < 500000 Then
-                            If SendMessage(sci, 2161, 0, 0) < 500 Then
+                        If SendMessage(sci, SCI_GETTEXTLENGTH, 0, 0) < 500000 Then
+                            If SendMessage(sci, SCI_GETSELTEXT, 0, 0) < 500 Then
                                 SelText = GetSelText()
                                 If SelText <> "" Then SelSmart = SelText
 
@@ -277,7 +277,7 @@ Partial Public Class FormMain
                         End If
                     Case 2008
                         WM_NOTIFY = 0
-                        If SendMessage(sci, 2183, 0, 0) < 500000 Then
+                        If SendMessage(sci, SCI_GETTEXTLENGTH, 0, 0) < 500000 Then
                             Brace()
                             Chars()
                             Lines()
@@ -287,7 +287,7 @@ Partial Public Class FormMain
                             MarginWidth()
                         End If
                     Case 2080
-                        If SendMessage(sci, 2183, 0, 0) < 500000 Then
+                        If SendMessage(sci, SCI_GETTEXTLENGTH, 0, 0) < 500000 Then
                             WM_NOTIFY = 0
                             If SelSmart <> "" Then SearchFindAll(SelSmart, False)
                         End If
@@ -308,18 +308,18 @@ Partial Public Class FormMain
                         SaveAllStatus()
                         Can()
                     Case 2007
-                        If SendMessage(sci, 2183, 0, 0) < 500000 Then
+                        If SendMessage(sci, SCI_GETTEXTLENGTH, 0, 0) < 500000 Then
                             WM_NOTIFY = 0
                             Brace()
                             Chars()
                             Lines()
 
-                            Dim ANDS As Integer = SendMessage(sci, 2008, 0, 0)
-                            Dim ANst As Integer = SendMessage(sci, 2009, 0, 0)
+                            Dim ANDS As Integer = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
+                            Dim ANst As Integer = SendMessage(sci, SCI_GETANCHOR, 0, 0)
 
                             ' The highlight-all search runs only when both positions give the same
                             ' value from message 2166, so multi-line selections are not searched.
-                            If SendMessage(sci, 2166, ANDS, 0) = SendMessage(sci, 2166, ANst, 0) Then
+                            If SendMessage(sci, SCI_LINEFROMPOSITION, ANDS, 0) = SendMessage(sci, SCI_LINEFROMPOSITION, ANst, 0) Then
                                 SelText = GetSelText()
                                 If Trim(SelText) <> "" Then
                                     SelSmart = SelText
@@ -328,9 +328,9 @@ Partial Public Class FormMain
                             End If
                             ' A selection of at most one character clears the remembered search
                             ' text.
-                            If SendMessage(sci, 2161, 0, 0) <= 1 Then
+                            If SendMessage(sci, SCI_GETSELTEXT, 0, 0) <= 1 Then
                                 SelSmart = ""
-                                SendMessage(sci, 2505, 0, CharsNoLabel.Text)
+                                SendMessage(sci, SCI_INDICATORCLEARRANGE, 0, CharsNoLabel.Text)
                             End If
                         End If
                 End Select
@@ -387,8 +387,8 @@ Partial Public Class FormMain
 
                 SendMessage(sci, 2380, CInt(break(3)), 0)
                 SendMessage(sci, 2422, CInt(break(5)), 0)
-                SendMessage(sci, 2026, CInt(break(2)), 0)
-                SendMessage(sci, 2141, CInt(break(3)), 0)
+                SendMessage(sci, SCI_SETANCHOR, CInt(break(2)), 0)
+                SendMessage(sci, SCI_SETCURRENTPOS, CInt(break(3)), 0)
                 SendMessage(sci, 2325, 0, 0)
                 SendMessage(sci, 2397, CInt(break(4)), 0)
                 SendMessage(sci, 2274, CInt(break(6)), 0)
@@ -492,8 +492,8 @@ Partial Public Class FormMain
         Dim currentchar As String
         Try
             WM_NOTIFY = 0
-            pointstart = SendMessage(sci, 2008, 0, 0)
-            line = SendMessage(sci, 2154, 0, 0)
+            pointstart = SendMessage(sci, SCI_GETCURRENTPOS, 0, 0)
+            line = SendMessage(sci, SCI_GETLINECOUNT, 0, 0)
 
             ' A line starting with "{" gets the current indent and raises it for the lines after
             ' it. A "}" lowers the indent before it is applied, so the brace lines up with its
@@ -502,16 +502,16 @@ Partial Public Class FormMain
             For i = 0 To line - 1
                 ' Message 2126 is sent with 0 before the first character is read, and again with
                 ' the computed indent afterwards.
-                SendMessage(sci, 2126, i, 0)
+                SendMessage(sci, SCI_SETLINEINDENTATION, i, 0)
                 pointstart = SendMessage(sci, 2128, i, 0)
-                SendMessage(sci, 2160, pointstart, pointstart + 1)
+                SendMessage(sci, SCI_SETSEL, pointstart, pointstart + 1)
                 currentchar = GetOneCharacter()
                 If currentchar = "{" Then
-                    SendMessage(sci, 2126, i, indent)
+                    SendMessage(sci, SCI_SETLINEINDENTATION, i, indent)
                     indent += 4
                 Else
                     If currentchar = "}" Then indent -= 4
-                    SendMessage(sci, 2126, i, indent)
+                    SendMessage(sci, SCI_SETLINEINDENTATION, i, indent)
                 End If
 
             Next
@@ -523,7 +523,7 @@ Partial Public Class FormMain
             FileString = FileString.Replace(vbCrLf + vbCrLf + vbCrLf, vbCrLf + vbCrLf)
 
             ' The whole document text is replaced, so the tab is then marked modified.
-            SendMessageString(sci, 2181, 0, FileString)
+            SendMessageString(sci, SCI_SETTEXT, 0, FileString)
             TabControl1.SelectedTab.ImageIndex = 1
             ToolStripButtonSave.Enabled = True
             MenuFileSave.Enabled = True
@@ -560,17 +560,17 @@ Partial Public Class FormMain
                     tab.Width = Me.Width
                     tab.Height = Me.Height
 
-                    Pointer = SendMessage(sci, 2357, 0, 0)
-                    SendMessage(sci, 2376, 0, Pointer)
+                    Pointer = SendMessage(sci, SCI_GETDOCPOINTER, 0, 0)
+                    SendMessage(sci, SCI_ADDREFDOCUMENT, 0, Pointer)
 
-                    Pointer = SendMessage(sci, 2375, 0, 0)
+                    Pointer = SendMessage(sci, SCI_CREATEDOCUMENT, 0, 0)
 
                     ' The tab name keeps this pointer so SetPointer and ChangeWindow can find the
                     ' tab later.
                     tab.Name = Pointer
                     TabControl1.TabPages(TabCount).Name = Pointer
 
-                    SendMessage(sci, 2358, 0, Pointer)
+                    SendMessage(sci, SCI_SETDOCPOINTER, 0, Pointer)
 
                     SaveStamp(Nothing, "UTF-8 without BOM", -1)
                     SetFormTitle()
@@ -663,12 +663,12 @@ Partial Public Class FormMain
                         Dim fe As String = DetectFileEncoding(fl)
 
                         FileString = FileOpenEncoding(fl, fe)
-                        SendMessageString(sci, 2181, 0, FileString)
+                        SendMessageString(sci, SCI_SETTEXT, 0, FileString)
 
                         ' The text is loaded before RestorePos so the saved positions apply to the
                         ' restored content.
-                        SendMessage(sci, 2014, 0, 0)
-                        SendMessage(sci, 2175, 0, 0)
+                        SendMessage(sci, SCI_SETSAVEPOINT, 0, 0)
+                        SendMessage(sci, SCI_EMPTYUNDOBUFFER, 0, 0)
 
                         SaveStamp(fl, fe, -1)
                         SetFormTitle()

@@ -374,12 +374,12 @@ Partial Public Class FormMain
     Sub RestoreLinePos()
         Try
 
-            SendMessage(Constant.sci, 2024, CurrentTopLinePos, 0)
-            SendMessage(Constant.sci, 2024, CurrentLinePos, 0)
+            SendMessage(Constant.sci, Constant.SCI_GOTOLINE, CurrentTopLinePos, 0)
+            SendMessage(Constant.sci, Constant.SCI_GOTOLINE, CurrentLinePos, 0)
             ' SCI_FINDCOLUMN turns the saved line and column back into a position and stops at the
             ' line end if the line is now shorter.
             Dim PosColumn = SendMessage(Constant.sci, Constant.SCI_FINDCOLUMN, CurrentLinePos, CurrentColumnPos)
-            SendMessage(Constant.sci, 2141, PosColumn, 0)
+            SendMessage(Constant.sci, Constant.SCI_SETCURRENTPOS, PosColumn, 0)
             SendMessage(Constant.sci, Constant.SCI_SETSEL, PosColumn, PosColumn)
             SendMessage(Constant.sci, 2380, PosColumn, 0)
         Catch ex As Exception
