@@ -1,4 +1,0 @@
-Partial Class Style
-    Inherits System.Windows.Forms.Form
-
-End Class
