@@ -197,20 +197,7 @@ Partial Public Class FormMain
             ConnectionError = ex.Message
             If ConnectionError.Contains(" PASV ") Then
                 Try
-                    Dim request As System.Net.FtpWebRequest = CType(WebRequest.Create(HostName + RemotePath + RemoteFilePath), FtpWebRequest)
-                    request.Credentials = New NetworkCredential(UserName, Password)
-                    request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
-                    request.UsePassive = False
-                    If "|.php|.html|.htm|.css|.js|.xml|".Contains("|" + Extension + "|") Then
-                        request.UseBinary = False
-                    Else
-                        request.UseBinary = True
-                    End If
-                    Dim bf As Byte() = File.ReadAllBytes(UploadFilePath)
-                    Dim RequestStream As Stream = request.GetRequestStream()
-                    RequestStream.Write(bf, 0, bf.Length)
-                    RequestStream.Close()
-                    RequestStream.Dispose()
+                    UploadCurrentSiteActive(Extension)
                     My.Computer.Audio.Play(AppPath + "\done.wav")
                     ToolStripStatusBar.Visible = 0
                 Catch ex2 As Exception
@@ -308,20 +295,7 @@ Partial Public Class FormMain
             ConnectionError = FTPSiteName + ":" + ex.Message
             If ConnectionError.Contains(" PASV ") Then
                 Try
-                    Dim request As System.Net.FtpWebRequest = CType(WebRequest.Create(HostName + RemotePath + RemoteFilePath), FtpWebRequest)
-                    request.Credentials = New NetworkCredential(UserName, Password)
-                    request.Method = System.Net.WebRequestMethods.Ftp.UploadFile
-                    request.UsePassive = False
-                    If "|.php|.html|.htm|.css|.js|.xml|".Contains("|" + Extension + "|") Then
-                        request.UseBinary = False
-                    Else
-                        request.UseBinary = True
-                    End If
-                    Dim bf As Byte() = File.ReadAllBytes(UploadFilePath)
-                    Dim RequestStream As Stream = request.GetRequestStream()
-                    RequestStream.Write(bf, 0, bf.Length)
-                    RequestStream.Close()
-                    RequestStream.Dispose()
+                    UploadCurrentSiteActive(Extension)
                     My.Computer.Audio.Play(AppPath + "\done.wav")
                     ToolStripStatusBar.Visible = 0
                 Catch ex2 As Exception
@@ -437,6 +411,7 @@ Partial Public Class FormMain
         ftpThread.Start()
     End Sub
 
+    ' Uploads UploadFilePath to the current site in active mode, the retry after a PASV error.
     Private Sub UploadCurrentSiteActive(ByVal Extension As String)
         Dim request As System.Net.FtpWebRequest = CType(WebRequest.Create(HostName + RemotePath + RemoteFilePath), FtpWebRequest)
         request.Credentials = New NetworkCredential(UserName, Password)
