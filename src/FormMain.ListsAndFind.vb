@@ -582,8 +582,7 @@ Partial Public Class FormMain
                     ' After an empty match the next search starts one character later. An empty
                     ' match at the end of the text is the last one.
                     If Temp = SendMessage(sci, Constant.SCI_GETTARGETSTART, 0, 0) Then
-                        AtEnd = (SendMessage(sci, 2418, Temp, 0) = Temp)
-                        Temp = SendMessage(sci, 2418, Temp, 0)
+                        AtEnd = StepPastEmptyMatch(Temp)
                     End If
                     SendMessage(sci, Constant.SCI_SETTARGETSTART, Temp, 0)
                     SendMessage(sci, Constant.SCI_SETTARGETEND, SearchToPos, 0)

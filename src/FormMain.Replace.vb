@@ -121,8 +121,7 @@ Partial Public Class FormMain
                         ' After an empty match the next search starts one character later. An
                         ' empty match at the end of the text is the last one.
                         If FindStartPos = SendMessage(sci, SCI_GETTARGETSTART, 0, 0) Then
-                            AtEnd = (SendMessage(sci, 2418, FindStartPos, 0) = FindStartPos)
-                            FindStartPos = SendMessage(sci, 2418, FindStartPos, 0)
+                            AtEnd = StepPastEmptyMatch(FindStartPos)
                         End If
                         SendMessage(sci, SCI_SETTARGETSTART, CType(FindStartPos, Integer), 0)
                         SendMessage(sci, SCI_SETTARGETEND, SearchToPos, 0)
@@ -308,6 +307,14 @@ Partial Public Class FormMain
         SendEditor(SCI_STYLESETUNDERLINE, StyleNo, FontUnderLine)
 
     End Sub
+    ' Moves Pos, where an empty match ended, one character on (SCI_POSITIONAFTER). Returns True
+    ' when Pos is already the end of the text, so no later match can follow.
+    Function StepPastEmptyMatch(ByRef Pos As Integer) As Boolean
+        Dim After As Integer = SendMessage(sci, 2418, Pos, 0)
+        StepPastEmptyMatch = (After = Pos)
+        Pos = After
+    End Function
+
     Sub ReplaceSel(strVal As String)
         SendMessageString(sci, SCI_REPLACESEL, strVal.Length, strVal)
     End Sub
@@ -367,10 +374,7 @@ Partial Public Class FormMain
                     FindStartPos = SendMessage(sci, SCI_GETTARGETEND, 0, 0)
                     ' After an empty match the next search starts one character after the inserted
                     ' text. An empty match at the end of the text is the last one.
-                    If EmptyMatch Then
-                        If SendMessage(sci, 2418, FindStartPos, 0) = FindStartPos Then Exit For
-                        FindStartPos = SendMessage(sci, 2418, FindStartPos, 0)
-                    End If
+                    If EmptyMatch AndAlso StepPastEmptyMatch(FindStartPos) Then Exit For
                     SendMessage(sci, SCI_SETTARGETSTART, FindStartPos, 0)
                     ' The search stops once the next start lies past the limit.
                     If SearchToPos < FindStartPos Then
@@ -501,10 +505,7 @@ ReplaceInDocument:
                         FindStartPos = SendMessage(sci, SCI_GETTARGETEND, 0, 0)
                         ' After an empty match the next search starts one character after the inserted
                         ' text. An empty match at the end of the text is the last one.
-                        If EmptyMatch Then
-                            If SendMessage(sci, 2418, FindStartPos, 0) = FindStartPos Then Exit For
-                            FindStartPos = SendMessage(sci, 2418, FindStartPos, 0)
-                        End If
+                        If EmptyMatch AndAlso StepPastEmptyMatch(FindStartPos) Then Exit For
                         SendMessage(sci, SCI_SETTARGETSTART, FindStartPos, 0)
                         If SearchToPos < FindStartPos Then
                             SearchToPos = SearchToPos + ReplaceLength
