@@ -410,7 +410,7 @@ Partial Public Class FormMain
                     AutoCompleteApiList = Trim(SpSplit(0))
                 Else
                     'add only if not already in the list
-                    If AutoCompleteApiList.Contains("|" & Trim(SpSplit(0)) & "|") = False And AutoCompleteApiList.EndsWith("|" & Trim(SpSplit(0))) = False And AutoCompleteApiList.StartsWith(Trim(SpSplit(0)) & "|") = False And AutoCompleteApiList.Equals(Trim(SpSplit(0))) = False Then
+                    If ("|" & AutoCompleteApiList & "|").Contains("|" & Trim(SpSplit(0)) & "|") = False Then
                         AutoCompleteApiList = AutoCompleteApiList & "|" & Trim(SpSplit(0))
                     End If
                 End If
