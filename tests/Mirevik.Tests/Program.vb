@@ -130,7 +130,11 @@ Public Module Program
     Public Function WaitFor(ByVal Done As Func(Of Boolean)) As Boolean
         Dim Until As Date = Now.AddSeconds(15)
         While Not Done() And Now < Until
-            Application.DoEvents()
+            ' The same Mono timer slip as in the loop above; the wait goes on.
+            Try
+                Application.DoEvents()
+            Catch ex As ArgumentNullException
+            End Try
             Thread.Sleep(50)
         End While
         Return Done()
