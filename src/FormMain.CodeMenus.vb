@@ -308,7 +308,8 @@ Partial Public Class FormMain
     Private Sub AddToFavoritesToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles AddToFavoritesToolStripMenuItem2.Click
 
         ' ToolTipText is used as the tab's file path; only its folder is saved, and only if that
-        ' folder exists.
+        ' folder exists. A new document has no path and so nothing to save.
+        If TabControl1.SelectedTab.ToolTipText = "" Then Exit Sub
         Dim file As New IO.FileInfo(TabControl1.SelectedTab.ToolTipText)
         Dim path As String = file.Directory.ToString
         If IO.Directory.Exists(path) Then

@@ -88,19 +88,20 @@ Partial Public Class FormMain
             Const ORDER_LEN_DEFAULT As Integer = 1024
 
             ' With a zero pointer SCI_GETLINE only reports the line length including its line end;
-            ' copying two bytes fewer drops a CRLF, so "abc\r\n" (5) gives "abc".
-            Dim GETLINE_LEN As Integer = SendMessage(sci, SCI_GETLINE, LineNo, 0) - 1
+            ' the whole line is copied and its end (CRLF, LF or none on the last line) trimmed, so
+            ' "abc\r\n" (5) gives "abc".
+            Dim GETLINE_LEN As Integer = SendMessage(sci, SCI_GETLINE, LineNo, 0) + 1
             If GETLINE_LEN <= 1 Then Return String.Empty
             Dim len As Integer = GETLINE_LEN - 1
             Dim bytes = New Byte(len) {}
 
-            ' SCI_GETLINE writes the whole line without a terminator, one byte more than
-            ' GETLINE_LEN, which the extra 10 bytes cover.
+            ' SCI_GETLINE writes the whole line without a terminator, one byte fewer than
+            ' GETLINE_LEN; the extra 10 bytes are spare.
             Dim pText As IntPtr = Marshal.AllocHGlobal(GETLINE_LEN + 10)
             SendMessagePointer(sci, SCI_GETLINE, LineNo, pText)
             Marshal.Copy(pText, bytes, 0, GETLINE_LEN - 1)
             Marshal.FreeHGlobal(pText)
-            Return System.Text.Encoding.Default.GetString(bytes, 0, GETLINE_LEN - 1)
+            Return System.Text.Encoding.Default.GetString(bytes, 0, GETLINE_LEN - 1).TrimEnd(ControlChars.Cr, ControlChars.Lf)
         Catch ex As Exception
             MsgBox(ex.Message + " [89]")
         Finally

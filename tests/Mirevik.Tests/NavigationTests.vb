@@ -39,13 +39,15 @@ Public Class NavigationTests
     Public Sub FindAllInOpenDocumentsListsEveryHitAndOpensOne()
         Run(Sub()
                 CloseAll()
-                NewDocument("alpha beta")
+                NewDocument("alpha beta" & vbLf & "x")
                 NewDocument("gamma alpha")
                 Dim Find As Find = OpenFind("alpha")
                 Find.Button1.PerformClick()
                 Find.Hide()
                 Dim Hits = Main.TreeViewFind.Nodes.Cast(Of TreeNode)().Last().Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)()).ToList()
                 Assert.Equal(2, Hits.Count)
+                ' Each hit shows its whole line: one that ends in LF and the last one, which has no end.
+                Assert.Equal({"Line 1:alpha beta", "Line 1:gamma alpha"}, Hits.Select(Function(h) h.Text))
                 Main.TreeViewFind.SelectedNode = Hits(0)
                 DoubleClick(Main.TreeViewFind)
                 Assert.Equal("alpha", Main.GetSelText())
@@ -138,6 +140,9 @@ Public Class NavigationTests
                 Main.SaveFavoritesDirs(Folder)
                 Main.FavoritesToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = Folder).PerformClick()
                 Assert.Equal(Path.Combine(Folder, "fav.html"), Main.ListViewFiles.Items(0).ToolTipText)
+                ' A new document has no folder to add.
+                NewDocument("")
+                Main.AddToFavoritesToolStripMenuItem2.PerformClick()
             End Sub)
     End Sub
 End Class
