@@ -259,9 +259,8 @@ Partial Public Class FormMain
 
                             RestorePos()
 
-                            ' Leaves the whole handler, so dropped files after an already open one
-                            ' are not opened and the save buttons are not reset.
-                            Exit Sub
+                            ' Goes on with the next dropped file.
+                            GoTo NextFile
                         End If
                     Next
                     ' File has not been found so add a new tab
@@ -296,6 +295,7 @@ Partial Public Class FormMain
                             SendMessage(sci, SCI_EMPTYUNDOBUFFER, 0, 0)         ' Empty undo buffer
                         End If
                     Next
+NextFile:
                 Next
                 ' A freshly loaded document has nothing to save.
                 ToolStripButtonSave.Enabled = False

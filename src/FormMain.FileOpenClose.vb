@@ -18,8 +18,8 @@ Partial Public Class FormMain
                                         MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
             If reply = Windows.Forms.DialogResult.Yes Then
                 FileSave()
-                ' SaveDone is set to 1 by FileSaveEncoding and to 0 when the save dialog is
-                ' cancelled, so the tab is closed only after a real write.
+                ' FileSave sets SaveDone to 0 and FileSaveEncoding sets it to 1 on a real write,
+                ' so the tab is closed only after one.
                 If SaveDone = 1 Then
                     ' The last tab is never removed. FileCloseDone resets it to an empty "New 1"
                     ' instead.
@@ -300,7 +300,7 @@ FileCloseDone:
         Try
             Dim strContent As String
 
-            If Url.StartsWith("http://") = False Then
+            If Url.StartsWith("http://") = False And Url.StartsWith("https://") = False Then
                 Url = "http://" & Url
             End If
 
@@ -407,6 +407,8 @@ FileCloseDone:
         Try
             Dim ReplaceSh As String
             Dim FileExt As String
+            ' FileSaveEncoding sets it to 1 once the file is written.
+            SaveDone = 0
 
             ' Tab.Name holds the Scintilla document pointer of that tab. If the editor shows a
             ' different document, saving would write another tab's text under this tab's path.
@@ -448,6 +450,8 @@ FileCloseDone:
                         MsgBox("Can not get file format.")
                     End If
                     FileSaveEncoding(SaveFileDialog1.FileName, FileString, FileExt)
+                    ' Nothing was written: the tab keeps its name and its modified mark.
+                    If SaveDone = 0 Then TimerFileStamp.Enabled = True : Exit Sub
                     Dim FileShortName As New System.IO.FileInfo(SaveFileDialog1.FileName)
                     TabControl1.SelectedTab.ToolTipText = SaveFileDialog1.FileName
                     TabControl1.SelectedTab.Text = FileShortName.Name
@@ -470,6 +474,7 @@ FileCloseDone:
                     MsgBox("Can not get file format.")
                 End If
                 FileSaveEncoding(TabControl1.SelectedTab.ToolTipText, FileString, FileExt)
+                If SaveDone = 0 Then TimerFileStamp.Enabled = True : Exit Sub
                 SaveStamp(TabControl1.SelectedTab.ToolTipText, FileExt, -1)
                 TimerFileStamp.Enabled = True 'Enable Thread
                 SendMessage(sci, SCI_SETSAVEPOINT, 0, 0)

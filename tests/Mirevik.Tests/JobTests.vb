@@ -49,6 +49,23 @@ Public Class FileJobTests
     End Sub
 
     <Fact>
+    Public Sub CloseWithYesKeepsTheTabWhenTheSaveFails()
+        Dim FilePath As String = TempFile("lost.txt", "was")
+        Run(Sub()
+                Main.FileOpen(FilePath)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "saved")
+                Main.ToolStripButtonSave.PerformClick()
+                Directory.Delete(Path.GetDirectoryName(FilePath), True)
+                FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "unsaved")
+                Main.CloseToolStripMenuItem1.PerformClick()
+                Assert.True(Said("opened in another program"))
+                Assert.Equal(FilePath, Main.TabControl1.SelectedTab.ToolTipText)
+                Assert.Equal(1, Main.TabControl1.SelectedTab.ImageIndex)
+                CloseAll()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReloadDiscardsTheEdits()
         Dim FilePath As String = TempFile("reload.txt", "disk")
         Run(Sub()
@@ -84,6 +101,11 @@ Public Class FileJobTests
                 GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New DragEventArgs(Data, 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)})
                 Assert.Equal(FilePath, Main.TabControl1.SelectedTab.ToolTipText)
                 Assert.Equal("<p>dropped</p>", EditorText())
+                ' A file that is open already doesn't stop the ones dropped with it.
+                Dim Second As String = TempFile("second.html", "<p>second</p>")
+                Data = New DataObject(DataFormats.FileDrop, New String() {FilePath, Second})
+                GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New DragEventArgs(Data, 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)})
+                Assert.Equal(Second, Main.TabControl1.SelectedTab.ToolTipText)
             End Sub)
     End Sub
 
