@@ -140,11 +140,9 @@ Partial Public Class FormMain
 
     Private Function SetProperty(ByVal wParam As String, ByVal lParam As String) As Integer
         Try
-            ' Both key and value are sent as NUL-terminated UTF-8 byte arrays passed by pointer.
+            ' Both key and value are sent as NUL-terminated copies that stay put for the call.
             ' If this throws, the message box is shown and the function returns 0.
-            Dim bytes() As Byte = Encoding.UTF8.GetBytes(ZeroTerminated(wParam))
-            Dim bytesVal() As Byte = Encoding.UTF8.GetBytes(ZeroTerminated(lParam))
-            Return SendMessage(sci, SCI_SETPROPERTY, VarPtr(bytes), VarPtr(bytesVal))
+            Return SendMessageAllString(sci, SCI_SETPROPERTY, ZeroTerminated(wParam), ZeroTerminated(lParam))
         Catch ex As Exception
             MsgBox(ex.Message.ToString & " [53]")
         Finally

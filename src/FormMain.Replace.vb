@@ -298,8 +298,7 @@ Partial Public Class FormMain
             FontName = "Fixedsys"
         End If
 
-        Dim inputBytes As Byte() = Encoding.UTF8.GetBytes(FontName & vbNullChar)
-        SendEditor(SCI_STYLESETFONT, StyleNo, VarPtr(inputBytes))
+        SendMessageString(sci, SCI_STYLESETFONT, StyleNo, FontName)
 
         SendEditor(SCI_STYLESETSIZE, StyleNo, FontSize)
         SendEditor(SCI_STYLESETBOLD, StyleNo, FontBold)

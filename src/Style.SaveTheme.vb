@@ -67,7 +67,6 @@ Partial Public Class Style
         Dim FontNameValue As String
         Dim FontSizeValue As String
         Dim cmb = CType(sender, ComboBox)
-        Dim byteArray As Byte()
         Dim No = cmb.Name
         No = No.Replace("FONTNAME", "")
         No = No.Replace("FONTSIZE", "")
@@ -132,14 +131,15 @@ Partial Public Class Style
                 ' An empty font name is replaced by Fixedsys before it reaches the editor.
                 FontNameValue = "Fixedsys"
             End If
-            ' The name is passed to the editor as UTF-8 bytes through a pointer to the array.
-            byteArray = System.Text.Encoding.UTF8.GetBytes(FontNameValue)
-            FormMain.SendEditor(2056, CInt(No), FormMain.VarPtr(byteArray))
+            ' The marshaller hands the editor a zero-terminated copy of the name that stays put
+            ' for the call.
+            FormMain.SendMessageString(sci, 2056, CInt(No), FontNameValue)
 
         End If
         If cmb.Name = "FONTSIZE" + No Then
-            ' CInt throws when the size box holds text that is not a number, including empty text,
-            ' and XMLSave is then not reached.
+            ' A size box that holds no number yet, such as one emptied to type a new size, is
+            ' neither sent nor saved.
+            If Not IsNumeric(FontSizeValue) Then Exit Sub
             FormMain.SendEditor(2055, CInt(No), CInt(FontSizeValue))
         End If
 

@@ -28,11 +28,15 @@ Public Class SettingsTests
                     Dim Form As Style = Mirevik.My.MyProject.Forms.Style
                     Dim Box As CheckBox = Form.BOLD263
                     GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Box, New Object() {EventArgs.Empty})
+                    ' A size typed anew: the box is empty for a moment.
+                    Form.FONTSIZE0.Text = ""
+                    Form.FONTSIZE0.Text = "13"
                     Form.Hide()
                 End Sub)
             Dim Doc As New XmlDocument()
             Doc.Load(Theme)
             Assert.Equal(CStr(BoldArray(263)), Doc.SelectSingleNode("//Theme/STYLE263").InnerText.Split("|"c)(4))
+            Assert.Equal("13", Doc.SelectSingleNode("//Theme/STYLE0").InnerText.Split("|"c)(3))
         Finally
             File.WriteAllText(Theme, Original)
         End Try
