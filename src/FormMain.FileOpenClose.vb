@@ -407,7 +407,7 @@ FileCloseDone:
         Try
             Dim ReplaceSh As String
             Dim FileExt As String
-            ' FileSaveEncoding sets it to 1 once the file is written.
+            ' FileSaveEncoding sets it to 1 once the file is written; FileClose reads it.
             SaveDone = 0
 
             ' Tab.Name holds the Scintilla document pointer of that tab. If the editor shows a
@@ -492,6 +492,7 @@ FileCloseDone:
     Public Function FileSaveEncoding(ByVal FileName As String, ByVal FileString As String, ByVal FileEncoding As String) As Boolean
         Try
             WM_NOTIFY = 0 'Disable Folding Block Collapsed ChangeState
+            SaveDone = 0
             If FileEncoding = "ANSI" Then
                 ' GetBytes writes no preamble, whatever the Default encoding is.
                 File.WriteAllBytes(FileName, System.Text.Encoding.Default.GetBytes(FileString))
@@ -532,8 +533,8 @@ FileCloseDone:
                 FileSaveEncoding = True
                 SaveDone = 1
             End If
-            ' Only a matching encoding name writes the file and sets SaveDone. With an unknown or
-            ' empty name nothing is written, and SaveDone is not touched here.
+            ' Only a matching encoding name writes the file and sets SaveDone to 1. With an unknown
+            ' or empty name, or a write that fails, nothing is written and SaveDone stays 0.
             FileSaveEncoding = False
             WM_NOTIFY = 78 'Enable Folding Block Collapsed ChangeState
         Catch ex As Exception

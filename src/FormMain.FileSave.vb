@@ -44,6 +44,8 @@ Partial Public Class FormMain
                             ' empty value.
                             If FileEncoding = "" Then MsgBox("Can not get file format.")
                             FileSaveEncoding(SaveFileDialog1.FileName, FileString, FileEncoding)
+                            ' Nothing was written: the tab stays as it is.
+                            If SaveDone = 0 Then TimerFileStamp.Enabled = True : Continue For
 
                             Dim fi As New FileInfo(SaveFileDialog1.FileName)
                             TabControl1.TabPages.Item(Index).ToolTipText = SaveFileDialog1.FileName
@@ -70,6 +72,7 @@ Partial Public Class FormMain
                         Dim FileEncoding As String = GetFileEncoding(TabControl1.TabPages.Item(Index).ToolTipText)
                         If FileEncoding = "" Then MsgBox("Can not get file format.")
                         FileSaveEncoding(TabControl1.TabPages.Item(Index).ToolTipText, FileString, FileEncoding)
+                        If SaveDone = 0 Then TimerFileStamp.Enabled = True : Continue For
                         SaveStamp(TabControl1.TabPages.Item(Index).ToolTipText, FileEncoding, -1)
                         TimerFileStamp.Enabled = True
                         'record that no changes are unsaved in this tab
@@ -172,8 +175,9 @@ Partial Public Class FormMain
                 End If
                 If FileEncoding = "" Then MsgBox("Can not get file format.")
                 FileSaveEncoding(SaveFileDialog1.FileName, FileString, FileEncoding)
-                ' RenameFile is not deleted when it is the chosen name. An exception from the
-                ' write skips this delete.
+                ' RenameFile is not deleted when it is the chosen name. A write that fails or
+                ' writes nothing leaves here, before this delete.
+                If SaveDone = 0 Then Exit Sub
                 If Not RenameFile = "" AndAlso Not RenameFile = SaveFileDialog1.FileName Then
                     RemoveStamp(RenameFile)
                     IO.File.Delete(RenameFile)

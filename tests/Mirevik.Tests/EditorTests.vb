@@ -49,6 +49,28 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub RenameThatWritesNothingKeepsTheOldFile()
+        Dim FilePath As String = Path.Combine(Path.GetTempPath(), "mirevik-unknown.php")
+        Dim NewPath As String = Path.Combine(Path.GetTempPath(), "mirevik-renamed.php")
+        File.WriteAllText(FilePath, "kept")
+        File.Delete(NewPath)
+        Try
+            Run(Sub()
+                    Main.FileOpen(FilePath)
+                    ' A stamp with no encoding: nothing is written.
+                    Main.SaveStamp(FilePath, "")
+                    ChosenFile = NewPath
+                    Main.RenameToolStripMenuItem1.PerformClick()
+                    Assert.True(Said("Can not get file format."))
+                    Assert.Equal(FilePath, Main.TabControl1.SelectedTab.ToolTipText)
+                End Sub)
+        Finally
+            ChosenFile = ""
+        End Try
+        Assert.Equal("kept", File.ReadAllText(FilePath))
+    End Sub
+
+    <Fact>
     Public Sub UndoAndRedoWalkTheEdits()
         Run(Sub()
                 NewDocument("abc", 3, 3)

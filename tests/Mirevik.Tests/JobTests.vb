@@ -49,7 +49,7 @@ Public Class FileJobTests
     End Sub
 
     <Fact>
-    Public Sub CloseWithYesKeepsTheTabWhenTheSaveFails()
+    Public Sub ASaveThatFailsKeepsTheTabModifiedAndOpen()
         Dim FilePath As String = TempFile("lost.txt", "was")
         Run(Sub()
                 Main.FileOpen(FilePath)
@@ -57,6 +57,8 @@ Public Class FileJobTests
                 Main.ToolStripButtonSave.PerformClick()
                 Directory.Delete(Path.GetDirectoryName(FilePath), True)
                 FormMain.SendMessageString(sci, SCI_SETTEXT, 0, "unsaved")
+                Main.SaveAllToolStripMenuItem.PerformClick()
+                Assert.Equal(1, Main.TabControl1.SelectedTab.ImageIndex)
                 Main.CloseToolStripMenuItem1.PerformClick()
                 Assert.True(Said("opened in another program"))
                 Assert.Equal(FilePath, Main.TabControl1.SelectedTab.ToolTipText)
