@@ -118,6 +118,13 @@ Public Class SearchAndBookmarkTests
                 Find.ReplaceReplaceAll.PerformClick()
                 Find.ReplaceUseRegularExpressions.Checked = False
                 Assert.Equal("a;" & vbCrLf & "b;", EditorText())
+                ' Replace from the end wraps around to the match, searching down.
+                NewDocument("one two", 7, 7)
+                Find.ReplaceSearchUp.Checked = False
+                Find.ReplaceWrapAround.Checked = True
+                Find.ReplaceWhat.Text = "one"
+                Find.Replace.PerformClick()
+                Assert.Equal("one", Main.GetSelText())
                 Find.Hide()
             End Sub)
     End Sub
