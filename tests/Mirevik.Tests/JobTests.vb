@@ -98,15 +98,14 @@ Public Class FileJobTests
     <Fact>
     Public Sub DroppedFilesOpenInTabs()
         Dim FilePath As String = TempFile("dropped.html", "<p>dropped</p>")
+        Dim Drop = Sub(Files As String()) GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New DragEventArgs(New DataObject(DataFormats.FileDrop, Files), 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)})
         Run(Sub()
-                Dim Data As New DataObject(DataFormats.FileDrop, New String() {FilePath})
-                GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New DragEventArgs(Data, 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)})
+                Drop({FilePath})
                 Assert.Equal(FilePath, Main.TabControl1.SelectedTab.ToolTipText)
                 Assert.Equal("<p>dropped</p>", EditorText())
                 ' A file that is open already doesn't stop the ones dropped with it.
                 Dim Second As String = TempFile("second.html", "<p>second</p>")
-                Data = New DataObject(DataFormats.FileDrop, New String() {FilePath, Second})
-                GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {New DragEventArgs(Data, 0, 10, 10, DragDropEffects.Copy, DragDropEffects.Copy)})
+                Drop({FilePath, Second})
                 Assert.Equal(Second, Main.TabControl1.SelectedTab.ToolTipText)
             End Sub)
     End Sub
